@@ -1,0 +1,56 @@
+Partial Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    Public WithEvents tbML33 As System.Windows.Forms.TextBox
+    Public WithEvents tbML26 As System.Windows.Forms.TextBox
+    Public WithEvents tbML23 As System.Windows.Forms.TextBox
+    Public WithEvents tbML16 As System.Windows.Forms.TextBox
+    Public WithEvents tbML13 As System.Windows.Forms.TextBox
+    Public WithEvents tbML35 As System.Windows.Forms.TextBox
+    Public WithEvents tbML32 As System.Windows.Forms.TextBox
+    Public WithEvents tbML25 As System.Windows.Forms.TextBox
+    Public WithEvents tbML22 As System.Windows.Forms.TextBox
+    Public WithEvents tbML15 As System.Windows.Forms.TextBox
+    Public WithEvents tbML12 As System.Windows.Forms.TextBox
+    Public WithEvents tbML34 As System.Windows.Forms.TextBox
+    Public WithEvents tbML31 As System.Windows.Forms.TextBox
+    Public WithEvents tbML24 As System.Windows.Forms.TextBox
+    Public WithEvents tbML21 As System.Windows.Forms.TextBox
+    Public WithEvents tbML14 As System.Windows.Forms.TextBox
+    Public WithEvents tbML11 As System.Windows.Forms.TextBox
+    Friend WithEvents cbUseDef2 As System.Windows.Forms.CheckBox
+    Friend WithEvents cbUseDef1 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents cbUseDef3 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Public WithEvents tbCurrentSection As System.Windows.Forms.TextBox
+    Public WithEvents Label41 As System.Windows.Forms.Label
+    Public WithEvents tbProfile3 As System.Windows.Forms.TextBox
+    Public WithEvents tbProfile2 As System.Windows.Forms.TextBox
+    Public WithEvents tbProfile1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Public WithEvents tbS3Members As System.Windows.Forms.TextBox
+    Public WithEvents tbS2Members As System.Windows.Forms.TextBox
+    Public WithEvents tbS1Members As System.Windows.Forms.TextBox
+    Friend WithEvents cmdHelpP1 As System.Windows.Forms.Button
+    Friend WithEvents comboSS As System.Windows.Forms.ComboBox
+    Friend WithEvents obConcreteSections As System.Windows.Forms.RadioButton
+    Friend WithEvents obSteelSections As System.Windows.Forms.RadioButton
+    Friend WithEvents cmbLAPname As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbRPPname As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbLPPname As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbRAPname As System.Windows.Forms.ComboBox
+    Friend WithEvents Comb1 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents obSLS2 As System.Windows.Forms.RadioButton
+    Friend WithEvents obSLS1 As System.Windows.Forms.RadioButton
+    Friend WithEvents obFLS1 As System.Windows.Forms.RadioButton
+    Friend WithEvents obUser As System.Windows.Forms.RadioButton
+    Friend WithEvents obULS9 As System.Windows.Forms.RadioButton
+    Friend WithEvents obULS5 As System.Windows.Forms.RadioButton
+    Friend WithEvents obULS4 As System.Windows.Forms.RadioButton
+    Friend WithEvents obULS3 As System.Windows.Forms.RadioButton
+    Friend WithEvents obULS2 As System.Windows.Forms.RadioButton
+    Friend WithEvents obULS1 As System.Windows.Forms.RadioButton
+End Class

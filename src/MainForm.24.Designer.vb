@@ -1,0 +1,72 @@
+Partial Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents obWindUp As System.Windows.Forms.RadioButton
+    Friend WithEvents tbFW2 As System.Windows.Forms.TextBox
+    Friend WithEvents obWindDown As System.Windows.Forms.RadioButton
+    Friend WithEvents tbFW1 As System.Windows.Forms.TextBox
+    Friend WithEvents gbSoil1 As System.Windows.Forms.GroupBox
+    Friend WithEvents obSoilCont As System.Windows.Forms.RadioButton
+    Friend WithEvents tbFSP2 As System.Windows.Forms.TextBox
+    Friend WithEvents obSoilExp As System.Windows.Forms.RadioButton
+    Friend WithEvents tbFSP1 As System.Windows.Forms.TextBox
+    Friend WithEvents gbDiffT1 As System.Windows.Forms.GroupBox
+    Friend WithEvents obDTmin As System.Windows.Forms.RadioButton
+    Friend WithEvents tbFDT2 As System.Windows.Forms.TextBox
+    Friend WithEvents obDTmax As System.Windows.Forms.RadioButton
+    Friend WithEvents tbFDT1 As System.Windows.Forms.TextBox
+    Friend WithEvents gbOther1 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label51 As System.Windows.Forms.Label
+    Friend WithEvents Label56 As System.Windows.Forms.Label
+    Friend WithEvents Label57 As System.Windows.Forms.Label
+    Friend WithEvents tbFSh As System.Windows.Forms.TextBox
+    Friend WithEvents tbFPC As System.Windows.Forms.TextBox
+    Friend WithEvents tbFDSh As System.Windows.Forms.TextBox
+    Friend WithEvents gbDiffS1 As System.Windows.Forms.GroupBox
+    Friend WithEvents obDSNeg As System.Windows.Forms.RadioButton
+    Friend WithEvents tbFDS2 As System.Windows.Forms.TextBox
+    Friend WithEvents obDSPos As System.Windows.Forms.RadioButton
+    Friend WithEvents tbFDS1 As System.Windows.Forms.TextBox
+    Public WithEvents cmdCombinations As System.Windows.Forms.Button
+    Public WithEvents Label48 As System.Windows.Forms.Label
+    Friend WithEvents Label49 As System.Windows.Forms.Label
+    Friend WithEvents tbFSD5 As System.Windows.Forms.TextBox
+    Friend WithEvents cmdCustom As System.Windows.Forms.Button
+    Public WithEvents lbFilename As System.Windows.Forms.Label
+    Public WithEvents lbPath As System.Windows.Forms.Label
+    Public WithEvents Label22 As System.Windows.Forms.Label
+    Public WithEvents cmdImport As System.Windows.Forms.Button 'import file button
+    Public WithEvents CommonDialog1Open As System.Windows.Forms.OpenFileDialog 'common dialog for finding path of file to import
+    Public WithEvents cmdCombPrint As System.Windows.Forms.Button
+    Friend WithEvents obS3TypeC3 As RadioButton
+    Friend WithEvents obS2TypeC3 As RadioButton
+    Friend WithEvents obS1TypeC3 As RadioButton
+    Public WithEvents lbGG2 As Label
+    Public WithEvents lbGG5 As Label
+    Public WithEvents lbGG3 As Label
+    Public WithEvents lbGG4 As Label
+    Public WithEvents lbGG6 As Label
+    Friend WithEvents RadioButton1 As RadioButton
+    Friend WithEvents RadioButton2 As RadioButton
+    Friend WithEvents RadioButton3 As RadioButton
+    Friend WithEvents RadioButton4 As RadioButton
+    Friend WithEvents RadioButton5 As RadioButton
+    Friend WithEvents RadioButton6 As RadioButton
+    Friend WithEvents RadioButton7 As RadioButton
+    Friend WithEvents RadioButton8 As RadioButton
+    Friend WithEvents RadioButton9 As RadioButton
+    Friend WithEvents RadioButton10 As RadioButton
+    Friend WithEvents RadioButton11 As RadioButton
+    Friend WithEvents Comb2 As Windows.Forms.TabPage
+    Friend WithEvents GroupBox19 As Windows.Forms.GroupBox
+    Friend WithEvents Panel27 As Windows.Forms.Panel
+    Friend WithEvents tbLF32 As Windows.Forms.TextBox
+    Friend WithEvents obLFSub2 As Windows.Forms.RadioButton
+    Friend WithEvents obDivSub2 As Windows.Forms.RadioButton
+    Friend WithEvents Label50 As Windows.Forms.Label
+    Friend WithEvents Panel28 As Windows.Forms.Panel
+    Friend WithEvents Panel29 As Windows.Forms.Panel
+    Friend WithEvents tbLF22 As Windows.Forms.TextBox
+    Friend WithEvents obLFAll2 As Windows.Forms.RadioButton
+    Friend WithEvents obDivAll2 As Windows.Forms.RadioButton
+End Class

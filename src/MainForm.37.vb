@@ -1,0 +1,282 @@
+Imports System.IO
+Imports Microsoft.Office.Interop
+Imports Ionic.Zip
+Imports System.Windows.Forms
+Imports System.Drawing.Printing
+Imports System.Drawing.Imaging
+Imports System.Math
+Imports System.Runtime.InteropServices
+
+Partial Friend Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    'Enters all Comb2 Values ********************************************
+    'Assumes that the total ULS and SLS load are not accomodated in Comb2
+    Private Sub cmdComb2Default_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdComb2Default.Click
+
+        ' Any failure below jumps to ErrorHandler, such as a missing sheet or named range, or no
+        ' open workbook.
+        On Error GoTo ErrorHandler
+
+        ' Each default is read relative to a named anchor range; Offset(row, col) selects the
+        ' limit-state row and the factor column.
+        ws = xlBook.Worksheets("Comb")
+        If obULS.Checked = True Then
+            ' The a and b factors come from adjacent columns of the same row.
+            tbFSPa.Text = ws.Range("LCSoilD").Offset(2, 2).Value
+            tbFSPb.Text = ws.Range("LCSoilD").Offset(2, 3).Value
+
+            If cbULS1.Checked = True Then
+                tbFL12.Text = ws.Range("LCLiveD").Offset(2, 2).Value
+            Else
+                tbFL12.Text = ""
+            End If
+
+            If cbULS2.Checked = True Then
+                tbFL22.Text = ws.Range("LCLiveD").Offset(3, 2).Value
+                tbFK2.Text = ws.Range("LCKLoadsD").Offset(3, 2).Value
+            Else
+                tbFL22.Text = ""
+                tbFK2.Text = ""
+            End If
+
+            If cbULS3.Checked = True Then
+                tbFL32.Text = ws.Range("LCLiveD").Offset(4, 2).Value
+                tbFW3.Text = ws.Range("LCWindD").Offset(4, 2).Value
+                tbFK3.Text = ws.Range("LCKloadsD").Offset(4, 2).Value
+            Else
+                tbFL32.Text = ""
+                tbFW3.Text = ""
+                tbFK3.Text = ""
+            End If
+
+            If cbULS4.Checked = True Then
+                tbFW4.Text = ws.Range("LCWindD").Offset(5, 2).Value
+                tbFK4.Text = ws.Range("LCKLoadsD").Offset(5, 2).Value
+            Else
+                tbFW4.Text = ""
+                tbFK4.Text = ""
+            End If
+            ' The quake factor applies only to the seismic option, so it is blanked for ULS.
+            tbFQ.Text = ""
+        Else
+            If obULS52.Checked = True Then
+                tbFSPa.Text = ws.Range("LCSoilD").Offset(2, 2).Value
+                tbFSPb.Text = ws.Range("LCSoilD").Offset(2, 3).Value
+                tbFQ.Text = ws.Range("LCQuakeD").Offset(0, 2).Value
+            Else
+                If obSLS.Checked = True Then
+                    tbFSD1a.Text = ws.Range("LCSiDD").Offset(1, 2).Value
+                    tbFSD2a.Text = ws.Range("LCSiDD").Offset(2, 2).Value
+                    tbFSD3a.Text = ws.Range("LCSiDD").Offset(3, 2).Value
+                    tbFSD4a.Text = ws.Range("LCSiDD").Offset(4, 2).Value
+                    tbFSD5a.Text = ws.Range("LCSiDD").Offset(5, 2).Value
+                    ' SLS reads soil from column offset 1, not 2, and fills no b value.
+                    tbFSPa.Text = ws.Range("LCSoilD").Offset(2, 1).Value
+                    tbFDS.Text = "1"
+                    tbFL12.Text = ws.Range("LCLiveD").Offset(1, 2).Value
+                    tbFK2.Text = ws.Range("LCKLoadsD").Offset(1, 2).Value
+                Else
+                    If obFLS.Checked = True Then
+                        tbFL12.Text = ws.Range("LCLiveD").Offset(6, 2).Value
+                    Else
+                        ' With no limit state chosen, this leaves before the dead-load block, so
+                        ' no dead factors are filled.
+                        MsgBox("ComboType (ULS, SLS, FLS) NOT Selected", MsgBoxStyle.Exclamation, "BRIDGframe")
+                        Exit Sub
+                    End If
+                End If
+            End If
+        End If
+
+        ' Dead-load factors are filled only when a dead-load group is in use. FLS gets none.
+        If cbDead2.Checked = True Or cbSubPileOnly.Checked = True Then
+            If obULS.Checked = True Then
+                tbFD1a.Text = ws.Range("LCDeadD").Offset(1, 3).Value
+                tbFD1b.Text = ws.Range("LCDeadD").Offset(1, 4).Value
+                tbFD2a.Text = ws.Range("LCDeadD").Offset(2, 3).Value
+                tbFD2b.Text = ws.Range("LCDeadD").Offset(2, 4).Value
+                tbFD3a.Text = ws.Range("LCDeadD").Offset(3, 3).Value
+                tbFD3b.Text = ws.Range("LCDeadD").Offset(3, 4).Value
+                tbFD4a.Text = ws.Range("LCDeadD").Offset(4, 3).Value
+                tbFD4b.Text = ws.Range("LCDeadD").Offset(4, 4).Value
+            Else
+                If obULS52.Checked = True Then
+                    ' The seismic option uses one LCQuakeD pair for all four dead-load groups.
+                    tbFD1a.Text = ws.Range("LCQuakeD").Offset(2, 2).Value
+                    tbFD1b.Text = ws.Range("LCQuakeD").Offset(2, 3).Value
+                    tbFD2a.Text = ws.Range("LCQuakeD").Offset(2, 2).Value
+                    tbFD2b.Text = ws.Range("LCQuakeD").Offset(2, 3).Value
+                    tbFD3a.Text = ws.Range("LCQuakeD").Offset(2, 2).Value
+                    tbFD3b.Text = ws.Range("LCQuakeD").Offset(2, 3).Value
+                    tbFD4a.Text = ws.Range("LCQuakeD").Offset(2, 2).Value
+                    tbFD4b.Text = ws.Range("LCQuakeD").Offset(2, 3).Value
+                Else
+                    If obSLS.Checked = True Then
+                        ' SLS fills only the a factors, matching the b boxes that cbDead2 hides
+                        ' for SLS.
+                        tbFD1a.Text = ws.Range("LCDeadD").Offset(1, 2).Value
+                        tbFD2a.Text = ws.Range("LCDeadD").Offset(2, 2).Value
+                        tbFD3a.Text = ws.Range("LCDeadD").Offset(3, 2).Value
+                        tbFD4a.Text = ws.Range("LCDeadD").Offset(4, 2).Value
+                    End If
+                End If
+            End If
+        End If
+Exit Sub
+
+ErrorHandler:
+        ws.Protect("<SHEET_PASSWORD>")
+        Select Case Err.Number
+            ' Error 91 is an unset object such as no workbook, and error 9 is a missing sheet.
+            ' Both get the same message.
+            Case 91
+                MsgBox("File Loaded is NOT a Bridge Design File", MsgBoxStyle.Exclamation, "BRIDGframe")
+            Case 9
+                MsgBox("File Loaded is NOT a Bridge Design File", MsgBoxStyle.Exclamation, "BRIDGframe")
+            Case Else
+                MsgBox("Error Number " & Err.Number & " " & Err.Description,
+                       MsgBoxStyle.Exclamation, "BRIDGframe")
+        End Select
+    End Sub
+
+
+    Private Sub cbDead2_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) _
+            Handles cbDead2.CheckedChanged
+        Dim ComboType As String = ""
+        Dim dummy3 As String = ""
+
+        ' This needs an open workbook. Without one the user is sent back to the first tab.
+        If FileStatus <> "Loaded" Then
+            MsgBox("BRIDGframe Example File NOT Loaded", MsgBoxStyle.Exclamation, "BRIDGframe")
+            SSTab1.SelectTab(0)
+            Exit Sub
+        End If
+
+        ' ****************************************
+        'Comb Worksheet values - initial comments
+        '*****************************************
+        wc = xlBook.Worksheets("Comb")
+        ' The sheet stays unprotected for the rest of this handler and is protected again at the
+        ' end.
+        wc.Unprotect("<SHEET_PASSWORD>")
+
+        ' This runs on every toggle, so switching cbDead2 discards any Comb2 factors already
+        ' entered.
+        cmdClearC2.PerformClick()
+
+        If cbDead2.Checked = True Then
+            If obSLS.Checked = True Then
+                gbDead2.Visible = True
+                ' SLS uses one dead factor per group, so the b boxes and the lbMx1 and lbMn1
+                ' labels are hidden.
+                tbFD1b.Visible = False
+                tbFD2b.Visible = False
+                tbFD3b.Visible = False
+                tbFD4b.Visible = False
+                lbMx1.Visible = False
+                lbMn1.Visible = False
+                dummy3 = "obSLS"
+            ElseIf obULS.Checked = True Then
+                gbDead2.Visible = True
+                tbFD1b.Visible = True
+                tbFD2b.Visible = True
+                tbFD3b.Visible = True
+                tbFD4b.Visible = True
+                lbMx1.Visible = True
+                lbMn1.Visible = True
+                dummy3 = "obULS"
+            ElseIf obULS52.Checked = True Then
+                gbDead2.Visible = True
+                tbFD1b.Visible = True
+                tbFD2b.Visible = True
+                tbFD3b.Visible = True
+                tbFD4b.Visible = True
+                lbMx1.Visible = True
+                lbMn1.Visible = True
+                dummy3 = "obULS52"
+            ElseIf obFLS.Checked = True Then
+                ' FLS leaves the gbDead2 controls as they are.
+                dummy3 = "obFLS"
+            End If
+        Else
+            If obSLS.Checked = True Then
+                dummy3 = "obSLS"
+            ElseIf obULS.Checked = True Then
+                dummy3 = "obULS"
+            ElseIf obULS52.Checked = True Then
+                dummy3 = "obULS52"
+            ElseIf obFLS.Checked = True Then
+                dummy3 = "obFLS"
+            End If
+        End If
+
+        ' dummy3 stays empty if no limit state is selected.
+        Comb2GBvisibility(dummy3)
+
+        wc.Protect("<SHEET_PASSWORD>")
+
+    End Sub
+
+    Private Sub cbDead_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) _
+            Handles cbDead.CheckedChanged
+
+        If FileStatus <> "Loaded" Then
+            MsgBox("BRIDGframe Example File NOT Loaded", MsgBoxStyle.Exclamation, "BRIDGframe")
+            SSTab1.SelectTab(0)
+            Exit Sub
+        End If
+
+        wc = xlBook.Worksheets("COMBINATION")
+
+        If cbDead.Checked = True Then
+            gbDead1.Visible = True
+        Else
+            ' The factors are cleared as well as hidden, so unseen values are not kept.
+            gbDead1.Visible = False
+            tbFD1.Text = ""
+            tbFD2.Text = ""
+            tbFD3.Text = ""
+            tbFD4.Text = ""
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' This runs for the button being unchecked and for the one being checked. It reads only the
+    ''' checked state, so running twice gives the same result.
+    ''' </summary>
+    Private Sub obGroups1_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) _
+                                         Handles obGroups1.CheckedChanged, obGroups2.CheckedChanged, obGroups3.CheckedChanged
+        If obGroups1.Checked = True Then
+            lbGroups.Text = "6 trucks each utilizing one of the 6 Cases (Loads 3 tab)"
+            lbGroups.Text = lbGroups.Text & vbCrLf & "with a maximum of 5 axles each"
+            gb2Trucks.Visible = False
+        ElseIf obGroups2.Checked = True Then
+            lbGroups.Text = "2 truck groups:"
+            ' In a Label, "&&" shows as a single ampersand.
+            lbGroups.Text = lbGroups.Text & vbCrLf & "   Group 1 using Cases 1, 2 && 3 (Loads 3 tab)"
+            lbGroups.Text = lbGroups.Text & vbCrLf & "   Group 2 using Cases 4, 5 && 6"
+            ' 15 axles is 3 cases times 5 axles each. One group of 6 cases gives 30.
+            lbGroups.Text = lbGroups.Text & vbCrLf & "with a maximum of 15 axles in each group"
+            gb2Trucks.Visible = True
+            gb2Trucks.Text = "2 Truck Groups"
+            ' Label88 and tb34b are for the single group, and Label62 and Label74 are for two
+            ' groups.
+            Label88.Visible = False
+            tb34b.Visible = False
+            Label62.Visible = True
+            Label74.Visible = True
+        ElseIf obGroups3.Checked = True Then
+            lbGroups.Text = vbCrLf & vbCrLf & "1 truck group utilizing Cases 1 to 6 (Loads 3 tab)"
+            lbGroups.Text = lbGroups.Text & vbCrLf & "with a maximum of 30 axles"
+            gb2Trucks.Visible = True
+            gb2Trucks.Text = "1 Truck Group"
+            Label88.Visible = True
+            tb34b.Visible = True
+            Label62.Visible = False
+            Label74.Visible = False
+        End If
+
+    End Sub
+
+End Class
