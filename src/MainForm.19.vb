@@ -14,7 +14,7 @@ Partial Friend Class MainForm
 		
 		' The sheet stays unprotected until the Protect call at the end. If any write below
 		' throws, the handler exits with the sheet still unprotected and the button still enabled.
-		xlSheet24.Unprotect("X1ol0O{Abz2TdQ%72mD")
+		wf.Unprotect("X1ol0O{Abz2TdQ%72mD")
 		
 		' Field names follow tb<F|G><row><col>. Row 1-9 gives Offset row 0-8. Columns 1-5 go to
 		' the ULS anchor at Offset column col-1, and columns 6-10 go to the FLS anchor at col-6.
@@ -143,7 +143,7 @@ Partial Friend Class MainForm
 		wf.Range("IntFLS").Offset(8, 2).Value = tbG98.Text
 		
 		
-		xlSheet24.Protect("X1ol0O{Abz2TdQ%72mD", )
+		wf.Protect("X1ol0O{Abz2TdQ%72mD", )
 		' This runs only after every cell has been written and protection is restored.
 		FillwsFactorsM()
 		

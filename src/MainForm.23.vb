@@ -69,7 +69,7 @@ Partial Friend Class MainForm
         ' cannot continue without one.
         If obUserTruck.Checked Then
             If obGroups1.Checked = False And obGroups2.Checked = False And obGroups3.Checked = False Then
-                SSTab1.SelectTab(8)
+                SSTab1.SelectTab(9)
                 MsgBox("Truck Groups Option Must be Selected", vbOKOnly + vbExclamation, "BRIDGframe")
                 Exit Sub
             End If
@@ -623,7 +623,7 @@ Partial Friend Class MainForm
         xlBook.Worksheets("Shr").Protect("<sheet-password>")
         xlBook.Worksheets("DCRP").Protect("<sheet-password>")
         xlBook.Worksheets("PCRP").Protect("<sheet-password>")
-        xlBook.Worksheets("COMBINATION").Protect("<sheet-password>")
+        xlBook.Worksheets("SIDL2").Protect("<sheet-password>")
         xlBook.Worksheets("infline").Protect("<sheet-password>")
         xlBook.Worksheets("BRAKE").Protect("<sheet-password>")
         xlBook.Worksheets("PED").Protect("<sheet-password>")

@@ -811,7 +811,7 @@ L0:     'Runs when Model Synchronization Error occurs and Send Excel button is c
 
         wd.Protect("X1ol0O{Abz2TdQ%72mD")
         wd2.Protect("X1ol0O{Abz2TdQ%72mD")
-        wt.Unprotect("X1ol0O{Abz2TdQ%72mD")
+        wt.Protect("X1ol0O{Abz2TdQ%72mD")
 
     End Sub
 End Class

@@ -405,4 +405,21 @@ SyncError:
 		
 		Exit Sub
 	End Sub
+	''' <summary>
+	''' Blanks the Define2 and DEFINE support cells that cmdSyncP3 writes only in some branches, so
+	''' no value of an earlier support type stays behind. Both sheets must already be unprotected.
+	''' The computed cells are never blanked.
+	''' </summary>
+	Private Sub BlankP2Variables()
+		Dim CellName As String
+		For Each CellName In New String() {"LASC1", "LASC2", "LAT", "LATB", "LAW", "LAR", "RASC1", "RASC2", "RAT", "RATB", "RAW", "RAR", _
+			"LPSC1", "LPSC2", "LPT", "LPW", "LPR", "RPSC1", "RPSC2", "RPT", "RPW", "RPR"}
+			wd2.Range(CellName).Value = ""
+		Next
+		For Each CellName In New String() {"SupportsE", "AbutLTB", "LAbutIB", "AbutRTB", "RAbutIB", _
+			"LAPmoment", "LAPname", "LAPcount", "LAPilesI", "RAPmoment", "RAPname", "RAPcount", "RAPilesI", _
+			"LPierI", "LPS", "LPPmoment", "LPPname", "LPPcount", "LPPilesI", "RPierI", "RPS", "RPPmoment", "RPPname", "RPPcount", "RPPilesI"}
+			wd.Range(CellName).Value = ""
+		Next
+	End Sub
 End Class

@@ -111,7 +111,7 @@ Partial Friend Class MainForm
 	''' </summary>
 	Private Sub AutoSelectEnter(ByVal sender As System.Object, ByVal e As System.EventArgs)
 		' Timer is the number of seconds since midnight, as a Double.
-		EnterTime = Timer
+		EnterTime = Microsoft.VisualBasic.DateAndTime.Timer
 		CType(sender, System.Windows.Forms.TextBox).SelectionStart = 0
 		CType(sender, System.Windows.Forms.TextBox).SelectionLength = Len(CType(sender, System.Windows.Forms.TextBox).Text)
 	End Sub
@@ -126,7 +126,7 @@ Partial Friend Class MainForm
 
         'By doing this, we ensure that if the user has selected o text n the Enter  Event, we do not
         'deselect it.
-        ClickTime = Timer
+        ClickTime = Microsoft.VisualBasic.DateAndTime.Timer
         TimeElapsed = ClickTime - EnterTime
         ' The window is 0.25 seconds. Entering at 100.00 and clicking at 100.10 gives 0.10, so the
         ' text is reselected. Clicking at 100.40 keeps the caret. Across midnight the difference

@@ -16,7 +16,7 @@ Partial Friend Class MainForm
         ' is brought forward instead.
         If cmdSyncP1.Enabled = True Then
             MsgBox("Properties 1 Requires Synchronizing", MsgBoxStyle.Exclamation, "BRIDGframe")
-            SSTab1.SelectedIndex = 4
+            SSTab1.SelectedIndex = 3
             Exit Sub
         End If
         Select Case CType(sender, CheckBox).Name

@@ -105,7 +105,7 @@ Partial Friend Class MainForm
 			SSTab1.SelectTab(0)
 			Exit Sub
 		Else
-			wc = ToBeAnalysedModel.Worksheets("COMBINATION")
+			wc = xlBook.Worksheets("COMBINATION")
 			' The sheet is unprotected so the DeadLC write further down can succeed.
 			wc.Unprotect(PW_Main)
 		End If
@@ -844,4 +844,11 @@ Partial Friend Class MainForm
 		
 	End Sub
 	
+	''' <summary>
+	''' The rule that fixes the variable load group cannot be recovered, so the flag stays False and
+	''' gbSID1 stays visible, as in the single-span case.
+	''' </summary>
+	Private Sub CheckVarGroupFixed(ByRef VarGroupFixed As Boolean)
+		VarGroupFixed = False
+	End Sub
 End Class

@@ -26,7 +26,7 @@ Partial Friend Class MainForm
         If wd.Range("ResultsStatus").Value <> "Filled" Then
             Msg = "Results Have Been Cleared, Run Analysis"
             MsgBox(Msg, MsgBoxStyle.Critical, "BRIDGframe")
-            SSTab1.SelectTab(13)
+            SSTab1.SelectTab(15)
             Exit Sub
         End If
 
@@ -37,7 +37,7 @@ Partial Friend Class MainForm
             ' A result of 2 is Cancel; only Cancel stops here, while OK goes on with the old
             ' results.
             If MsgResult = 2 Then
-                SSTab1.SelectTab(13)
+                SSTab1.SelectTab(15)
                 Exit Sub
             End If
         End If

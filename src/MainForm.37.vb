@@ -218,6 +218,171 @@ ErrorHandler:
 
     End Sub
 
+    ''' <summary>
+    ''' A radio button raises this for the one losing its check as well; only the newly checked
+    ''' one goes on, so a change of limit state clears and redraws once.
+    ''' </summary>
+    Private Sub obULS_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) _
+            Handles obULS.CheckedChanged, obULS52.CheckedChanged, obSLS.CheckedChanged, obFLS.CheckedChanged,
+                    cbULS1.CheckedChanged, cbULS2.CheckedChanged, cbULS3.CheckedChanged, cbULS4.CheckedChanged,
+                    cbSubPileOnly.CheckedChanged
+        Dim ComboType As String = ""
+
+        If TypeOf eventSender Is RadioButton Then
+            If CType(eventSender, RadioButton).Checked = False Then Exit Sub
+        End If
+
+        If FileStatus <> "Loaded" Then
+            MsgBox("BRIDGframe Example File NOT Loaded", MsgBoxStyle.Exclamation, "BRIDGframe")
+            SSTab1.SelectTab(0)
+            Exit Sub
+        End If
+
+        cmdClearC2.PerformClick()
+
+        If obSLS.Checked = True Then
+            ComboType = "obSLS"
+        ElseIf obULS.Checked = True Then
+            ComboType = "obULS"
+        ElseIf obULS52.Checked = True Then
+            ComboType = "obULS52"
+        ElseIf obFLS.Checked = True Then
+            ComboType = "obFLS"
+        End If
+
+        Comb2GBvisibility(ComboType)
+
+    End Sub
+
+    ' Clears every Comb2 factor box that cmdComb2Default fills.
+    Private Sub cmdClearC2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdClearC2.Click
+        tbFSPa.Text = ""
+        tbFSPb.Text = ""
+        tbFL12.Text = ""
+        tbFL22.Text = ""
+        tbFL32.Text = ""
+        tbFW3.Text = ""
+        tbFW4.Text = ""
+        tbFK2.Text = ""
+        tbFK3.Text = ""
+        tbFK4.Text = ""
+        tbFQ.Text = ""
+        tbFSD1a.Text = ""
+        tbFSD2a.Text = ""
+        tbFSD3a.Text = ""
+        tbFSD4a.Text = ""
+        tbFSD5a.Text = ""
+        tbFDS.Text = ""
+        tbFD1a.Text = ""
+        tbFD1b.Text = ""
+        tbFD2a.Text = ""
+        tbFD2b.Text = ""
+        tbFD3a.Text = ""
+        tbFD3b.Text = ""
+        tbFD4a.Text = ""
+        tbFD4b.Text = ""
+    End Sub
+
+    ''' <summary>
+    ''' Comb2's counterpart of ShowHideFactors: shows the groups, and enables the boxes, that
+    ''' cmdComb2Default fills for ComboType ("obULS", "obULS52", "obSLS" or "obFLS"), and hides
+    ''' the rest. An empty ComboType hides them all.
+    ''' </summary>
+    Private Sub Comb2GBvisibility(ByVal ComboType As String)
+
+        gbDead2.Visible = False
+        gbSID2.Visible = False
+        gbSoil2.Visible = False
+        gbDiffS2.Visible = False
+        gbLive2.Visible = False
+        gbWind2.Visible = False
+        gbKLoads.Visible = False
+        gbQuake2.Visible = False
+        tbFL12.Enabled = False
+        tbFL22.Enabled = False
+        tbFL32.Enabled = False
+        tbFW3.Enabled = False
+        tbFW4.Enabled = False
+        tbFK2.Enabled = False
+        tbFK3.Enabled = False
+        tbFK4.Enabled = False
+        tbFQ.Enabled = False
+
+        If ComboType = "obULS" Then
+            gbSoil2.Visible = True
+            tbFSPb.Visible = True
+            gbLive2.Visible = True
+            gbWind2.Visible = True
+            gbKLoads.Visible = True
+            ' Each ULS tick enables the boxes that Default fills for it.
+            If cbULS1.Checked = True Then
+                tbFL12.Enabled = True
+            End If
+            If cbULS2.Checked = True Then
+                tbFL22.Enabled = True
+                tbFK2.Enabled = True
+            End If
+            If cbULS3.Checked = True Then
+                tbFL32.Enabled = True
+                tbFW3.Enabled = True
+                tbFK3.Enabled = True
+            End If
+            If cbULS4.Checked = True Then
+                tbFW4.Enabled = True
+                tbFK4.Enabled = True
+            End If
+        ElseIf ComboType = "obULS52" Then
+            gbSoil2.Visible = True
+            tbFSPb.Visible = True
+            gbQuake2.Visible = True
+            tbFQ.Enabled = True
+        ElseIf ComboType = "obSLS" Then
+            ' SLS fills only the a factors, so the b boxes and the lbMx2 and lbMn2 labels are
+            ' hidden.
+            gbSID2.Visible = True
+            tbFSD1b.Visible = False
+            tbFSD2b.Visible = False
+            tbFSD3b.Visible = False
+            tbFSD4b.Visible = False
+            tbFSD5b.Visible = False
+            lbMx2.Visible = False
+            lbMn2.Visible = False
+            gbSoil2.Visible = True
+            tbFSPb.Visible = False
+            gbDiffS2.Visible = True
+            gbLive2.Visible = True
+            tbFL12.Enabled = True
+            gbKLoads.Visible = True
+            tbFK2.Enabled = True
+        ElseIf ComboType = "obFLS" Then
+            gbLive2.Visible = True
+            tbFL12.Enabled = True
+        End If
+
+        ' Default fills dead factors for ULS, ULS 5 and SLS only. The b column follows cbDead2's
+        ' handler.
+        If (cbDead2.Checked = True Or cbSubPileOnly.Checked = True) And
+                (ComboType = "obULS" Or ComboType = "obULS52" Or ComboType = "obSLS") Then
+            gbDead2.Visible = True
+            If ComboType = "obSLS" Then
+                tbFD1b.Visible = False
+                tbFD2b.Visible = False
+                tbFD3b.Visible = False
+                tbFD4b.Visible = False
+                lbMx1.Visible = False
+                lbMn1.Visible = False
+            Else
+                tbFD1b.Visible = True
+                tbFD2b.Visible = True
+                tbFD3b.Visible = True
+                tbFD4b.Visible = True
+                lbMx1.Visible = True
+                lbMn1.Visible = True
+            End If
+        End If
+
+    End Sub
+
     Private Sub cbDead_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) _
             Handles cbDead.CheckedChanged
 

@@ -177,6 +177,7 @@ Partial Friend Class MainForm
 #Region "File Excel"
 
 
+    Public xlsApp As Excel.Application
     Public xlBook As Excel.Workbook
     Public wd As Excel.Worksheet
 

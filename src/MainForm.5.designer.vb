@@ -1,6 +1,21 @@
 Partial Class MainForm
     Inherits System.Windows.Forms.Form
 
+    Private components As System.ComponentModel.IContainer
+    Public ToolTip1 As System.Windows.Forms.ToolTip
+    Public WithEvents Panel2 As System.Windows.Forms.Panel
+    Public WithEvents cmdSeismic As System.Windows.Forms.Button
+    Public WithEvents obL7B As System.Windows.Forms.RadioButton
+    Public WithEvents Label3_9 As System.Windows.Forms.Label
+    Public WithEvents Label113 As System.Windows.Forms.Label
+    Public WithEvents Label133 As System.Windows.Forms.Label
+    Public WithEvents Label136 As System.Windows.Forms.Label
+    Public WithEvents Label142 As System.Windows.Forms.Label
+    Public WithEvents Label145 As System.Windows.Forms.Label
+    Public WithEvents Label148 As System.Windows.Forms.Label
+    Public WithEvents Label151 As System.Windows.Forms.Label
+    Public WithEvents Label154 As System.Windows.Forms.Label
+
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.

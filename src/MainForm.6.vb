@@ -284,4 +284,20 @@ Partial Friend Class MainForm
 
     End Sub
 
+    ''' <summary>
+    ''' Edited creep factors show the creep and shrinkage factor boxes of each span in use whose type
+    ''' is C1; Calculated hides all six.
+    ''' </summary>
+    Private Sub obCCF(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles obCCFcalc.CheckedChanged, obCCFedit.CheckedChanged
+        Dim Show1, Show2, Show3 As Boolean
+        Show1 = obCCFedit.Checked And obS1TypeC1.Checked
+        Show2 = obCCFedit.Checked And obS2TypeC1.Checked And NmbrSpans >= 2
+        Show3 = obCCFedit.Checked And obS3TypeC1.Checked And NmbrSpans = 3
+        tbCCF_3.Visible = Show1
+        tbSCF_3.Visible = Show1
+        tbCCF_4.Visible = Show2
+        tbSCF_4.Visible = Show2
+        tbCCF_5.Visible = Show3
+        tbSCF_5.Visible = Show3
+    End Sub
 End Class

@@ -4,6 +4,9 @@ Partial Friend Class MainForm
     Public NmbrSpans As Single
     Public ws As Microsoft.Office.Interop.Excel.Worksheet
     Public wt As Microsoft.Office.Interop.Excel.Worksheet
+    Public wf2 As Microsoft.Office.Interop.Excel.Worksheet
+    Public wds As Microsoft.Office.Interop.Excel.Worksheet
+    Public wm As Microsoft.Office.Interop.Excel.Worksheet
 
 
 

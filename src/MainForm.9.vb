@@ -216,4 +216,20 @@ errtrap:
             My.Settings.Save()
         End If
 	End Sub
+    Private Sub cmdLoad_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdLoad.Click
+        Dim LoadedBook As Microsoft.Office.Interop.Excel.Workbook = xlBook
+        CommonDialog1Open.InitialDirectory = FilePath
+        CommonDialog1Open.Filter = "XL Model (*.xls)|*.xls|All Files (*.*)|*.*"
+        If CommonDialog1Open.ShowDialog() <> DialogResult.OK Then Exit Sub
+        If xlsApp Is Nothing Then xlsApp = New Microsoft.Office.Interop.Excel.Application
+        xlBook = xlsApp.Workbooks.Open(CommonDialog1Open.FileName)
+        ' IsExcel sets wd to DEFINE, which LoadGeometry reads through.
+        If Not IsExcel() Then
+            xlBook = LoadedBook
+            Exit Sub
+        End If
+        lbPath.Text = System.IO.Path.GetDirectoryName(CommonDialog1Open.FileName)
+        lbFilename.Text = System.IO.Path.GetFileName(CommonDialog1Open.FileName)
+        LoadGeometry()
+    End Sub
 End Class

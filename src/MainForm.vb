@@ -21,6 +21,27 @@ Partial Friend Class MainForm
         MyBase.Dispose(Disposing)
     End Sub
 
+    Private Declare Function GetAsyncKeyState Lib "user32.dll" (ByVal vkey As Integer) As Integer
+
+    Private Function CheckF1() As Boolean
+        ' Any nonzero key state counts as pressed, so the key can be polled mid-run without focus
+        ' or a message pump.
+        If GetAsyncKeyState(System.Windows.Forms.Keys.F1) Then
+            Dim iResult As Integer
+            iResult = MsgBox("Press OK to Stop or Cancel to Continue", MsgBoxStyle.OkCancel, "BRIDGframe")
+            If iResult = vbOK Then
+                lbRunProgress.Text = "Output Cancelled"
+                CheckF1 = True
+                ' Only set here, never cleared, so it stays True for later checks.
+                Cancelled = True
+            Else
+                CheckF1 = False
+            End If
+        Else
+            CheckF1 = False
+        End If
+    End Function
+
 #Region "Variable Definitions"
     ''' <summary>
     ''' Bounds in VB are the top index, not the count, so New Single(6) {} holds seven values,
@@ -29,14 +50,14 @@ Partial Friend Class MainForm
     Private DLa As Single() = New Single(6) {}
     Private PierShear As Short() = New Short(3) {}
     Private BType As String() = New String(2) {}
-    Private NmbrMembers As Short() = New Short(3) {}
-    Private Profiles As String() = New String(3) {}
+    Public NmbrMembers As Short() = New Short(3) {}
+    Public Profiles As String() = New String(3) {}
     ''' <summary>
     ''' Rows 0 to 3 and columns 0 to 7, so 4 by 8 cells. MemberLengths and PostProperties have the
     ''' same bounds and can be read with the same pair of indices.
     ''' </summary>
-    Private MemberSections As Short(,) = New Short(3, 7) {}
-    Private MemberLengths As String(,) = New String(3, 7) {}
+    Public MemberSections As Short(,) = New Short(3, 7) {}
+    Public MemberLengths As String(,) = New String(3, 7) {}
     Private SpanComboType As String() = New String(3) {}
     Private PostProperties As String(,) = New String(3, 7) {}
     ''' <summary>
@@ -55,6 +76,17 @@ Partial Friend Class MainForm
     Private Cancelled As Boolean = False
     Private HideEQ As Boolean = False
     Private HideEQ2 As Boolean = False
+    Private DivSuper As Short
+    Private AnalysisSteps As Integer
+    Private lenS1, lenS2, lenS3, lenBridge As Single
+    Private Temp2 As Single
+    Private nmbrPosted As Short
+    Private EnterTime As Double
+    Private txtMsg, txtName, ThisSupport, PreviousMember As String
+    Private Const PW_Main As String = "<SHEET_PASSWORD>"
+    ' Shared with Dialog1 and Dialog2 through the form's default instance.
+    Public MySpan, MyMember, MySection As Short
+    Public DlgMsg, Modified As String
     ''' <summary>
     ''' VB runs field initializers right after MyBase.New, so this object is made before
     ''' InitializeComponent runs.

@@ -1,0 +1,100 @@
+Imports System.IO
+Imports System.Reflection
+Imports System.Threading
+Imports BRIDGframe
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Test helper: starts BRIDGframe as a user does (Module1.Main on its own STA thread), runs test
+''' code on that thread, and answers the message boxes and dialogs the program shows.
+''' </summary>
+Friend Module Ui
+    Public Form As MainForm
+    ''' <summary>In order: a MsgBoxResult for a message box, a path for the file dialog, an
+    ''' Action(Of Form) for one of the program's own dialogs. A message box with no answer
+    ''' queued gets its first button.</summary>
+    Public ReadOnly Answers As New Queue(Of Object)
+    Public ReadOnly Messages As New List(Of String)
+    ''' <summary>What the Excel stand-in writes (macro runs and printed pages).</summary>
+    Public ReadOnly Output As New StringWriter
+    Public ReadOnly Model As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "BRIDGftec.xls")
+    Private WithEvents Answerer As System.Windows.Forms.Timer
+
+    Public Sub Start()
+        If Form IsNot Nothing Then Return
+        Console.SetOut(Output)
+        Dim t As New Thread(AddressOf Module1.Main)
+        t.SetApartmentState(ApartmentState.STA)
+        t.IsBackground = True
+        t.Start()
+        Do
+            Thread.Sleep(50)
+            Form = Application.OpenForms.OfType(Of MainForm)().FirstOrDefault()
+        Loop Until Form IsNot Nothing AndAlso Form.IsHandleCreated
+        Run(Sub()
+                Answerer = New System.Windows.Forms.Timer With {.Interval = 50}
+                Answerer.Start()
+            End Sub)
+    End Sub
+
+    ''' <summary>Runs the action on the program's thread and rethrows what it throws.</summary>
+    Public Sub Run(action As Action)
+        Dim failure As Exception = Nothing
+        Form.Invoke(CType(Sub()
+                              Try
+                                  action()
+                              Catch ex As Exception
+                                  failure = ex
+                              End Try
+                          End Sub, MethodInvoker))
+        If failure IsNot Nothing Then Throw New Exception(failure.ToString(), failure)
+    End Sub
+
+    ''' <summary>Loads a workbook through File > Load, the shipped model by default.</summary>
+    Public Sub Load(Optional file As String = Nothing)
+        Start()
+        Answers.Enqueue(If(file, Model))
+        Run(Sub() Form.cmdLoad.PerformClick())
+    End Sub
+
+    ''' <summary>Clicks a button, answering what it shows; returns the messages it showed.</summary>
+    Public Function Click(button As Func(Of Button), ParamArray queued As Object()) As List(Of String)
+        Start()
+        Messages.Clear()
+        For Each a In queued
+            Answers.Enqueue(a)
+        Next
+        Run(Sub() button().PerformClick())
+        Answers.Clear()
+        Return New List(Of String)(Messages)
+    End Function
+
+    Private Function Field(owner As Object, name As String) As Object
+        Return owner.GetType().GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(owner)
+    End Function
+
+    Private Sub Answer(sender As Object, e As EventArgs) Handles Answerer.Tick
+        For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+            If Not f.Visible OrElse f.DialogResult <> DialogResult.None OrElse f Is Form Then Continue For
+            Dim kind = f.GetType().Name
+            If kind = "MessageBoxForm" Then
+                Messages.Add(Field(f, "msgbox_text"))
+                If Answers.Count > 0 AndAlso TypeOf Answers.Peek() Is MsgBoxResult Then
+                    f.DialogResult = Answers.Dequeue()
+                Else
+                    Select Case CType(Field(f, "msgbox_buttons"), MessageBoxButtons)
+                        Case MessageBoxButtons.YesNo, MessageBoxButtons.YesNoCancel : f.DialogResult = DialogResult.Yes
+                        Case Else : f.DialogResult = DialogResult.OK
+                    End Select
+                End If
+            ElseIf kind = "DialogForm" Then
+                Dim file As String = Answers.Dequeue()
+                CType(Field(Form.CommonDialog1Open, "fileNameComboBox"), ComboBox).Text = file
+                CType(Field(Form.CommonDialog1Open, "openSaveButton"), Button).PerformClick()
+            ElseIf Answers.Count > 0 AndAlso TypeOf Answers.Peek() Is Action(Of Form) Then
+                CType(Answers.Dequeue(), Action(Of Form))(f)
+            End If
+        Next
+    End Sub
+End Module
