@@ -6,10 +6,7 @@ Public Class Dialog1
     Private Sub Dialog1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim Msg As String = MainForm.DlgMsg & ""
         Dim SectionAsked As Boolean = Msg = "" Or Msg = "Choose a Section for this Member"
-        ' Only a Variable span's members take a typed length (Constant takes the span length,
-        ' Parabolic and Tapered are Middle and Ends).
-        Dim LengthAsked As Boolean = (Msg = "" And MainForm.Profiles(MainForm.MySpan) = "Variable") Or _
-            Msg = "Enter Member Length"
+        Dim LengthAsked As Boolean = Msg = "" Or Msg = "Enter Member Length"
         Dim ProfileAsked As Boolean = Msg = "Select a Profile for the Span" Or _
             Msg = "Make Profile Variable before Editing Number of Sections"
         Dim CountAsked As Boolean = Msg = "Enter Number of Sections for new Variable Profile"
@@ -105,11 +102,6 @@ Public Class Dialog1
         ElseIf obProfile.Checked Then
             If cbProfile.SelectedIndex < 0 Then
                 MsgBox("Select a Profile for the Span", MsgBoxStyle.Exclamation, "BRIDGframe")
-                Exit Sub
-            End If
-            ' The callers reset a Parabolic or Tapered span of any other combination.
-            If (cbProfile.Text = "Parabolic" Or cbProfile.Text = "Tapered") And MainForm.CheckCombo(Span) <> "C2/A" Then
-                MsgBox("Only a C2/A Span/Bridge Combination may be Parabolic or Tapered", MsgBoxStyle.Exclamation, "BRIDGframe")
                 Exit Sub
             End If
             MainForm.Profiles(Span) = cbProfile.Text

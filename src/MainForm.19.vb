@@ -152,5 +152,31 @@ Partial Friend Class MainForm
 		Label3_11.Text = ""
 		Label3_12.Text = "Amplification Fractions Saved in Manual Fractions Table"
 	End Sub
+
+	''' <summary>
+	''' Records the fractions mode in FRACTIONS!AutoMan, where LoadGeometry reads it ("A" automatic,
+	''' "B" automatic/manual, any other value manual), refills the table as LoadGeometry does for
+	''' that mode and shows the Fractions tab. cmdRun1 clicks these after a run.
+	''' </summary>
+	Private Sub obType_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles obTypeAuto.Click, obTypeAutoManual.Click, obTypeManual.Click
+		Dim AutoMan As String
+		If FileStatus <> "Loaded" Then Exit Sub
+		AutoMan = "M"
+		If obTypeAuto.Checked Then AutoMan = "A"
+		If obTypeAutoManual.Checked Then AutoMan = "B"
+		
+		wf = xlBook.Worksheets("FRACTIONS")
+		wf.Unprotect("X1ol0O{Abz2TdQ%72mD")
+		wf.Range("AutoMan").Value = AutoMan
+		wf.Protect("X1ol0O{Abz2TdQ%72mD")
+		
+		If AutoMan = "M" Then FillxlFACTORS2M() Else FillxlFACTORS2()
+		FillvbFactors2()
+		' The table can be edited and saved in every mode but automatic.
+		gbFactors2.Enabled = (AutoMan <> "A")
+		gbFactors2.Visible = (AutoMan <> "A")
+		cmdSyncF2.Enabled = (AutoMan <> "A")
+		SSTab1.SelectedIndex = 6
+	End Sub
 #End Region 
 End Class

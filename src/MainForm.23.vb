@@ -717,4 +717,98 @@ Partial Friend Class MainForm
             Label3_9.Text = "Fix Errors Reported"
         End If
     End Sub
+
+    ''' <summary>
+    ''' Copies span 1's values to span 2 and span 3 for each ticked row, and the left abutment's
+    ''' values to the right abutment and the other supports. The span count handlers untick and
+    ''' hide the boxes of spans not in use; settlement follows the span count as its boxes do.
+    ''' </summary>
+    Private Sub cmdCopy_Click(sender As Object, e As EventArgs) Handles cmdCopy.Click
+        'Construction Loads
+        If cbCopy_0.Checked Then
+            tbUCL_1.Text = tbUCL_0.Text
+            tbUCL_4.Text = tbUCL_3.Text
+        End If
+        If cbCopy_8.Checked Then
+            tbUCL_2.Text = tbUCL_0.Text
+            tbUCL_5.Text = tbUCL_3.Text
+        End If
+
+        'Shrinkage and Creep Properties
+        If cbCopy_3.Checked Then
+            tbShr5.Text = tbShr4.Text
+            tbShr8.Text = tbShr7.Text
+            tbShr_11.Text = tbShr_10.Text
+            tbDSH_1.Text = tbDSH_0.Text
+        End If
+        If cbCopy_11.Checked Then
+            tbShr6.Text = tbShr4.Text
+            tbShr9.Text = tbShr7.Text
+            tbShr_12.Text = tbShr_10.Text
+            tbDSH_2.Text = tbDSH_0.Text
+        End If
+
+        'Shrinkage and Creep Forces
+        If cbCopy_4.Checked Then
+            tbFEML_1.Text = tbFEML_0.Text
+            tbFEMR_1.Text = tbFEMR_0.Text
+            tbTCF_4.Text = tbTCF_3.Text
+            tbCCF_4.Text = tbCCF_3.Text
+            tbSCF_4.Text = tbSCF_3.Text
+        End If
+        If cbCopy_12.Checked Then
+            tbFEML_2.Text = tbFEML_0.Text
+            tbFEMR_2.Text = tbFEMR_0.Text
+            tbTCF_5.Text = tbTCF_3.Text
+            tbCCF_5.Text = tbCCF_3.Text
+            tbSCF_5.Text = tbSCF_3.Text
+        End If
+
+        'Dead Loads
+        If cbCopy_5.Checked Then
+            tbUDL_1.Text = tbUDL_0.Text
+            tbUDL_4.Text = tbUDL_3.Text
+            tbUDL_7.Text = tbUDL_6.Text
+        End If
+        If cbCopy_13.Checked Then
+            tbUDL_2.Text = tbUDL_0.Text
+            tbUDL_5.Text = tbUDL_3.Text
+            tbUDL_8.Text = tbUDL_6.Text
+        End If
+
+        'Superimposed Dead Loads
+        If cbCopy_6.Checked Then
+            tbSIDL_1.Text = tbSIDL_0.Text
+            tbSIDL_4.Text = tbSIDL_3.Text
+            tbSIDL_7.Text = tbSIDL_6.Text
+            tbSIDL_10.Text = tbSIDL_9.Text
+        End If
+        If cbCopy_14.Checked Then
+            tbSIDL_2.Text = tbSIDL_0.Text
+            tbSIDL_5.Text = tbSIDL_3.Text
+            tbSIDL_8.Text = tbSIDL_6.Text
+            tbSIDL_11.Text = tbSIDL_9.Text
+        End If
+
+        'Soil Pressure from Left to Right Abutment
+        If cbCopy20.Checked Then
+            tbSP_1.Text = tbSP_0.Text
+            tbSP_3.Text = tbSP_2.Text
+            tbSP_5.Text = tbSP_4.Text
+            tbSP_7.Text = tbSP_6.Text
+        End If
+
+        'Wingwall Loads from Left to Right Abutment
+        If cbCopy22.Checked Then
+            tbRAMoment.Text = tbLAMoment.Text
+            tbRAVertical.Text = tbLAVertical.Text
+        End If
+
+        'Settlement from Left Abutment to Other Supports
+        If cbCopy21.Checked Then
+            tbDSE2.Text = tbDSE1.Text
+            If NmbrSpans > 1 Then tbDSE3.Text = tbDSE1.Text
+            If NmbrSpans = 3 Then tbDSE4.Text = tbDSE1.Text
+        End If
+    End Sub
 End Class

@@ -116,6 +116,17 @@ Partial Friend Class MainForm
 		AddHandler tbLF32.Click, AddressOf AutoSelectClick
 	End Sub
 	''' <summary>
+	''' Shows whom to ask for a licence, as the print headers name them, and this computer's ID.
+	''' It makes no key and changes no licence value.
+	''' </summary>
+	Private Sub cmdGetLicense_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdGetLicense.Click
+		Dim msg As String = "To Obtain a License Contact:" & vbCr
+		msg = msg & "Example Engineering Ltd." & vbCr
+		msg = msg & "555-0100" & vbCr & vbCr
+		msg = msg & "and Quote this Computer ID: " & SerialNum
+		MsgBox(msg, MsgBoxStyle.Information, "BRIDGframe")
+	End Sub
+	''' <summary>
 	''' Loading is set before Dispose so that code checking it during teardown sees a non-user
 	''' change. End then stops the whole program, not just this form.
 	''' </summary>

@@ -544,4 +544,30 @@ ErrorHandler:
             MsgBox(msg, MsgBoxStyle.Exclamation, "BRIDGframe")
     End Sub
 
+    ''' <summary>
+    ''' Extracts a chosen .zip into the default folder FilePath, replacing files of the same name,
+    ''' with the progress bar showing the entries extracted.
+    ''' </summary>
+    Private Sub cmdUnzip_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdUnzip.Click
+        CommonDialog1Open.InitialDirectory = FilePath
+        CommonDialog1Open.Filter = "Zip Files (*.zip)|*.zip"
+        If CommonDialog1Open.ShowDialog() <> DialogResult.OK Then Exit Sub
+        ProgressBar1.Value = 0
+        ProgressBar1.Visible = True
+        lbProgress.Visible = True
+        lbProgress.Refresh()
+        Using zip As ZipFile = ZipFile.Read(CommonDialog1Open.FileName)
+            AddHandler zip.ExtractProgress, AddressOf Unzip_ExtractProgress
+            zip.ExtractAll(FilePath, ExtractExistingFileAction.OverwriteSilently)
+        End Using
+    End Sub
+
+    Private Sub Unzip_ExtractProgress(ByVal sender As Object, ByVal e As ExtractProgressEventArgs)
+        If e.EventType = ZipProgressEventType.Extracting_AfterExtractEntry Then
+            ProgressBar1.Maximum = e.EntriesTotal
+            ProgressBar1.Value = e.EntriesExtracted
+            ProgressBar1.Refresh()
+        End If
+    End Sub
+
 End Class

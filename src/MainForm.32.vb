@@ -627,6 +627,16 @@ Partial Friend Class MainForm
     End Sub
 
     ''' <summary>
+    ''' Keeps the span lengths for the run time estimate made by the Loads Synchronize. All three
+    ''' are read, so a box blanked for an unused span gives 0.
+    ''' </summary>
+    Private Sub tbSpanLen_LostFocus(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles tbSpanLen_0.LostFocus, tbSpanLen_1.LostFocus, tbSpanLen_2.LostFocus
+        lenS1 = Val(tbSpanLen_0.Text)
+        lenS2 = Val(tbSpanLen_1.Text)
+        lenS3 = Val(tbSpanLen_2.Text)
+    End Sub
+
+    ''' <summary>
     ''' Refreshes span 1's type controls. This is skipped while loading.
     ''' </summary>
     Private Sub obS1Type_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles obS1TypeA.Click, obS1TypeC1.Click, obS1TypeB.Click, obS1TypeC2.Click, obS1TypeC3.Click

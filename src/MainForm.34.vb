@@ -142,6 +142,23 @@ Partial Friend Class MainForm
         msg = msg & "All Sections must be Synchronized to Continue"
         MsgBox(msg, MsgBoxStyle.Information, "BRIDGframe")
     End Sub
+    Private Sub cmdTutorial_Click(sender As Object, e As EventArgs) Handles cmdTutorial.Click
+        Dim msg As String = "Work through the Tabs in this order:" + vbCr + vbCr
+        msg = msg & "1. File: Load an XL Model (every other Tab needs one)" + vbCr
+        msg = msg & "2. Geometry 1 and Geometry 2: Spans and Supports, then Synchronize on Geometry 2" + vbCr
+        msg = msg & "3. Properties 1: Synchronize every Section (needs Geometry 2 Synchronized)" + vbCr
+        msg = msg & "4. Properties 2: Synchronize (needs Properties 1 Synchronized)" + vbCr
+        msg = msg & "5. Properties 3: Synchronize (needs Properties 2 Synchronized)" + vbCr
+        msg = msg & "6. Fractions: choose Automatic, Automatic/Manual or Manual;" + vbCr
+        msg = msg & "        Manual Fractions are edited here and Saved" + vbCr
+        msg = msg & "7. Loads 1 to 6: Synchronize on Loads 6 (needs Properties 3 Synchronized)," + vbCr
+        msg = msg & "        then Loads 7: Synchronize (needs Loads 6 Synchronized)" + vbCr
+        msg = msg & "8. Analysis: Run (needs Loads Synchronized)" + vbCr
+        msg = msg & "9. Analysis: Print the Results" + vbCr
+        msg = msg & "10. Comb. 1 and Comb. 2: Load Combinations (need the Analysis Results)" + vbCr + vbCr
+        msg = msg & "A change on any Tab must be Synchronized again before the next Run"
+        MsgBox(msg, MsgBoxStyle.Information, "BRIDGframe")
+    End Sub
     Private Sub tbSpanProperties_Click(sender As Object, e As EventArgs) Handles tbS1Members.Click, tbS2Members.Click, tbS3Members.Click, tbProfile1.Click, tbProfile2.Click, tbProfile3.Click
         Dim objectname As String
         Dim span As Short
@@ -324,6 +341,16 @@ Err1:   Dim ErrorNum As Integer = Err.Number
         Exit Sub
 Err1:   Dim ErrorNum As Integer = Err.Number
         MsgBox("Error Number " & Err.Number & " " & Err.Description, MsgBoxStyle.Exclamation, "BRIDGframe")
+    End Sub
+    ''' <summary>
+    ''' A section not in the list: the Steel Sections choice and the list are cleared, so the name
+    ''' is typed into comboSS and the four properties into their boxes. Choosing Steel Sections
+    ''' again reloads the list.
+    ''' </summary>
+    Private Sub cmdCustom_Click(sender As Object, e As EventArgs) Handles cmdCustom.Click
+        obSteelSections.Checked = False
+        comboSS.Items.Clear()
+        comboSS.Text = ""
     End Sub
     Private Sub cmbLAPname_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbLAPname.SelectedIndexChanged, cmbRAPname.SelectedIndexChanged, cmbLPPname.SelectedIndexChanged, cmbRPPname.SelectedIndexChanged
         Dim I As Short

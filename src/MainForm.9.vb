@@ -232,4 +232,44 @@ errtrap:
         lbFilename.Text = System.IO.Path.GetFileName(CommonDialog1Open.FileName)
         LoadGeometry()
     End Sub
+
+    ''' <summary>
+    ''' Reads the inputs of an older workbook into the form through LoadGeometry, then points
+    ''' xlBook and the sheets back at the loaded workbook and enables the Synchronize buttons, so
+    ''' that they write those inputs into it.
+    ''' </summary>
+    Private Sub cmdImport_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdImport.Click
+        Dim LoadedBook As Microsoft.Office.Interop.Excel.Workbook = xlBook
+        Dim Imported As Boolean
+        If FileStatus <> "Loaded" Then
+            MsgBox("BRIDGframe Example File NOT Loaded", MsgBoxStyle.Exclamation, "BRIDGframe")
+            Exit Sub
+        End If
+        CommonDialog1Open.InitialDirectory = FilePath
+        CommonDialog1Open.Filter = "XL Model (*.xls)|*.xls|All Files (*.*)|*.*"
+        If CommonDialog1Open.ShowDialog() <> DialogResult.OK Then Exit Sub
+        xlBook = xlsApp.Workbooks.Open(CommonDialog1Open.FileName)
+        ' IsExcel sets wd to the older workbook's DEFINE, which LoadGeometry reads through.
+        Imported = IsExcel()
+        If Imported Then LoadGeometry()
+        ' cmdSyncG reads wd, and cmdSyncP2 protects wd, wsf and wf, before setting them.
+        xlBook = LoadedBook
+        wd = xlBook.Worksheets("DEFINE")
+        wsf = xlBook.Worksheets("ws-f1")
+        wf = xlBook.Worksheets("FRACTIONS")
+        If Not Imported Then Exit Sub
+        Label3_0.Text = "Click Synchronize Button on Geometry 2 to Update " & lbFilename.Text
+        Label3_2.Text = "Click to Update " & lbFilename.Text
+        cmdSyncG.Enabled = True
+        Label3_3.Text = "Click to Update " & lbFilename.Text
+        cmdSyncP1.Enabled = True
+        Label3_11.Text = "Click to Update " & lbFilename.Text
+        cmdSyncP2.Enabled = True
+        Label3_4.Text = "Click to Update " & lbFilename.Text
+        cmdSyncP3.Enabled = True
+        Label3_9.Text = "Click to Update " & lbFilename.Text
+        cmdSyncL.Enabled = True
+        cmdRun1.Enabled = False
+        cmdRun2.Enabled = False
+    End Sub
 End Class

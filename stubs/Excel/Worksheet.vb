@@ -48,7 +48,7 @@ Public Class Worksheet
     ' rectangle that holds both. Anything else gives Err.Number 1004; names are never made here.
     Public Function Range(Cell1 As Object, Optional Cell2 As Object = Nothing) As Range
         Dim a As Range = ToRange(Cell1)
-        If Cell2 Is Nothing Then Return a
+        If Cell2 Is Nothing OrElse TypeOf Cell2 Is System.Reflection.Missing Then Return a
         Dim b As Range = ToRange(Cell2)
         Dim top As Integer = Math.Min(a.Row, b.Row), left As Integer = Math.Min(a.Column, b.Column)
         Dim bottom As Integer = Math.Max(a.Row + a.RowCount, b.Row + b.RowCount)

@@ -70,8 +70,8 @@ Friend Module Ui
         Return New List(Of String)(Messages)
     End Function
 
-    Private Function Field(owner As Object, name As String) As Object
-        Return owner.GetType().GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(owner)
+    Private Function Field(owner As Object, name As String, Optional type As Type = Nothing) As Object
+        Return If(type, owner.GetType()).GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(owner)
     End Function
 
     Private Sub Answer(sender As Object, e As EventArgs) Handles Answerer.Tick
@@ -90,8 +90,8 @@ Friend Module Ui
                 End If
             ElseIf kind = "DialogForm" Then
                 Dim file As String = Answers.Dequeue()
-                CType(Field(Form.CommonDialog1Open, "fileNameComboBox"), ComboBox).Text = file
-                CType(Field(Form.CommonDialog1Open, "openSaveButton"), Button).PerformClick()
+                CType(Field(Form.CommonDialog1Open, "fileNameComboBox", GetType(FileDialog)), ComboBox).Text = file
+                CType(Field(Form.CommonDialog1Open, "openSaveButton", GetType(FileDialog)), Button).PerformClick()
             ElseIf Answers.Count > 0 AndAlso TypeOf Answers.Peek() Is Action(Of Form) Then
                 CType(Answers.Dequeue(), Action(Of Form))(f)
             End If
