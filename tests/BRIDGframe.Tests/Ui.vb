@@ -58,14 +58,33 @@ Friend Module Ui
         Run(Sub() Form.cmdLoad.PerformClick())
     End Sub
 
-    ''' <summary>Clicks a button, answering what it shows; returns the messages it showed.</summary>
+    ''' <summary>Clicks a button on its tab, answering what it shows; returns the messages it showed.</summary>
     Public Function Click(button As Func(Of Button), ParamArray queued As Object()) As List(Of String)
         Start()
         Messages.Clear()
         For Each a In queued
             Answers.Enqueue(a)
         Next
-        Run(Sub() button().PerformClick())
+        Run(Sub()
+                ' A user sees the button's tab before clicking it (PerformClick needs it visible).
+                Dim page As Control = button()
+                Do Until page Is Nothing OrElse TypeOf page Is TabPage
+                    page = page.Parent
+                Loop
+                If page IsNot Nothing Then Form.SSTab1.SelectedTab = page
+                button().PerformClick()
+            End Sub)
+        Answers.Clear()
+        Return New List(Of String)(Messages)
+    End Function
+
+    ''' <summary>Raises a control event the way a user action does, e.g. Raise(box, "OnClick").</summary>
+    Public Function Raise(control As Control, onEvent As String, ParamArray queued As Object()) As List(Of String)
+        Messages.Clear()
+        For Each a In queued
+            Answers.Enqueue(a)
+        Next
+        Run(Sub() control.GetType().GetMethod(onEvent, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {GetType(EventArgs)}, Nothing).Invoke(control, {EventArgs.Empty}))
         Answers.Clear()
         Return New List(Of String)(Messages)
     End Function
