@@ -95,9 +95,15 @@ Friend Module Ui
 
     Private Sub Answer(sender As Object, e As EventArgs) Handles Answerer.Tick
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
-            If Not f.Visible OrElse f.DialogResult <> DialogResult.None OrElse f Is Form Then Continue For
+            If Not f.Visible OrElse f Is Form Then Continue For
             Dim kind = f.GetType().Name
-            If kind = "MessageBoxForm" Then
+            If kind = "DialogForm" AndAlso Answers.Count > 0 AndAlso TypeOf Answers.Peek() Is String Then
+                Dim file As String = Answers.Dequeue()
+                CType(Field(Form.CommonDialog1Open, "fileNameComboBox", GetType(FileDialog)), ComboBox).Text = file
+                CType(Field(Form.CommonDialog1Open, "openSaveButton", GetType(FileDialog)), Button).PerformClick()
+            ElseIf f.DialogResult <> DialogResult.None Then
+                Continue For
+            ElseIf kind = "MessageBoxForm" Then
                 Messages.Add(Field(f, "msgbox_text"))
                 If Answers.Count > 0 AndAlso TypeOf Answers.Peek() Is MsgBoxResult Then
                     f.DialogResult = Answers.Dequeue()
@@ -107,10 +113,6 @@ Friend Module Ui
                         Case Else : f.DialogResult = DialogResult.OK
                     End Select
                 End If
-            ElseIf kind = "DialogForm" Then
-                Dim file As String = Answers.Dequeue()
-                CType(Field(Form.CommonDialog1Open, "fileNameComboBox", GetType(FileDialog)), ComboBox).Text = file
-                CType(Field(Form.CommonDialog1Open, "openSaveButton", GetType(FileDialog)), Button).PerformClick()
             ElseIf Answers.Count > 0 AndAlso TypeOf Answers.Peek() Is Action(Of Form) Then
                 CType(Answers.Dequeue(), Action(Of Form))(f)
             End If
