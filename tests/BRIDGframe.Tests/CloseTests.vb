@@ -1,0 +1,59 @@
+Imports System.Diagnostics
+Imports System.IO
+Imports System.Runtime.InteropServices
+
+''' <summary>
+''' Closing the window ends the whole program (End), so this test starts the program in a process
+''' of its own and closes its window the way a window manager does (WM_DELETE_WINDOW).
+''' </summary>
+Public Class CloseTests
+    <StructLayout(LayoutKind.Sequential, Size:=192)>
+    Private Structure XClientMessageEvent
+        Public Type As Integer
+        Public Serial As IntPtr
+        Public SendEvent As Integer
+        Public Display As IntPtr
+        Public Window As IntPtr
+        Public MessageType As IntPtr
+        Public Format As Integer
+        Public Data0 As IntPtr
+    End Structure
+
+    Private Declare Function XOpenDisplay Lib "libX11.so.6" (name As IntPtr) As IntPtr
+    Private Declare Function XDefaultRootWindow Lib "libX11.so.6" (display As IntPtr) As IntPtr
+    Private Declare Function XQueryTree Lib "libX11.so.6" (display As IntPtr, window As IntPtr, ByRef root As IntPtr, ByRef parent As IntPtr, ByRef children As IntPtr, ByRef count As Integer) As Integer
+    Private Declare Function XFetchName Lib "libX11.so.6" (display As IntPtr, window As IntPtr, ByRef name As IntPtr) As Integer
+    Private Declare Function XInternAtom Lib "libX11.so.6" (display As IntPtr, name As String, onlyIfExists As Boolean) As IntPtr
+    Private Declare Function XSendEvent Lib "libX11.so.6" (display As IntPtr, window As IntPtr, propagate As Boolean, mask As IntPtr, ByRef e As XClientMessageEvent) As Integer
+    Private Declare Function XFlush Lib "libX11.so.6" (display As IntPtr) As Integer
+
+    Private Function MainWindow(display As IntPtr) As IntPtr
+        Dim root, parent, children As IntPtr, count As Integer, name As IntPtr
+        XQueryTree(display, XDefaultRootWindow(display), root, parent, children, count)
+        For i = 0 To count - 1
+            Dim window = Marshal.ReadIntPtr(children, i * IntPtr.Size)
+            If XFetchName(display, window, name) <> 0 AndAlso Marshal.PtrToStringAnsi(name).StartsWith("BRIDGframe CHBDC") Then Return window
+        Next
+        Return IntPtr.Zero
+    End Function
+
+    <Fact>
+    Public Sub ClosingTheWindowEndsTheProgram()
+        Dim folder = AppDomain.CurrentDomain.BaseDirectory
+        Dim program = Process.Start(New ProcessStartInfo("mono", """" & Path.Combine(folder, "BRIDGframe.exe") & """") With {.WorkingDirectory = folder, .UseShellExecute = False})
+        Dim display = XOpenDisplay(IntPtr.Zero)
+        Dim window As IntPtr
+        For tries = 1 To 100
+            Threading.Thread.Sleep(200)
+            window = MainWindow(display)
+            If window <> IntPtr.Zero Then Exit For
+        Next
+        Assert.NotEqual(IntPtr.Zero, window)
+        Assert.False(program.HasExited)
+        Dim close As New XClientMessageEvent With {.Type = 33, .Window = window, .Format = 32,
+            .MessageType = XInternAtom(display, "WM_PROTOCOLS", False), .Data0 = XInternAtom(display, "WM_DELETE_WINDOW", False)}
+        XSendEvent(display, window, False, IntPtr.Zero, close)
+        XFlush(display)
+        Assert.True(program.WaitForExit(20000))
+    End Sub
+End Class
