@@ -218,6 +218,7 @@ errtrap:
 	End Sub
     Private Sub cmdLoad_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdLoad.Click
         Dim LoadedBook As Microsoft.Office.Interop.Excel.Workbook = xlBook
+        Dim LoadedDefine As Microsoft.Office.Interop.Excel.Worksheet = wd
         CommonDialog1Open.InitialDirectory = FilePath
         CommonDialog1Open.Filter = "XL Model (*.xls)|*.xls|All Files (*.*)|*.*"
         If CommonDialog1Open.ShowDialog() <> DialogResult.OK Then Exit Sub
@@ -226,6 +227,7 @@ errtrap:
         ' IsExcel sets wd to DEFINE, which LoadGeometry reads through.
         If Not IsExcel() Then
             xlBook = LoadedBook
+            wd = LoadedDefine
             Exit Sub
         End If
         lbPath.Text = System.IO.Path.GetDirectoryName(CommonDialog1Open.FileName)
@@ -240,7 +242,6 @@ errtrap:
     ''' </summary>
     Private Sub cmdImport_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdImport.Click
         Dim LoadedBook As Microsoft.Office.Interop.Excel.Workbook = xlBook
-        Dim Imported As Boolean
         If FileStatus <> "Loaded" Then
             MsgBox("BRIDGframe Example File NOT Loaded", MsgBoxStyle.Exclamation, "BRIDGframe")
             Exit Sub
@@ -249,27 +250,13 @@ errtrap:
         CommonDialog1Open.Filter = "XL Model (*.xls)|*.xls|All Files (*.*)|*.*"
         If CommonDialog1Open.ShowDialog() <> DialogResult.OK Then Exit Sub
         xlBook = xlsApp.Workbooks.Open(CommonDialog1Open.FileName)
-        ' IsExcel sets wd to the older workbook's DEFINE, which LoadGeometry reads through.
-        Imported = IsExcel()
-        If Imported Then LoadGeometry()
+        ' IsExcel sets wd to the older workbook's DEFINE, which LoadGeometry reads through. Its
+        ' Force Synchronization question enables the Synchronize buttons that write the inputs.
+        If IsExcel() Then LoadGeometry()
         ' cmdSyncG reads wd, and cmdSyncP2 protects wd, wsf and wf, before setting them.
         xlBook = LoadedBook
         wd = xlBook.Worksheets("DEFINE")
         wsf = xlBook.Worksheets("ws-f1")
         wf = xlBook.Worksheets("FRACTIONS")
-        If Not Imported Then Exit Sub
-        Label3_0.Text = "Click Synchronize Button on Geometry 2 to Update " & lbFilename.Text
-        Label3_2.Text = "Click to Update " & lbFilename.Text
-        cmdSyncG.Enabled = True
-        Label3_3.Text = "Click to Update " & lbFilename.Text
-        cmdSyncP1.Enabled = True
-        Label3_11.Text = "Click to Update " & lbFilename.Text
-        cmdSyncP2.Enabled = True
-        Label3_4.Text = "Click to Update " & lbFilename.Text
-        cmdSyncP3.Enabled = True
-        Label3_9.Text = "Click to Update " & lbFilename.Text
-        cmdSyncL.Enabled = True
-        cmdRun1.Enabled = False
-        cmdRun2.Enabled = False
     End Sub
 End Class
