@@ -27,25 +27,28 @@ Public Class CloseTests
     Private Declare Function XSendEvent Lib "libX11.so.6" (display As IntPtr, window As IntPtr, propagate As Boolean, mask As IntPtr, ByRef e As XClientMessageEvent) As Integer
     Private Declare Function XFlush Lib "libX11.so.6" (display As IntPtr) As Integer
 
-    Private Function MainWindow(display As IntPtr) As IntPtr
+    ''' <summary>The program's main windows on the display; the test run's own program has one too.</summary>
+    Private Function MainWindows(display As IntPtr) As List(Of IntPtr)
         Dim root, parent, children As IntPtr, count As Integer, name As IntPtr
+        Dim found As New List(Of IntPtr)
         XQueryTree(display, XDefaultRootWindow(display), root, parent, children, count)
         For i = 0 To count - 1
             Dim window = Marshal.ReadIntPtr(children, i * IntPtr.Size)
-            If XFetchName(display, window, name) <> 0 AndAlso Marshal.PtrToStringAnsi(name).StartsWith("BRIDGframe CHBDC") Then Return window
+            If XFetchName(display, window, name) <> 0 AndAlso Marshal.PtrToStringAnsi(name).StartsWith("BRIDGframe CHBDC") Then found.Add(window)
         Next
-        Return IntPtr.Zero
+        Return found
     End Function
 
     <Fact>
     Public Sub ClosingTheWindowEndsTheProgram()
         Dim folder = AppDomain.CurrentDomain.BaseDirectory
-        Dim program = Process.Start(New ProcessStartInfo("mono", """" & Path.Combine(folder, "BRIDGframe.exe") & """") With {.WorkingDirectory = folder, .UseShellExecute = False})
         Dim display = XOpenDisplay(IntPtr.Zero)
+        Dim before = MainWindows(display)
+        Dim program = Process.Start(New ProcessStartInfo("mono", """" & Path.Combine(folder, "BRIDGframe.exe") & """") With {.WorkingDirectory = folder, .UseShellExecute = False})
         Dim window As IntPtr
         For tries = 1 To 100
             Threading.Thread.Sleep(200)
-            window = MainWindow(display)
+            window = MainWindows(display).Except(before).FirstOrDefault()
             If window <> IntPtr.Zero Then Exit For
         Next
         Assert.NotEqual(IntPtr.Zero, window)

@@ -13,7 +13,7 @@ Friend Module Ui
     Public Form As MainForm
     ''' <summary>In order: a MsgBoxResult for a message box, a path for the file dialog, an
     ''' Action(Of Form) for one of the program's own dialogs. A message box with no answer
-    ''' queued gets its first button.</summary>
+    ''' queued gets its first button, the program's own dialogs Cancel.</summary>
     Public ReadOnly Answers As New Queue(Of Object)
     Public ReadOnly Messages As New List(Of String)
     ''' <summary>What the Excel stand-in writes (macro runs and printed pages).</summary>
@@ -115,6 +115,8 @@ Friend Module Ui
                 End If
             ElseIf Answers.Count > 0 AndAlso TypeOf Answers.Peek() Is Action(Of Form) Then
                 CType(Answers.Dequeue(), Action(Of Form))(f)
+            Else
+                f.DialogResult = DialogResult.Cancel
             End If
         Next
     End Sub
