@@ -121,7 +121,8 @@ Partial Friend Class MainForm
 	''' </summary>
 	Private Sub cmdGetLicense_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdGetLicense.Click
 		Dim msg As String = "To Obtain a License Contact:" & vbCr
-		msg = msg & "Example Engineering Ltd." & vbCr & vbCr
+		msg = msg & "Example Engineering Ltd." & vbCr
+		msg = msg & "555-0100" & vbCr & vbCr
 		msg = msg & "and Quote this Computer ID: " & SerialNum
 		MsgBox(msg, MsgBoxStyle.Information, "BRIDGframe")
 	End Sub

@@ -93,16 +93,18 @@ Friend Module Ui
         Return If(type, owner.GetType()).GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(owner)
     End Function
 
+    ' The dialogs answered while they are still showing (Mono keeps a closed dialog's result).
+    Private ReadOnly Answered As New HashSet(Of Form)
+
     Private Sub Answer(sender As Object, e As EventArgs) Handles Answerer.Tick
+        Answered.RemoveWhere(Function(f) Not f.Visible)
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
-            If Not f.Visible OrElse f Is Form Then Continue For
+            If Not f.Visible OrElse f Is Form OrElse Not Answered.Add(f) Then Continue For
             Dim kind = f.GetType().Name
             If kind = "DialogForm" AndAlso Answers.Count > 0 AndAlso TypeOf Answers.Peek() Is String Then
                 Dim file As String = Answers.Dequeue()
                 CType(Field(Form.CommonDialog1Open, "fileNameComboBox", GetType(FileDialog)), ComboBox).Text = file
                 CType(Field(Form.CommonDialog1Open, "openSaveButton", GetType(FileDialog)), Button).PerformClick()
-            ElseIf f.DialogResult <> DialogResult.None Then
-                Continue For
             ElseIf kind = "MessageBoxForm" Then
                 Messages.Add(Field(f, "msgbox_text"))
                 If Answers.Count > 0 AndAlso TypeOf Answers.Peek() Is MsgBoxResult Then
