@@ -19,6 +19,8 @@ Friend Module Ui
     ''' <summary>What the Excel stand-in writes (macro runs and printed pages).</summary>
     Public ReadOnly Output As New StringWriter
     Public ReadOnly Model As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "BRIDGftec.xls")
+    ''' <summary>What the user saw once the program had started.</summary>
+    Public StartTab As Integer, SplashShown As Boolean
     Private WithEvents Answerer As System.Windows.Forms.Timer
 
     Public Sub Start()
@@ -32,11 +34,22 @@ Friend Module Ui
             Thread.Sleep(50)
             Form = Application.OpenForms.OfType(Of MainForm)().FirstOrDefault()
         Loop Until Form IsNot Nothing AndAlso Form.IsHandleCreated
+        ' Form1_Load closes the splash: give it ten seconds.
+        For wait = 1 To 200
+            If Not SplashVisible() Then Exit For
+            Thread.Sleep(50)
+        Next
         Run(Sub()
+                StartTab = Form.SSTab1.SelectedIndex
+                SplashShown = SplashVisible()
                 Answerer = New System.Windows.Forms.Timer With {.Interval = 50}
                 Answerer.Start()
             End Sub)
     End Sub
+
+    Private Function SplashVisible() As Boolean
+        Return Application.OpenForms.OfType(Of SplashScreen)().Any(Function(f) f.Visible)
+    End Function
 
     ''' <summary>Runs the action on the program's thread and rethrows what it throws.</summary>
     Public Sub Run(action As Action)
@@ -53,9 +66,7 @@ Friend Module Ui
 
     ''' <summary>Loads a workbook through File > Load, the shipped model by default.</summary>
     Public Sub Load(Optional file As String = Nothing)
-        Start()
-        Answers.Enqueue(If(file, Model))
-        Run(Sub() Form.cmdLoad.PerformClick())
+        Click(Function() Form.cmdLoad, If(file, Model))
     End Sub
 
     ''' <summary>Clicks a button on its tab, answering what it shows; returns the messages it showed.</summary>
