@@ -226,7 +226,7 @@ Partial Friend Class MainForm
 
         For I = 1 To 3
             For J = 1 To 7
-                wd.Range("MemberSections").Offset(J, I).Value = MemberSections(I, J)
+                wd.Range("MemberSections").Offset(J, I - 1).Value = MemberSections(I, J)
             Next J
         Next I
 

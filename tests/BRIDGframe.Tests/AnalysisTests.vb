@@ -57,7 +57,7 @@ Public Class AnalysisTests
 
     <Fact>
     Public Sub PrintPrintsTickedSheetsNotLicensedAndUnticksThem()
-        Ui.Click(Function() Ui.Form.cmdLoad, Ui.Model) ' File > Load of the shipped model
+        Ui.Load()
         Tick(Ui.Form.cbPrint_0, Ui.Form.cbPrint_1)
         Ui.Output.GetStringBuilder().Clear()
         Assert.Empty(Ui.Click(Function() Ui.Form.cmdPrint))
@@ -90,7 +90,7 @@ Public Class AnalysisTests
 
     <Fact>
     Public Sub PrintPreviewWithCoverPagesPreviewsTitlePageBeforeSheet()
-        Ui.Click(Function() Ui.Form.cmdLoad, Ui.Model) ' File > Load of the shipped model
+        Ui.Load()
         Tick(Ui.Form.cbPrint_0, Ui.Form.cbPrint_20, Ui.Form.cbPrintPreview)
         Ui.Output.GetStringBuilder().Clear()
         Ui.Click(Function() Ui.Form.cmdPrint)
@@ -104,7 +104,7 @@ Public Class AnalysisTests
 
     <Fact>
     Public Sub GetConfirmationCancelStopsPrintingAndKeepsRestTicked()
-        Ui.Click(Function() Ui.Form.cmdLoad, Ui.Model) ' File > Load of the shipped model
+        Ui.Load()
         Tick(Ui.Form.cbPrint_0, Ui.Form.cbPrint_1, Ui.Form.cbGetConfirmation)
         Ui.Output.GetStringBuilder().Clear()
         Dim messages = Ui.Click(Function() Ui.Form.cmdPrint, MsgBoxResult.Ok, MsgBoxResult.Cancel)
@@ -120,7 +120,7 @@ Public Class AnalysisTests
     ''' <summary>Load, then the Synchronize steps up to Loads 6 (after an optional edit of the loaded
     ''' form); returns the messages of Loads Synchronize.</summary>
     Private Shared Function LoadAndSynchronize(Optional edit As Action = Nothing) As List(Of String)
-        Ui.Click(Function() Ui.Form.cmdLoad, Ui.Model) ' File > Load of the shipped model
+        Ui.Load()
         If edit IsNot Nothing Then Ui.Run(edit)
         Ui.Click(Function() Ui.Form.cmdSyncG)
         ' Properties 1: member 1 of span 1, Load in its Actions dialog (Dialog2).

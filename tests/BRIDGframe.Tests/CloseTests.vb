@@ -26,6 +26,11 @@ Public Class CloseTests
     Private Declare Function XInternAtom Lib "libX11.so.6" (display As IntPtr, name As String, onlyIfExists As Boolean) As IntPtr
     Private Declare Function XSendEvent Lib "libX11.so.6" (display As IntPtr, window As IntPtr, propagate As Boolean, mask As IntPtr, ByRef e As XClientMessageEvent) As Integer
     Private Declare Function XFlush Lib "libX11.so.6" (display As IntPtr) As Integer
+    Private Delegate Function XErrorHandler(display As IntPtr, e As IntPtr) As Integer
+    Private Declare Function XSetErrorHandler Lib "libX11.so.6" (handler As XErrorHandler) As IntPtr
+    ' A window can go (the splash closing) between listing it and reading its name: X errors are
+    ' ignored instead of ending the test run.
+    Private Shared ReadOnly IgnoreErrors As XErrorHandler = Function(display, e) 0
 
     ''' <summary>The program's main windows on the display; the test run's own program has one too.</summary>
     Private Function MainWindows(display As IntPtr) As List(Of IntPtr)
@@ -42,6 +47,7 @@ Public Class CloseTests
     <Fact>
     Public Sub ClosingTheWindowEndsTheProgram()
         Dim folder = AppDomain.CurrentDomain.BaseDirectory
+        XSetErrorHandler(IgnoreErrors)
         Dim display = XOpenDisplay(IntPtr.Zero)
         Dim before = MainWindows(display)
         Dim program = Process.Start(New ProcessStartInfo("mono", """" & Path.Combine(folder, "BRIDGframe.exe") & """") With {.WorkingDirectory = folder, .UseShellExecute = False})

@@ -30,6 +30,7 @@ Friend Module Ui
         t.SetApartmentState(ApartmentState.STA)
         t.IsBackground = True
         t.Start()
+        AddHandler AppDomain.CurrentDomain.DomainUnload, Sub() Form.Invoke(CType(AddressOf Application.ExitThread, MethodInvoker))
         Do
             Thread.Sleep(50)
             Form = Application.OpenForms.OfType(Of MainForm)().FirstOrDefault()
@@ -107,10 +108,17 @@ Friend Module Ui
     ' The dialogs answered while they are still showing (Mono keeps a closed dialog's result).
     Private ReadOnly Answered As New HashSet(Of Form)
 
+    Private Sub Hidden(sender As Object, e As EventArgs)
+        Dim f As Form = sender
+        If f.Visible Then Return
+        Answered.Remove(f)
+        RemoveHandler f.VisibleChanged, AddressOf Hidden
+    End Sub
+
     Private Sub Answer(sender As Object, e As EventArgs) Handles Answerer.Tick
-        Answered.RemoveWhere(Function(f) Not f.Visible)
         For Each f In Application.OpenForms.Cast(Of Form)().ToList()
             If Not f.Visible OrElse f Is Form OrElse Not Answered.Add(f) Then Continue For
+            AddHandler f.VisibleChanged, AddressOf Hidden
             Dim kind = f.GetType().Name
             If kind = "DialogForm" AndAlso Answers.Count > 0 AndAlso TypeOf Answers.Peek() Is String Then
                 Dim file As String = Answers.Dequeue()
