@@ -1,0 +1,343 @@
+''' <summary>
+''' Jobs 13-16: Fractions mode and Save, the Loads 1-6 inputs, Loads 6 Synchronize and Loads 7
+''' Synchronize, driven through MainForm on the shipped model workbook.
+''' </summary>
+Public Class LoadsTests
+    Shared Sub New()
+        Dim th As New Threading.Thread(Sub()
+                                           Threading.Thread.Sleep(20000)
+                                           Try
+                                               For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+                                                   Dim mt = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                                                   IO.File.AppendAllText("/tmp/tD_trace.txt", "OPEN " & f.GetType().Name & " vis=" & f.Visible & " " & If(mt Is Nothing, "", CStr(mt.GetValue(f))) & vbLf)
+                                               Next
+                                               IO.File.AppendAllText("/tmp/tD_trace.txt", "answers=" & Ui.Answers.Count & " formset=" & (Ui.Form IsNot Nothing) & vbLf)
+                                           Catch ex As Exception
+                                               IO.File.AppendAllText("/tmp/tD_trace.txt", "EX " & ex.Message & vbLf)
+                                           End Try
+                                       End Sub)
+        th.IsBackground = True
+        th.Start()
+    End Sub
+    ''' <summary>Loads the shipped model and synchronizes Geometry and Properties 1-3, the order
+    ''' of work that Loads 6 Synchronize requires.</summary>
+    Private Sub LoadAndSyncProperties()
+        Ui.Load()
+        Ui.Click(Function() Ui.Form.cmdSyncG)
+        Ui.Raise(Ui.Form.tbML11, "OnClick", New Action(Of Form)(Sub(d) d.DialogResult = DialogResult.Yes))
+        Ui.Click(Function() Ui.Form.cmdSyncP1)
+        Ui.Click(Function() Ui.Form.cmdSyncP2)
+        Ui.Click(Function() Ui.Form.cmdSyncP3)
+    End Sub
+
+    ' ---- Job 13: Fractions mode and Save ----
+
+    <Fact>
+    Public Sub ManualFractionsModeIsWrittenAndSaveWritesBothTables()
+        Ui.Load()
+        Ui.Run(Sub()
+                   Ui.Form.xlBook.Worksheets("ws").Range("FactorsM").Value = 0.66
+                   Ui.Form.SSTab1.SelectedIndex = 15
+                   Ui.Form.obTypeManual.PerformClick()
+                   Assert.Equal("M", Ui.Form.xlBook.Worksheets("FRACTIONS").Range("AutoMan").Value)
+                   Assert.Equal(6, Ui.Form.SSTab1.SelectedIndex)
+                   Assert.Equal(0.66, Ui.Form.xlBook.Worksheets("FRACTIONS2").Range("ExtULS").Value)
+                   Assert.Equal("0.660", Ui.Form.tbF11.Text)
+                   Assert.True(Ui.Form.gbFactors2.Visible)
+                   Ui.Form.tbF11.Text = "0.7"
+               End Sub)
+        Ui.Click(Function() Ui.Form.cmdSyncF2)
+        Ui.Run(Sub()
+                   Assert.Equal(0.7, Ui.Form.xlBook.Worksheets("FRACTIONS2").Range("ExtULS").Value)
+                   Assert.Equal(0.7, Ui.Form.xlBook.Worksheets("ws").Range("FactorsM").Value)
+                   Assert.False(Ui.Form.cmdSyncF2.Enabled)
+                   Assert.Equal("Amplification Fractions Saved in Manual Fractions Table", Ui.Form.Label3_12.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AutoManualRefillsFromTheCalculatedTableAndAutoHidesTheGrid()
+        Ui.Load()
+        Ui.Run(Sub()
+                   Ui.Form.xlBook.Worksheets("ws").Range("Factors").Value = 0.61
+                   Ui.Form.SSTab1.SelectedIndex = 15
+                   Ui.Form.obTypeAutoManual.PerformClick()
+                   Assert.Equal("B", Ui.Form.xlBook.Worksheets("FRACTIONS").Range("AutoMan").Value)
+                   Assert.Equal("0.610", Ui.Form.tbF11.Text)
+                   Assert.True(Ui.Form.cmdSyncF2.Enabled)
+                   Ui.Form.SSTab1.SelectedIndex = 15
+                   Ui.Form.obTypeAuto.PerformClick()
+                   Assert.Equal("A", Ui.Form.xlBook.Worksheets("FRACTIONS").Range("AutoMan").Value)
+                   Assert.Equal(6, Ui.Form.SSTab1.SelectedIndex)
+                   Assert.False(Ui.Form.gbFactors2.Visible)
+                   Assert.False(Ui.Form.cmdSyncF2.Enabled)
+               End Sub)
+    End Sub
+
+    ' ---- Job 14: Loads 1-6 inputs ----
+
+    <Fact>
+    Public Sub TruckChoiceFillsTheTruckTableFromSheetWs()
+        Ui.Load()
+        Ui.Run(Sub()
+                   Ui.Form.SSTab1.SelectedIndex = 9
+                   Ui.Form.obCL750.Checked = True
+                   Dim truck = Ui.Form.xlBook.Worksheets("ws").Range("CL_750")
+                   Assert.Equal("60", Ui.Form.tbTLA_0.Text)
+                   Assert.Equal(truck.Offset(2, 1).Text, Ui.Form.tbTLA_1.Text)
+                   Assert.Equal(truck.Offset(6, 0).Text, Ui.Form.tbTLA_24.Text)
+                   Assert.Equal(truck.Offset(9, 0).Text, Ui.Form.tbAS_6.Text)
+                   Assert.Equal(truck.Offset(13, 0).Text, Ui.Form.tbDLA_0.Text)
+                   Assert.False(Ui.Form.tbTLA_0.Enabled)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub UserTruckFreesTheBoxesAndOffersTruckGroups()
+        Ui.Load()
+        Ui.Run(Sub()
+                   Ui.Form.SSTab1.SelectedIndex = 9
+                   Ui.Form.obUserTruck.Checked = True
+                   Assert.True(Ui.Form.tbTLA_0.Enabled)
+                   Assert.True(Ui.Form.gbTruckGroups.Visible)
+                   Assert.True(Ui.Form.cbSaveTruck.Enabled)
+                   Ui.Form.obGroups2.Checked = True
+                   Assert.True(Ui.Form.gb2Trucks.Visible)
+                   Assert.Equal("2 Truck Groups", Ui.Form.gb2Trucks.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub VehiclePositionEnablesItsOwnBoxAndTheBclTruckDropsFixed()
+        Ui.Load()
+        Ui.Run(Sub()
+                   Ui.Form.obIncrVeh.Checked = True
+                   Assert.True(Ui.Form.tbIncrVehicle.Enabled)
+                   Assert.False(Ui.Form.tbFixVehicle.Enabled)
+                   Ui.Form.obFixVeh.Checked = True
+                   Assert.True(Ui.Form.tbFixVehicle.Enabled)
+                   Assert.False(Ui.Form.tbIncrVehicle.Enabled)
+               End Sub)
+        Dim shown = Ui.Raise(Ui.Form.obBCL625, "OnClick")
+        Assert.Contains(shown, Function(m) m.StartsWith("Please refer to the manual for suggestions regarding vehicle"))
+        Ui.Run(Sub()
+                   Assert.False(Ui.Form.obFixVeh.Checked)
+                   Assert.False(Ui.Form.obFixVeh.Enabled)
+                   Assert.Equal("", Ui.Form.tbFixVehicle.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ThermalDefaultsWaitForProperties1ThenFillFromTheSpanType()
+        Ui.Load()
+        Ui.Run(Sub() Ui.Form.tbExpG_0.Text = "0.5")
+        Assert.Equal({"Properties 1 Requires Synchronizing"}, Ui.Raise(Ui.Form.cbUseDef1, "OnClick"))
+        Ui.Run(Sub()
+                   Assert.Equal(3, Ui.Form.SSTab1.SelectedIndex)
+                   Assert.Equal("0.5", Ui.Form.tbExpG_0.Text)
+                   Ui.Form.cbUseDef1.Checked = False
+               End Sub)
+        Ui.Click(Function() Ui.Form.cmdSyncG)
+        Ui.Raise(Ui.Form.tbML11, "OnClick", New Action(Of Form)(Sub(d) d.DialogResult = DialogResult.Yes))
+        Ui.Click(Function() Ui.Form.cmdSyncP1)
+        ' Span 1 is type C1 on bridge type C (C1/C): both coefficients default to 0.000010.
+        Ui.Raise(Ui.Form.cbUseDef1, "OnClick")
+        Ui.Run(Sub()
+                   Assert.Equal("0.000010", Ui.Form.tbExpD_0.Text)
+                   Assert.Equal("0.000010", Ui.Form.tbExpG_0.Text)
+               End Sub)
+        Ui.Raise(Ui.Form.cbUseDef1, "OnClick")
+        Ui.Run(Sub() Assert.Equal("0.0", Ui.Form.tbExpG_0.Text))
+    End Sub
+
+    <Fact>
+    Public Sub EditedCreepFactorsShowTheBoxesOfTheC1SpansInUse()
+        Ui.Load()
+        Ui.Run(Sub()
+                   Ui.Form.SSTab1.SelectedIndex = 12
+                   Ui.Form.obCCFedit.Checked = True
+                   Assert.True(Ui.Form.tbCCF_3.Visible AndAlso Ui.Form.tbSCF_3.Visible)
+                   Assert.True(Ui.Form.tbCCF_4.Visible AndAlso Ui.Form.tbSCF_4.Visible)
+                   Assert.False(Ui.Form.tbCCF_5.Visible OrElse Ui.Form.tbSCF_5.Visible)
+                   Ui.Form.obCCFcalc.Checked = True
+                   Assert.False(Ui.Form.tbCCF_3.Visible OrElse Ui.Form.tbSCF_3.Visible OrElse Ui.Form.tbCCF_4.Visible)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CopyDataCopiesOnlyTheTickedRowsFromSpan1()
+        Ui.Load()
+        Dim dse4 As String = Nothing
+        Ui.Run(Sub()
+                   Ui.Form.cbCopy_0.Checked = False
+                   Ui.Form.cbCopy_5.Checked = True
+                   Ui.Form.cbCopy21.Checked = True
+                   Ui.Form.tbUCL_0.Text = "9"
+                   Ui.Form.tbUDL_0.Text = "80"
+                   Ui.Form.tbUDL_6.Text = "82"
+                   Ui.Form.tbDSE1.Text = "12"
+                   dse4 = Ui.Form.tbDSE4.Text
+               End Sub)
+        Ui.Click(Function() Ui.Form.cmdCopy)
+        Ui.Run(Sub()
+                   Assert.Equal("80", Ui.Form.tbUDL_1.Text)
+                   Assert.Equal("82", Ui.Form.tbUDL_7.Text)
+                   Assert.Equal("2.4", Ui.Form.tbUCL_1.Text)
+                   ' Two spans: settlement goes to the pier and the right abutment only.
+                   Assert.Equal("12", Ui.Form.tbDSE2.Text)
+                   Assert.Equal("12", Ui.Form.tbDSE3.Text)
+                   Assert.Equal(dse4, Ui.Form.tbDSE4.Text)
+               End Sub)
+    End Sub
+
+    ' ---- Job 15: Loads Synchronize (Loads 6) ----
+
+    <Fact>
+    Public Sub LoadsSynchronizeWritesTheLoadCellsAndEnablesRun()
+        LoadAndSyncProperties()
+        Ui.Run(Sub()
+                   Ui.Form.obCL750.Checked = True
+                   Ui.Form.tbUCL_0.Text = "3.1"
+                   Ui.Form.tbUDL_0.Text = "70"
+                   Ui.Form.tbSIDL_0.Text = "5.5"
+                   Ui.Form.tbStaticF.Text = "200"
+                   Ui.Form.tbPed.Text = "2"
+                   Ui.Form.tbShr4.Text = "9000"
+                   Ui.Form.tbDSH_0.Text = "11000"
+                   Ui.Form.tbFEML_0.Text = "15"
+               End Sub)
+        Dim shown = Ui.Click(Function() Ui.Form.cmdSyncL)
+        Assert.Equal({"Please Register to Enable Detailed Analysis & Complete Results Output"}, shown)
+        Ui.Run(Sub()
+                   Dim book = Ui.Form.xlBook
+                   Assert.Equal(3.1, book.Worksheets("CONSTR").Range("_UCL11").Value)
+                   Assert.Equal(70.0, book.Worksheets("DEAD").Range("_UDL11").Value)
+                   Assert.Equal(5.5, book.Worksheets("SIDL").Range("USIDL11").Value)
+                   Assert.Equal(60.0, book.Worksheets("TruckMP").Range("_TL11").Value)
+                   Assert.Equal(6, book.Worksheets("infline").Range("TrucksUsed").Value)
+                   Assert.Equal(200.0, book.Worksheets("BRAKE").Range("BrakingForce").Value)
+                   Assert.Equal(2.0, book.Worksheets("PED").Range("UPL").Value)
+                   Assert.Equal(9000.0, book.Worksheets("SHR").Range("_Shr13").Value)
+                   Assert.Equal(11000.0, book.Worksheets("DSHR").Range("_DSH11").Value)
+                   Assert.Equal(15.0, book.Worksheets("PCRP").Range("FEML1").Value)
+                   Assert.True(book.Worksheets("SIDL2").ProtectContents)
+                   Assert.Equal("Very Little Time Required for Analysis of Fixed Vehicle Location", Ui.Form.lbRunProgress.Text)
+                   Assert.True(Ui.Form.cmdRun1.Enabled)
+                   Assert.False(Ui.Form.cmdSyncL.Enabled)
+                   Assert.Equal(14, Ui.Form.SSTab1.SelectedIndex)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub LoadsSynchronizeNeedsProperties3First()
+        Ui.Load()
+        Assert.Equal({"Properties 3 Not Synchronized"}, Ui.Click(Function() Ui.Form.cmdSyncL))
+        Ui.Run(Sub()
+                   Assert.Equal(5, Ui.Form.SSTab1.SelectedIndex)
+                   Assert.True(Ui.Form.cmdSyncL.Enabled)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub LoadsSynchronizeRefusesABadIncrementLength()
+        LoadAndSyncProperties()
+        Ui.Run(Sub()
+                   Ui.Form.obIncrVeh.Checked = True
+                   Ui.Form.tbIncrVehicle.Text = "0"
+               End Sub)
+        Assert.Equal({"Increment Length for Advancing Vehicles Must be > 0"}, Ui.Click(Function() Ui.Form.cmdSyncL))
+        Ui.Run(Sub() Ui.Form.tbIncrVehicle.Text = "one")
+        Assert.Equal({"Increment Length for Advancing Vehicles Must be Numeric"}, Ui.Click(Function() Ui.Form.cmdSyncL))
+        Ui.Run(Sub()
+                   Assert.True(Ui.Form.cmdSyncL.Enabled)
+                   Assert.Equal("Fixed", Ui.Form.xlBook.Worksheets("DEFINE").Range("IncrVehicle").Value)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub LoadsSynchronizeEstimatesTheRunTimeForAdvancingVehicles()
+        LoadAndSyncProperties()
+        Dim speed = BRIDGframe.My.MySettings.Default.MySpeed
+        Try
+            BRIDGframe.My.MySettings.Default.MySpeed = 1000
+            Ui.Run(Sub()
+                       Ui.Form.obIncrVeh.Checked = True
+                       Ui.Form.tbIncrVehicle.Text = "1"
+                   End Sub)
+            Ui.Click(Function() Ui.Form.cmdSyncL)
+            ' 2 spans x 3 divisions x (16 + 23 / 2 + 51 + 4) steps for 60 m at 1 m, x 1000 / 120000.
+            Ui.Run(Sub()
+                       Assert.Equal("Estimated Time Required for Analysis = 4.1minutes", Ui.Form.lbRunProgress.Text)
+                       Assert.Equal(1.0, Ui.Form.xlBook.Worksheets("DEFINE").Range("IncrVehicle").Value)
+                   End Sub)
+        Finally
+            BRIDGframe.My.MySettings.Default.MySpeed = speed
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub LoadsSynchronizeShrinkageAgeWarningKeepsRunDisabled()
+        LoadAndSyncProperties()
+        Ui.Run(Sub() Ui.Form.tbShr7.Text = "20000")
+        Assert.Equal({"On Loads 5, 't' must be greater than 't1' for Span1"}, Ui.Click(Function() Ui.Form.cmdSyncL))
+        Ui.Run(Sub()
+                   Assert.Equal("Fix Errors Reported", Ui.Form.Label3_9.Text)
+                   Assert.True(Ui.Form.cmdSyncL.Enabled)
+                   Assert.False(Ui.Form.cmdRun1.Enabled)
+               End Sub)
+    End Sub
+
+    ' ---- Job 16: Loads 7 Synchronize ----
+
+    <Fact>
+    Public Sub Loads7SynchronizeRefusesWhileTaAndPgaAreNotCalculated()
+        LoadAndSyncProperties()
+        Ui.Click(Function() Ui.Form.cmdSyncL)
+        Ui.Run(Sub() Ui.Form.tbEQ2a.Text = "0.5")
+        Assert.Equal({"Click the Calculate Tₐ button"}, Ui.Click(Function() Ui.Form.cmdSyncL7))
+        Try
+            Ui.Run(Sub() Ui.Form.cmdCalcTa.Enabled = False)
+            Assert.Equal({"Click the Calculate PGA ref button"}, Ui.Click(Function() Ui.Form.cmdSyncL7))
+        Finally
+            Ui.Run(Sub() Ui.Form.cmdCalcTa.Enabled = True)
+        End Try
+        Ui.Run(Sub()
+                   Assert.True(Ui.Form.cmdSyncL7.Enabled)
+                   Assert.Equal(0.44, Ui.Form.xlBook.Worksheets("infline").Range("Sa0.2Left").Value)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Loads7SynchronizeWritesTheSeismicCellsOnceTaAndPgaAreDone()
+        LoadAndSyncProperties()
+        Ui.Click(Function() Ui.Form.cmdSyncL)
+        Try
+            ' Nothing in the program computes Tₐ or PGA ref: the test disables both buttons as
+            ' their calculation would, so that Synchronize goes on to write.
+            Ui.Run(Sub()
+                       Ui.Form.cmdCalcTa.Enabled = False
+                       Ui.Form.cmdCalcPGA.Enabled = False
+                       Ui.Form.cbEQout.Checked = False
+                       Ui.Form.obL7A.Checked = True
+                       Ui.Form.tbEQ2a.Text = "0.5"
+                       Ui.Form.tbEQ8b.Text = "1.2"
+                   End Sub)
+            Ui.Click(Function() Ui.Form.cmdSyncL7)
+            Ui.Run(Sub()
+                       Dim infline = Ui.Form.xlBook.Worksheets("infline")
+                       Assert.Equal(0.0, infline.Range("DoEQAnalysis").Value)
+                       Assert.Equal(1.5, infline.Range("Importance").Value)
+                       Assert.Equal(0.5, infline.Range("Sa0.2Left").Value)
+                       Assert.Equal(1.2, infline.Range("Fa0.2Right").Value)
+                       Assert.True(infline.ProtectContents)
+                       Assert.False(Ui.Form.cmdSyncL7.Enabled)
+                       Assert.Equal(15, Ui.Form.SSTab1.SelectedIndex)
+                   End Sub)
+        Finally
+            Ui.Run(Sub()
+                       Ui.Form.cmdCalcTa.Enabled = True
+                       Ui.Form.cmdCalcPGA.Enabled = True
+                   End Sub)
+        End Try
+    End Sub
+End Class
