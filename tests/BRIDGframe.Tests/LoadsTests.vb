@@ -3,22 +3,6 @@
 ''' Synchronize, driven through MainForm on the shipped model workbook.
 ''' </summary>
 Public Class LoadsTests
-    Shared Sub New()
-        Dim th As New Threading.Thread(Sub()
-                                           Threading.Thread.Sleep(20000)
-                                           Try
-                                               For Each f In Application.OpenForms.Cast(Of Form)().ToList()
-                                                   Dim mt = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-                                                   IO.File.AppendAllText("/tmp/tD_trace.txt", "OPEN " & f.GetType().Name & " vis=" & f.Visible & " " & If(mt Is Nothing, "", CStr(mt.GetValue(f))) & vbLf)
-                                               Next
-                                               IO.File.AppendAllText("/tmp/tD_trace.txt", "answers=" & Ui.Answers.Count & " formset=" & (Ui.Form IsNot Nothing) & vbLf)
-                                           Catch ex As Exception
-                                               IO.File.AppendAllText("/tmp/tD_trace.txt", "EX " & ex.Message & vbLf)
-                                           End Try
-                                       End Sub)
-        th.IsBackground = True
-        th.Start()
-    End Sub
     ''' <summary>Loads the shipped model and synchronizes Geometry and Properties 1-3, the order
     ''' of work that Loads 6 Synchronize requires.</summary>
     Private Sub LoadAndSyncProperties()

@@ -108,6 +108,11 @@ Friend Module Ui
     ' The dialogs answered while they are still showing (Mono keeps a closed dialog's result).
     Private ReadOnly Answered As New HashSet(Of Form)
 
+    ''' <summary>Answers after the tick: a timer does not tick again while its tick shows a dialog.</summary>
+    Private Sub Later(answer As Action)
+        Form.BeginInvoke(CType(Sub() answer(), MethodInvoker))
+    End Sub
+
     Private Sub Hidden(sender As Object, e As EventArgs)
         Dim f As Form = sender
         If f.Visible Then Return
@@ -123,7 +128,7 @@ Friend Module Ui
             If kind = "DialogForm" AndAlso Answers.Count > 0 AndAlso TypeOf Answers.Peek() Is String Then
                 Dim file As String = Answers.Dequeue()
                 CType(Field(Form.CommonDialog1Open, "fileNameComboBox", GetType(FileDialog)), ComboBox).Text = file
-                CType(Field(Form.CommonDialog1Open, "openSaveButton", GetType(FileDialog)), Button).PerformClick()
+                Later(Sub() CType(Field(Form.CommonDialog1Open, "openSaveButton", GetType(FileDialog)), Button).PerformClick())
             ElseIf kind = "MessageBoxForm" Then
                 Messages.Add(Field(f, "msgbox_text"))
                 If Answers.Count > 0 AndAlso TypeOf Answers.Peek() Is MsgBoxResult Then
@@ -135,7 +140,8 @@ Friend Module Ui
                     End Select
                 End If
             ElseIf Answers.Count > 0 AndAlso TypeOf Answers.Peek() Is Action(Of Form) Then
-                CType(Answers.Dequeue(), Action(Of Form))(f)
+                Dim answer As Action(Of Form) = Answers.Dequeue()
+                Later(Sub() answer(f))
             Else
                 f.DialogResult = DialogResult.Cancel
             End If
