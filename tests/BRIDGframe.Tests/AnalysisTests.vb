@@ -120,14 +120,7 @@ Public Class AnalysisTests
     ''' <summary>Load, then the Synchronize steps up to Loads 6 (after an optional edit of the loaded
     ''' form); returns the messages of Loads Synchronize.</summary>
     Private Shared Function LoadAndSynchronize(Optional edit As Action = Nothing) As List(Of String)
-        Ui.Load()
-        If edit IsNot Nothing Then Ui.Run(edit)
-        Ui.Click(Function() Ui.Form.cmdSyncG)
-        ' Properties 1: member 1 of span 1, Load in its Actions dialog (Dialog2).
-        Ui.Raise(Ui.Form.tbML11, "OnClick", New Action(Of Form)(Sub(d) d.DialogResult = DialogResult.Yes))
-        Ui.Click(Function() Ui.Form.cmdSyncP1)
-        Ui.Click(Function() Ui.Form.cmdSyncP2)
-        Ui.Click(Function() Ui.Form.cmdSyncP3)
+        Ui.LoadAndSyncProperties(edit)
         Return Ui.Click(Function() Ui.Form.cmdSyncL)
     End Function
 

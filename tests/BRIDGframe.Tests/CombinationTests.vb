@@ -53,12 +53,7 @@ Public Class CombinationTests
     ' Job 21: Comb. 1 Run.
     <Fact>
     Public Sub CombinationsWriteCombinationCellsAndRunRun3AfterAnalysis()
-        Ui.Load()
-        Ui.Click(Function() Ui.Form.cmdSyncG)
-        Ui.Raise(Ui.Form.tbML11, "OnClick", New Action(Of Form)(Sub(d) d.DialogResult = DialogResult.Yes))
-        Ui.Click(Function() Ui.Form.cmdSyncP1)
-        Ui.Click(Function() Ui.Form.cmdSyncP2)
-        Ui.Click(Function() Ui.Form.cmdSyncP3)
+        Ui.LoadAndSyncProperties()
         Ui.Click(Function() Ui.Form.cmdSyncL)
         Ui.Click(Function() Ui.Form.cmdRun1)
         ' No code of the program fills the results: the (not rebuilt) OutputResults macro would.

@@ -3,17 +3,6 @@
 ''' Synchronize, driven through MainForm on the shipped model workbook.
 ''' </summary>
 Public Class LoadsTests
-    ''' <summary>Loads the shipped model and synchronizes Geometry and Properties 1-3, the order
-    ''' of work that Loads 6 Synchronize requires.</summary>
-    Private Sub LoadAndSyncProperties()
-        Ui.Load()
-        Ui.Click(Function() Ui.Form.cmdSyncG)
-        Ui.Raise(Ui.Form.tbML11, "OnClick", New Action(Of Form)(Sub(d) d.DialogResult = DialogResult.Yes))
-        Ui.Click(Function() Ui.Form.cmdSyncP1)
-        Ui.Click(Function() Ui.Form.cmdSyncP2)
-        Ui.Click(Function() Ui.Form.cmdSyncP3)
-    End Sub
-
     ' ---- Job 13: Fractions mode and Save ----
 
     <Fact>
@@ -178,7 +167,7 @@ Public Class LoadsTests
 
     <Fact>
     Public Sub LoadsSynchronizeWritesTheLoadCellsAndEnablesRun()
-        LoadAndSyncProperties()
+        Ui.LoadAndSyncProperties()
         Ui.Run(Sub()
                    Ui.Form.obCL750.Checked = True
                    Ui.Form.tbUCL_0.Text = "3.1"
@@ -224,7 +213,7 @@ Public Class LoadsTests
 
     <Fact>
     Public Sub LoadsSynchronizeRefusesABadIncrementLength()
-        LoadAndSyncProperties()
+        Ui.LoadAndSyncProperties()
         Ui.Run(Sub()
                    Ui.Form.obIncrVeh.Checked = True
                    Ui.Form.tbIncrVehicle.Text = "0"
@@ -240,7 +229,7 @@ Public Class LoadsTests
 
     <Fact>
     Public Sub LoadsSynchronizeEstimatesTheRunTimeForAdvancingVehicles()
-        LoadAndSyncProperties()
+        Ui.LoadAndSyncProperties()
         Dim speed = BRIDGframe.My.MySettings.Default.MySpeed
         Try
             BRIDGframe.My.MySettings.Default.MySpeed = 1000
@@ -261,7 +250,7 @@ Public Class LoadsTests
 
     <Fact>
     Public Sub LoadsSynchronizeShrinkageAgeWarningKeepsRunDisabled()
-        LoadAndSyncProperties()
+        Ui.LoadAndSyncProperties()
         Ui.Run(Sub() Ui.Form.tbShr7.Text = "20000")
         Assert.Equal({"On Loads 5, 't' must be greater than 't1' for Span1"}, Ui.Click(Function() Ui.Form.cmdSyncL))
         Ui.Run(Sub()
@@ -275,7 +264,7 @@ Public Class LoadsTests
 
     <Fact>
     Public Sub Loads7SynchronizeRefusesWhileTaAndPgaAreNotCalculated()
-        LoadAndSyncProperties()
+        Ui.LoadAndSyncProperties()
         Ui.Click(Function() Ui.Form.cmdSyncL)
         Ui.Run(Sub() Ui.Form.tbEQ2a.Text = "0.5")
         Assert.Equal({"Click the Calculate Tₐ button"}, Ui.Click(Function() Ui.Form.cmdSyncL7))
@@ -293,7 +282,7 @@ Public Class LoadsTests
 
     <Fact>
     Public Sub Loads7SynchronizeWritesTheSeismicCellsOnceTaAndPgaAreDone()
-        LoadAndSyncProperties()
+        Ui.LoadAndSyncProperties()
         Ui.Click(Function() Ui.Form.cmdSyncL)
         Try
             ' Nothing in the program computes Tₐ or PGA ref: the test disables both buttons as

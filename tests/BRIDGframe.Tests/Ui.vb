@@ -70,6 +70,18 @@ Friend Module Ui
         Click(Function() Form.cmdLoad, If(file, Model))
     End Sub
 
+    ''' <summary>Loads the shipped model (then makes an optional edit) and synchronizes Geometry and
+    ''' Properties 1-3 in the order of work, member 1 of span 1 loaded through Actions: Load.</summary>
+    Public Sub LoadAndSyncProperties(Optional edit As Action = Nothing)
+        Load()
+        If edit IsNot Nothing Then Run(edit)
+        Click(Function() Form.cmdSyncG)
+        Raise(Form.tbML11, "OnClick", New Action(Of Form)(Sub(d) d.DialogResult = DialogResult.Yes))
+        Click(Function() Form.cmdSyncP1)
+        Click(Function() Form.cmdSyncP2)
+        Click(Function() Form.cmdSyncP3)
+    End Sub
+
     ''' <summary>Clicks a button on its tab, answering what it shows; returns the messages it showed.</summary>
     Public Function Click(button As Func(Of Button), ParamArray queued As Object()) As List(Of String)
         Start()
