@@ -364,21 +364,9 @@ ErrorHandler:
         If (cbDead2.Checked = True Or cbSubPileOnly.Checked = True) And
                 (ComboType = "obULS" Or ComboType = "obULS52" Or ComboType = "obSLS") Then
             gbDead2.Visible = True
-            If ComboType = "obSLS" Then
-                tbFD1b.Visible = False
-                tbFD2b.Visible = False
-                tbFD3b.Visible = False
-                tbFD4b.Visible = False
-                lbMx1.Visible = False
-                lbMn1.Visible = False
-            Else
-                tbFD1b.Visible = True
-                tbFD2b.Visible = True
-                tbFD3b.Visible = True
-                tbFD4b.Visible = True
-                lbMx1.Visible = True
-                lbMn1.Visible = True
-            End If
+            For Each Column As Control In New Control() {tbFD1b, tbFD2b, tbFD3b, tbFD4b, lbMx1, lbMn1}
+                Column.Visible = (ComboType <> "obSLS")
+            Next
         End If
 
     End Sub
