@@ -29,6 +29,9 @@ Public Class Dialog1
         Else
             cbProfile.SelectedIndex = cbProfile.Items.IndexOf(MainForm.Profiles(MainForm.MySpan) & "")
         End If
+        ' An option ticks itself when it gets the focus, so the first focus goes to OK unless a
+        ' ticked change has a box to fill.
+        ActiveControl = OK_Button
         If obLength.Checked Then ActiveControl = tbLength
         If ProfileAsked Then ActiveControl = cbProfile
         If CountAsked Then ActiveControl = tbNmbrMembers

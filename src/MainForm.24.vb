@@ -112,6 +112,72 @@ Partial Friend Class MainForm
         Loading = False
 
     End Sub
+
+    ''' <summary>
+    ''' Tₐ comes from the workbook's frame model: the Loads 7 inputs are posted to "infline" as
+    ''' cmdSyncL7_Click writes them, Define.CalculatePeriod runs, and Tₐ for each abutment is read
+    ''' back from TaLeft and TaRight. Disabling the button marks the step done.
+    ''' </summary>
+    Private Sub cmdCalcTa_Click(sender As Object, e As EventArgs) Handles cmdCalcTa.Click
+        If FileStatus <> "Loaded" Then
+            MsgBox("BRIDGframe Example File NOT Loaded", MsgBoxStyle.Exclamation, "BRIDGframe")
+            Exit Sub
+        End If
+        xlBook.Worksheets("infline").Unprotect("<sheet-protection-password>")
+        wi = xlBook.Worksheets("infline")
+        wi.range("add_dead").Value = tbEQ1a.Text
+        wi.range("add_dead").Offset(0, 1).Value = tbEQ1b.Text
+        wi.range("add_dead").Offset(0, 2).Value = tbEQ1c.Text
+        wi.range("HorizMod").Value = tbQuake1.Text
+        wi.range("HorizModR").Value = tbQuake1b.Text
+        xlBook.Application.Run("Define.CalculatePeriod")
+        tbEQ5a.Text = wi.Range("TaLeft").Value
+        tbEQ5b.Text = wi.Range("TaRight").Value
+        xlBook.Worksheets("infline").Protect("<sheet-protection-password>")
+        cmdCalcTa.Enabled = False
+    End Sub
+
+    ''' <summary>
+    ''' PGA ref for each abutment (cl. 4.4.3.3): 0.8 x PGA where Sₐ(0.2) / PGA is less than 2.0,
+    ''' otherwise PGA. PGA and PGA ref are posted to "infline", where LoadGeometry reads them back.
+    ''' A PGA or Sₐ(0.2) that is not a number above 0 leaves the button enabled.
+    ''' </summary>
+    Private Sub cmdCalcPGA_Click(sender As Object, e As EventArgs) Handles cmdCalcPGA.Click
+        Dim Side() As String = {"Left", "Right"}
+        Dim PGA() As TextBox = {tbEQ6a, tbEQ6b}
+        Dim Sa() As TextBox = {tbEQ2a, tbEQ2b}
+        Dim PGAref() As TextBox = {tbEQ7a, tbEQ7b}
+        Dim I As Integer
+
+        If FileStatus <> "Loaded" Then
+            MsgBox("BRIDGframe Example File NOT Loaded", MsgBoxStyle.Exclamation, "BRIDGframe")
+            Exit Sub
+        End If
+        For I = 0 To 1
+            If Not IsNumeric(PGA(I).Text) OrElse Val(PGA(I).Text) <= 0 Then
+                MsgBox("PGA " & Side(I) & " is INVALID", MsgBoxStyle.Exclamation, "BRIDGframe")
+                Exit Sub
+            End If
+            If Not IsNumeric(Sa(I).Text) OrElse Val(Sa(I).Text) <= 0 Then
+                MsgBox("Sₐ(0.2) " & Side(I) & " is INVALID", MsgBoxStyle.Exclamation, "BRIDGframe")
+                Exit Sub
+            End If
+        Next
+
+        xlBook.Worksheets("infline").Unprotect("<sheet-protection-password>")
+        wi = xlBook.Worksheets("infline")
+        For I = 0 To 1
+            If Val(Sa(I).Text) / Val(PGA(I).Text) < 2.0 Then
+                PGAref(I).Text = CStr(0.8 * Val(PGA(I).Text))
+            Else
+                PGAref(I).Text = PGA(I).Text
+            End If
+            wi.Range("Acc" & Side(I)).Value = PGA(I).Text
+            wi.Range("Acc" & Side(I)).Offset(1, 0).Value = PGAref(I).Text
+        Next
+        xlBook.Worksheets("infline").Protect("<sheet-protection-password>")
+        cmdCalcPGA.Enabled = False
+    End Sub
 #End Region
 
 End Class

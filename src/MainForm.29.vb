@@ -48,6 +48,7 @@ Partial Friend Class MainForm
 		Else
 			tbDivSuper.Text = "3"
 			tbDivSuper.Enabled = False
+			cmdRun2.Enabled = False
 		End If
 		' Starting is 2 only while the licensed span count is applied to the span buttons, then
 		' returns to 0.

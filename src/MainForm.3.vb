@@ -31,6 +31,7 @@ Partial Friend Class MainForm
             Next
 
             cmbLAPname.BeginUpdate()
+            cmbLAPname.Items.Clear()
             ' Each combo box stops at the same blank entry, so all four list the same names.
             For idx = 0 To 95
                 If PileSections(idx, 1) = "" Then Exit For
@@ -39,6 +40,7 @@ Partial Friend Class MainForm
             cmbLAPname.EndUpdate()
 
             cmbRAPname.BeginUpdate()
+            cmbRAPname.Items.Clear()
             For idx = 0 To 95
                 If PileSections(idx, 1) = "" Then Exit For
                 cmbRAPname.Items.Add(PileSections(idx, 0))
@@ -46,6 +48,7 @@ Partial Friend Class MainForm
             cmbRAPname.EndUpdate()
 
             cmbLPPname.BeginUpdate()
+            cmbLPPname.Items.Clear()
             For idx = 0 To 95
                 If PileSections(idx, 1) = "" Then Exit For
                 cmbLPPname.Items.Add(PileSections(idx, 0))
@@ -53,6 +56,7 @@ Partial Friend Class MainForm
             cmbLPPname.EndUpdate()
 
             cmbRPPname.BeginUpdate()
+            cmbRPPname.Items.Clear()
             For idx = 0 To 95
                 If PileSections(idx, 1) = "" Then Exit For
                 cmbRPPname.Items.Add(PileSections(idx, 0))
@@ -546,20 +550,31 @@ ErrorHandler:
 
     ''' <summary>
     ''' Extracts a chosen .zip into the default folder FilePath, replacing files of the same name,
-    ''' with the progress bar showing the entries extracted.
+    ''' with the progress bar showing the entries extracted until it ends. A file that cannot be
+    ''' read as a zip is reported.
     ''' </summary>
     Private Sub cmdUnzip_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdUnzip.Click
+        Dim zip As ZipFile = Nothing
         CommonDialog1Open.InitialDirectory = FilePath
         CommonDialog1Open.Filter = "Zip Files (*.zip)|*.zip"
         If CommonDialog1Open.ShowDialog() <> DialogResult.OK Then Exit Sub
+        On Error GoTo UnzipError
         ProgressBar1.Value = 0
         ProgressBar1.Visible = True
         lbProgress.Visible = True
         lbProgress.Refresh()
-        Using zip As ZipFile = ZipFile.Read(CommonDialog1Open.FileName)
-            AddHandler zip.ExtractProgress, AddressOf Unzip_ExtractProgress
-            zip.ExtractAll(FilePath, ExtractExistingFileAction.OverwriteSilently)
-        End Using
+        zip = ZipFile.Read(CommonDialog1Open.FileName)
+        AddHandler zip.ExtractProgress, AddressOf Unzip_ExtractProgress
+        zip.ExtractAll(FilePath, ExtractExistingFileAction.OverwriteSilently)
+        zip.Dispose()
+        ProgressBar1.Visible = False
+        lbProgress.Visible = False
+        Exit Sub
+UnzipError:
+        If zip IsNot Nothing Then zip.Dispose()
+        ProgressBar1.Visible = False
+        lbProgress.Visible = False
+        MsgBox("Error Number (cmdUnzip) " & Err.Number & " " & Err.Description, MsgBoxStyle.Exclamation, "BRIDGframe")
     End Sub
 
     Private Sub Unzip_ExtractProgress(ByVal sender As Object, ByVal e As ExtractProgressEventArgs)

@@ -126,7 +126,7 @@ Partial Friend Class MainForm
 Exit Sub
 
 ErrorHandler:
-        ws.Protect("<SHEET_PASSWORD>")
+        If ws IsNot Nothing Then ws.Protect("<SHEET_PASSWORD>")
         Select Case Err.Number
             ' Error 91 is an unset object such as no workbook, and error 9 is a missing sheet.
             ' Both get the same message.
@@ -140,6 +140,141 @@ ErrorHandler:
         End Select
     End Sub
 
+
+    ''' <summary>
+    ''' Comb. 2's counterpart of cmdCombinations_Click: the same guards, then the Comb. 2 state and
+    ''' the factor boxes that the state shows (Comb2GBvisibility) go to COMBINATION, and the
+    ''' workbook's Combination.Run4 runs. A hidden or empty factor box writes "".
+    ''' </summary>
+    Private Sub cmdComb2Run_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdComb2Run.Click
+        Dim A, Msg As String
+
+        Msg = ""
+        On Error GoTo Skip
+
+        ' With no workbook loaded wd is Nothing, and error 91 goes to Skip.
+        If wd.Range("ResultsStatus").Value <> "Filled" Then
+            MsgBox("Results Have Been Cleared, Run Analysis", MsgBoxStyle.Critical, "BRIDGframe")
+            SSTab1.SelectTab(15)
+            Exit Sub
+        End If
+
+        If ModelChanged Then
+            Msg = "Current Model has NOT been Analysed with Recent Changes"
+            Msg = Msg & vbCr & "Press OK to Continue with Old Results, Press Cancel to Analyse"
+            If MsgBox(Msg, MsgBoxStyle.OkCancel, "BRIDGframe") = MsgBoxResult.Cancel Then
+                SSTab1.SelectTab(15)
+                Exit Sub
+            End If
+        End If
+
+        Msg = ""
+        If obUseFactors2.Checked Then
+            If obExt12.Checked = False And obExt22.Checked = False And obInt12.Checked = False And obInt22.Checked = False Then Msg = "Load Fraction Options NOT Set"
+            If obLFRem2.Checked = False And obDivRem2.Checked = False Then Msg = "Load Fraction Options NOT Set"
+        ElseIf obUserDefined2.Checked Then
+            If obLFAll2.Checked = False And obDivAll2.Checked = False Then Msg = "Load Fraction Options NOT Set"
+        Else
+            Msg = "Load Fraction Options NOT Set"
+        End If
+        If obLFSub2.Checked = False And obDivSub2.Checked = False Then Msg = "Load Fraction Options NOT Set"
+        If obLFRem2.Checked And (Val(tbLF12.Text) < 0 Or IsNumeric(tbLF12.Text) = False) Then Msg = "Invalid Load Fraction"
+        If obLFAll2.Checked And (Val(tbLF22.Text) < 0 Or IsNumeric(tbLF22.Text) = False) Then Msg = "Invalid Amplification Factor"
+        If obLFSub2.Checked And (Val(tbLF32.Text) < 0 Or IsNumeric(tbLF32.Text) = False) Then Msg = "Invalid Load Fraction"
+        If Msg <> "" Then
+            MsgBox(Msg, MsgBoxStyle.Exclamation, "BRIDGframe")
+            Exit Sub
+        End If
+
+        lbComb2Progress.Text = "Running Combinations 2"
+        lbComb2Progress.Refresh()
+        wc = xlBook.Worksheets("COMBINATION")
+        wc.Unprotect("<SHEET_PASSWORD>")
+
+        A = ""
+        If obULS.Checked Then A = "ULS 1 to 4"
+        If obULS52.Checked Then A = "ULS 5"
+        If obSLS.Checked Then A = "SLS 1"
+        If obFLS.Checked Then A = "FLS"
+        wc.Range("Line12").Value = A
+        wc.Range("ULS2").Offset(0, 0).Value = If(cbULS1.Checked, "T", "F")
+        wc.Range("ULS2").Offset(0, 1).Value = If(cbULS2.Checked, "T", "F")
+        wc.Range("ULS2").Offset(0, 2).Value = If(cbULS3.Checked, "T", "F")
+        wc.Range("ULS2").Offset(0, 3).Value = If(cbULS4.Checked, "T", "F")
+        wc.Range("DeadLC2").Value = If(cbDead2.Checked, "T", "F")
+        wc.Range("SubPileLC2").Value = If(cbSubPileOnly.Checked, "T", "F")
+
+        ' "Div" in a fraction cell selects dividing among girders or supports.
+        If obUseFactors2.Checked Then
+            If obExt12.Checked Then wc.Range("UseFactors2").Value = "Ext1"
+            If obExt22.Checked Then wc.Range("UseFactors2").Value = "Ext2"
+            If obInt12.Checked Then wc.Range("UseFactors2").Value = "Int1"
+            If obInt22.Checked Then wc.Range("UseFactors2").Value = "Int2"
+            wc.Range("_LF12").Value = If(obLFRem2.Checked, tbLF12.Text, "Div")
+            wc.Range("_LF22").Value = ""
+        Else
+            wc.Range("UseFactors2").Value = "User"
+            wc.Range("_LF12").Value = ""
+            wc.Range("_LF22").Value = If(obLFAll2.Checked, tbLF22.Text, "Div")
+        End If
+        wc.Range("_LF32").Value = If(obLFSub2.Checked, tbLF32.Text, "Div")
+
+        wc.Range("FDead2").Offset(0, 0).Value = Comb2Factor(tbFD1a)
+        wc.Range("FDead2").Offset(1, 0).Value = Comb2Factor(tbFD2a)
+        wc.Range("FDead2").Offset(2, 0).Value = Comb2Factor(tbFD3a)
+        wc.Range("FDead2").Offset(3, 0).Value = Comb2Factor(tbFD4a)
+        wc.Range("FDead2").Offset(0, 1).Value = Comb2Factor(tbFD1b)
+        wc.Range("FDead2").Offset(1, 1).Value = Comb2Factor(tbFD2b)
+        wc.Range("FDead2").Offset(2, 1).Value = Comb2Factor(tbFD3b)
+        wc.Range("FDead2").Offset(3, 1).Value = Comb2Factor(tbFD4b)
+
+        wc.Range("FSIDL2").Offset(0, 0).Value = Comb2Factor(tbFSD1a)
+        wc.Range("FSIDL2").Offset(1, 0).Value = Comb2Factor(tbFSD2a)
+        wc.Range("FSIDL2").Offset(2, 0).Value = Comb2Factor(tbFSD3a)
+        wc.Range("FSIDL2").Offset(3, 0).Value = Comb2Factor(tbFSD4a)
+        wc.Range("FSIDL2").Offset(4, 0).Value = Comb2Factor(tbFSD5a)
+        wc.Range("FSIDL2").Offset(0, 1).Value = Comb2Factor(tbFSD1b)
+        wc.Range("FSIDL2").Offset(1, 1).Value = Comb2Factor(tbFSD2b)
+        wc.Range("FSIDL2").Offset(2, 1).Value = Comb2Factor(tbFSD3b)
+        wc.Range("FSIDL2").Offset(3, 1).Value = Comb2Factor(tbFSD4b)
+        wc.Range("FSIDL2").Offset(4, 1).Value = Comb2Factor(tbFSD5b)
+
+        wc.Range("FSoil2").Offset(0, 0).Value = Comb2Factor(tbFSPa)
+        wc.Range("FSoil2").Offset(0, 1).Value = Comb2Factor(tbFSPb)
+        wc.Range("FDSet2").Value = Comb2Factor(tbFDS)
+
+        wc.Range("FLive2").Offset(0, 0).Value = Comb2Factor(tbFL12)
+        wc.Range("FLive2").Offset(1, 0).Value = Comb2Factor(tbFL22)
+        wc.Range("FLive2").Offset(2, 0).Value = Comb2Factor(tbFL32)
+        wc.Range("FWind2").Offset(0, 0).Value = Comb2Factor(tbFW3)
+        wc.Range("FWind2").Offset(1, 0).Value = Comb2Factor(tbFW4)
+        wc.Range("FKLoads2").Offset(0, 0).Value = Comb2Factor(tbFK2)
+        wc.Range("FKLoads2").Offset(1, 0).Value = Comb2Factor(tbFK3)
+        wc.Range("FKLoads2").Offset(2, 0).Value = Comb2Factor(tbFK4)
+        wc.Range("FQuake2").Value = Comb2Factor(tbFQ)
+
+        ' The macro runs while the sheet is still unprotected.
+        xlBook.Application.Run("Combination.Run4")
+        wc.Protect("<SHEET_PASSWORD>")
+        lbComb2Progress.Text = "Combinations 2 Complete"
+        Exit Sub
+
+Skip:
+        If wc IsNot Nothing Then wc.Protect("<SHEET_PASSWORD>")
+        lbComb2Progress.Text = ""
+        Select Case Err.Number
+            Case 91
+                MsgBox("Model Spreadsheet NOT Loaded", MsgBoxStyle.Exclamation, "BRIDGframe")
+            Case Else
+                MsgBox("Error Number (cmdComb2Run) " & Err.Number & " " & Err.Description, MsgBoxStyle.Exclamation, "BRIDGframe")
+        End Select
+    End Sub
+
+    ' A factor box that the Comb. 2 state hides writes "".
+    Private Function Comb2Factor(ByVal Box As TextBox) As String
+        If Box.Visible Then Return Box.Text
+        Return ""
+    End Function
 
     Private Sub cbDead2_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) _
             Handles cbDead2.CheckedChanged

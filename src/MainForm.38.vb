@@ -140,20 +140,13 @@ Partial Friend Class MainForm
     End Sub
 
     ''' <summary>
-    ''' CheckedChanged also fires for the button losing the check, so only the newly checked
-    ''' button sets which vehicle box can be edited.
+    ''' Each vehicle box can be edited only while its option is ticked.
     ''' </summary>
     Private Sub obFixVeh_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles obFixVeh.CheckedChanged
-        If obFixVeh.Checked Then
-            tbFixVehicle.Enabled = True
-            tbIncrVehicle.Enabled = False
-        End If
+        tbFixVehicle.Enabled = obFixVeh.Checked
     End Sub
 
     Private Sub obIncrVeh_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles obIncrVeh.CheckedChanged
-        If obIncrVeh.Checked Then
-            tbIncrVehicle.Enabled = True
-            tbFixVehicle.Enabled = False
-        End If
+        tbIncrVehicle.Enabled = obIncrVeh.Checked
     End Sub
 End Class

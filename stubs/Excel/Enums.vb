@@ -4,7 +4,6 @@
 Public Enum XlSheetVisibility
     xlSheetVisible = -1
     xlSheetHidden = 0
-    xlSheetVeryHidden = 2
 End Enum
 
 Public Enum XlPageOrientation
@@ -14,5 +13,4 @@ End Enum
 
 Public Enum XlReferenceStyle
     xlA1 = 1
-    xlR1C1 = -4150
 End Enum

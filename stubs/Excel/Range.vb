@@ -39,10 +39,7 @@ Public Class Range
         End Set
     End Property
 
-    Public Property Value2 As Object
-        Get
-            Return Value
-        End Get
+    Public WriteOnly Property Value2 As Object
         Set(newValue As Object)
             Value = newValue
         End Set

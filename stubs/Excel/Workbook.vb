@@ -24,6 +24,7 @@ Public Class Workbook
     End Property
 
     Public Sub Activate()
+        Application.ActiveBook = Me
     End Sub
 
     Public ReadOnly Property Windows(Index As Integer) As Window

@@ -26,6 +26,7 @@ Public Class Workbooks
 
     Public Function Open(Filename As String) As Workbook
         Dim book As New Workbook(Owner)
+        Owner.ActiveBook = book
         Dim lines As String() = File.ReadAllLines(Filename, Encoding.UTF8)
         If Not lines.Any(AddressOf IsSheetLine) Then
             Dim plain As Worksheet = book.AddSheet(Path.GetFileNameWithoutExtension(Filename))

@@ -24,7 +24,7 @@ Public Class Worksheet
     End Sub
 
     ' Passwords are not checked.
-    Public Sub Protect(Optional Password As Object = Nothing, Optional DrawingObjects As Object = Nothing, Optional Contents As Object = Nothing)
+    Public Sub Protect(Optional Password As Object = Nothing, Optional DrawingObjects As Object = Nothing)
         _ProtectContents = True
     End Sub
 

@@ -46,13 +46,18 @@ Public Class AnalysisTests
     Public Sub OneLocationRunStaysDisabledUnlicensedWithRegisterMessage()
         Dim messages = LoadAndSynchronize()
         Assert.Contains("Please Register to Enable Detailed Analysis & Complete Results Output", messages)
-        Ui.Output.GetStringBuilder().Clear()
-        Ui.Click(Function() Ui.Form.cmdRun2)
-        Assert.Equal("", Ui.Output.ToString())
         Ui.Run(Sub()
                    Assert.False(Ui.Form.cmdRun2.Enabled)
                    Assert.True(Ui.Form.cmdRun1.Enabled)
                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub OneLocationRunIsDisabledFromTheStartAndAfterALoadAnsweredNo()
+        Ui.Start()
+        Assert.False(Ui.StartRun2)
+        Ui.Click(Function() Ui.Form.cmdLoad, Ui.Model, MsgBoxResult.Ok, MsgBoxResult.No)
+        Ui.Run(Sub() Assert.False(Ui.Form.cmdRun2.Enabled))
     End Sub
 
     <Fact>

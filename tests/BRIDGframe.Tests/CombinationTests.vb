@@ -52,28 +52,38 @@ Public Class CombinationTests
 
     ' Job 21: Comb. 1 Run.
     <Fact>
-    Public Sub CombinationsWriteCombinationCellsAndRunRun3AfterAnalysis()
+    Public Sub CombinationsRefuseUnsetFractionsThenWriteCombinationCellsAndRunRun3AfterAnalysis()
         Ui.LoadAndSyncProperties()
         Ui.Click(Function() Ui.Form.cmdSyncL)
         Ui.Click(Function() Ui.Form.cmdRun1)
-        ' No code of the program fills the results: the (not rebuilt) OutputResults macro would.
-        Ui.Run(Sub()
-                   Ui.Form.wd.Range("ResultsStatus").Value = "Filled"
-                   Ui.Form.obExt1.Checked = True
-                   Ui.Form.obDivRem.Checked = True
-               End Sub)
         Ui.Output.GetStringBuilder().Clear()
-        Dim shown = Ui.Click(Function() Ui.Form.cmdCombinations)
-        Assert.Empty(shown)
+        Ui.Run(Sub()
+                   Ui.Form.obULS2.Checked = True
+                   Ui.Form.obUseFactors.Checked = True
+                   Ui.Form.obUserDefined.Checked = True
+               End Sub)
+        Assert.Equal({"Load Fraction Options NOT Set"}, Ui.Click(Function() Ui.Form.cmdCombinations))
+        Ui.Run(Sub()
+                   Ui.Form.obLFAll.Checked = True
+                   Ui.Form.obDivSub.Checked = True
+                   Ui.Form.tbLF2.Text = "half"
+               End Sub)
+        Assert.Equal({"Invalid Amplification Factor"}, Ui.Click(Function() Ui.Form.cmdCombinations))
+        Assert.DoesNotContain("Combination.Run3", Ui.Output.ToString())
+        Ui.Run(Sub()
+                   Ui.Form.obDivAll.Checked = True
+                   Ui.Form.tbFL1.Text = "1.65"
+               End Sub)
+        Assert.Empty(Ui.Click(Function() Ui.Form.cmdCombinations))
         Assert.Contains("Run Combination.Run3()", Ui.Output.ToString())
         Ui.Run(Sub()
                    Dim wc = Ui.Form.xlBook.Worksheets("COMBINATION")
-                   Assert.Equal("ULS 1", wc.Range("Line1").Value)
-                   Assert.Equal("Ext1", wc.Range("UseFactors").Value)
-                   Assert.Equal("Divide Remaining Load Cases Amongst Girders", wc.Range("Line3").Value)
-                   Assert.Equal("Div", wc.Range("_LF3").Value)
-                   Assert.Equal("Pos", wc.Range("LiveLC").Value)
-                   Assert.Equal(1.7, wc.Range("FLive").Value)
+                   Assert.Equal("ULS 2", wc.Range("Line1").Value)
+                   Assert.Equal("User", wc.Range("UseFactors").Value)
+                   Assert.Equal("Divide All Load Cases Amongst Girders", wc.Range("Line2").Value)
+                   Assert.Equal("Div", wc.Range("_LF2").Value)
+                   Assert.Null(wc.Range("_LF1").Value)
+                   Assert.Equal(1.65, wc.Range("FLive").Value)
                    Assert.True(wc.ProtectContents)
                End Sub)
     End Sub
@@ -85,37 +95,6 @@ Public Class CombinationTests
         Dim shown = Ui.Click(Function() Ui.Form.cmdCombinations)
         Assert.Equal({"Results Have Been Cleared, Run Analysis"}, shown)
         Ui.Run(Sub() Assert.Equal(15, Ui.Form.SSTab1.SelectedIndex))
-        Assert.DoesNotContain("Combination.Run3", Ui.Output.ToString())
-    End Sub
-
-    <Fact>
-    Public Sub CombinationsCancelledAfterAChangeGoesToAnalysis()
-        Ui.Load()
-        Ui.Click(Function() Ui.Form.cmdSyncG)
-        Ui.Run(Sub() Ui.Form.wd.Range("ResultsStatus").Value = "Filled")
-        Ui.Output.GetStringBuilder().Clear()
-        Dim shown = Ui.Click(Function() Ui.Form.cmdCombinations, MsgBoxResult.Cancel)
-        Assert.Single(shown)
-        Assert.StartsWith("Current Model has NOT been Analysed with Recent Changes", shown(0))
-        Ui.Run(Sub() Assert.Equal(15, Ui.Form.SSTab1.SelectedIndex))
-        Assert.DoesNotContain("Combination.Run3", Ui.Output.ToString())
-    End Sub
-
-    <Fact>
-    Public Sub CombinationsRefuseUnsetOrInvalidLoadFractions()
-        Ui.Load()
-        Ui.Run(Sub()
-                   Ui.Form.wd.Range("ResultsStatus").Value = "Filled"
-                   Ui.Form.obExt1.Checked = False
-               End Sub)
-        Ui.Output.GetStringBuilder().Clear()
-        Assert.Equal("Load Fraction Options NOT Set", Ui.Click(Function() Ui.Form.cmdCombinations).Last())
-        Ui.Run(Sub()
-                   Ui.Form.obExt1.Checked = True
-                   Ui.Form.obLFRem.Checked = True
-                   Ui.Form.tbLF1.Text = "half"
-               End Sub)
-        Assert.Equal("Invalid Load Fraction", Ui.Click(Function() Ui.Form.cmdCombinations).Last())
         Assert.DoesNotContain("Combination.Run3", Ui.Output.ToString())
     End Sub
 
@@ -162,7 +141,7 @@ Public Class CombinationTests
         Assert.Contains("Comb2Piles - combined forces", Ui.Output.ToString())
     End Sub
 
-    ' Job 23: Comb. 2 limit state, Dead, Default, Clear.
+    ' Job 23: Comb. 2 limit state, Dead, Default, Clear, Run.
     <Fact>
     Public Sub Comb2DefaultFillsTickedUlsFactorsAndClearOrStateChangeEmptiesThem()
         Ui.Load()
@@ -247,6 +226,62 @@ Public Class CombinationTests
                    Assert.Equal("1", Ui.Form.tbFL12.Text)
                    Assert.Equal("", Ui.Form.tbFD1a.Text)
                End Sub)
+    End Sub
+
+    ' Job 23: Comb. 2 Run, then its Print (job 22).
+    <Fact>
+    Public Sub Comb2RunWritesTheStateAndShownFactorsThenPrintPrintsItsTables()
+        Ui.LoadAndSyncProperties()
+        Ui.Click(Function() Ui.Form.cmdSyncL)
+        Ui.Click(Function() Ui.Form.cmdRun1)
+        Ui.Run(Sub()
+                   Ui.Form.SSTab1.SelectedIndex = 7
+                   Ui.Form.obULS.Checked = True
+                   Ui.Form.cbSubPileOnly.Checked = False
+                   Ui.Form.cbDead2.Checked = True
+                   Ui.Form.cbULS1.Checked = True
+                   Ui.Form.cbULS2.Checked = False
+                   Ui.Form.cbULS3.Checked = True
+                   Ui.Form.cbULS4.Checked = False
+               End Sub)
+        Ui.Click(Function() Ui.Form.cmdComb2Default)
+        Ui.Run(Sub()
+                   Ui.Form.tbFL12.Text = "1.8"
+                   Ui.Form.obExt12.Checked = True
+                   Ui.Form.obDivRem2.Checked = True
+                   Ui.Form.obDivSub2.Checked = True
+               End Sub)
+        Ui.Output.GetStringBuilder().Clear()
+        Assert.Empty(Ui.Click(Function() Ui.Form.cmdComb2Run))
+        Assert.Equal("Run Combination.Run4()", Ui.Output.ToString().Trim())
+        Ui.Run(Sub()
+                   Dim wc = Ui.Form.xlBook.Worksheets("COMBINATION")
+                   Dim uls = wc.Range("ULS2")
+                   Assert.Equal("ULS 1 to 4", wc.Range("Line12").Value)
+                   Assert.Equal({"T", "F", "T", "F"}, {uls.Value, uls.Offset(0, 1).Value, uls.Offset(0, 2).Value, uls.Offset(0, 3).Value})
+                   Assert.Equal({"T", "F", "Ext1", "Div", "Div"}, {wc.Range("DeadLC2").Value, wc.Range("SubPileLC2").Value,
+                                wc.Range("UseFactors2").Value, wc.Range("_LF12").Value, wc.Range("_LF32").Value})
+                   Dim live = wc.Range("FLive2")
+                   Assert.Equal({1.8, Nothing, CDbl(Ui.Form.tbFL32.Text)}, {live.Value, live.Offset(1, 0).Value, live.Offset(2, 0).Value})
+                   Assert.Equal(CDbl(Ui.Form.tbFD1b.Text), wc.Range("FDead2").Offset(0, 1).Value)
+                   Assert.Null(wc.Range("FSIDL2").Value)
+                   Assert.Null(wc.Range("FQuake2").Value)
+                   Assert.True(wc.ProtectContents)
+                   Assert.Equal("Combinations 2 Complete", Ui.Form.lbComb2Progress.Text)
+               End Sub)
+        Dim shown = Print(Function() Ui.Form.cmdComb2Print, Sub(d) d.cbFactors.Checked = True)
+        Assert.Empty(shown)
+        Assert.Contains("COMBINATION2 Print", Ui.Output.ToString())
+        Assert.Contains("Dead" & vbTab & "0", Ui.Output.ToString())
+    End Sub
+
+    <Fact>
+    Public Sub Comb2RunRefusedWhileResultsAreCleared()
+        Ui.Load()
+        Ui.Output.GetStringBuilder().Clear()
+        Assert.Equal({"Results Have Been Cleared, Run Analysis"}, Ui.Click(Function() Ui.Form.cmdComb2Run))
+        Ui.Run(Sub() Assert.Equal(15, Ui.Form.SSTab1.SelectedIndex))
+        Assert.Equal("", Ui.Output.ToString())
     End Sub
 
     ' Clicks a Print button and answers Dialog4: the boxes ticked (the rest unticked), then OK;

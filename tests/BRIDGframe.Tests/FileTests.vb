@@ -19,6 +19,18 @@ Public Class FileTests
     End Sub
 
     <Fact>
+    Public Sub EachLoadListsEachPileOnce()
+        Ui.Load()
+        Ui.Load()
+        Ui.Run(Sub()
+                   For Each list In {Ui.Form.cmbLAPname, Ui.Form.cmbRAPname, Ui.Form.cmbLPPname, Ui.Form.cmbRPPname}
+                       Assert.NotEmpty(list.Items)
+                       Assert.Equal(list.Items.Cast(Of Object)().Distinct().Count(), list.Items.Count)
+                   Next
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub LoadRefusesAFileThatIsNotAModel()
         Dim notModel = Path.Combine(Path.GetTempPath(), "notes.xls")
         File.WriteAllText(notModel, "shopping list" & vbLf)

@@ -6,9 +6,6 @@ Imports BRIDGframe
 ''' Geometry Synchronize (job 7), each driven through MainForm on the shipped model workbook.
 ''' </summary>
 Public Class GeometryFileTests
-    ' Each test loads the model with File > Load through Ui.Click, which shows the File tab first as
-    ' a user would (Ui.Load's PerformClick does nothing while another tab is shown).
-
     ' --- Job 4: Import an old-version workbook ---
 
     <Fact>
@@ -93,10 +90,13 @@ Public Class GeometryFileTests
             Assert.Equal("first", File.ReadAllText(Path.Combine(folder, "a.txt")))
             Assert.Equal("second", File.ReadAllText(Path.Combine(folder, "models", "b.txt")))
             Ui.Run(Sub()
-                       Assert.True(Ui.Form.ProgressBar1.Visible AndAlso Ui.Form.lbProgress.Visible)
                        Assert.Equal(2, Ui.Form.ProgressBar1.Maximum)
                        Assert.Equal(2, Ui.Form.ProgressBar1.Value)
+                       Assert.False(Ui.Form.ProgressBar1.Visible OrElse Ui.Form.lbProgress.Visible)
                    End Sub)
+            Dim shown = Ui.Raise(Ui.Form.cmdUnzip, "OnClick", Ui.Model)
+            Assert.StartsWith("Error Number (cmdUnzip)", Assert.Single(shown))
+            Ui.Run(Sub() Assert.False(Ui.Form.ProgressBar1.Visible OrElse Ui.Form.lbProgress.Visible))
         Finally
             Ui.Run(Sub() Module1.FilePath = saved)
         End Try
@@ -166,7 +166,10 @@ Public Class GeometryFileTests
             Ui.Click(Function() Ui.Form.cmdSyncL)
             ' 2 spans x 3 divisions x (16 + 23 / 2 + (80 - 9.4) + 4) steps x 2400 / 120000 (a 60 m
             ' bridge would give 9.9).
-            Ui.Run(Sub() Assert.Equal("Estimated Time Required for Analysis = 12.3minutes", Ui.Form.lbRunProgress.Text))
+            Ui.Run(Sub()
+                       Assert.Equal("Estimated Time Required for Analysis = 12.3minutes", Ui.Form.lbRunProgress.Text)
+                       Assert.Equal(1.0, Ui.Form.xlBook.Worksheets("DEFINE").Range("IncrVehicle").Value)
+                   End Sub)
         Finally
             Ui.Run(Sub() BRIDGframe.My.MySettings.Default.MySpeed = speed)
         End Try

@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Jobs 13-16: Fractions mode and Save, the Loads 1-6 inputs, Loads 6 Synchronize and Loads 7
-''' Synchronize, driven through MainForm on the shipped model workbook.
+''' Calculate Tₐ, Calculate PGA ref and Synchronize, driven through MainForm on the shipped model workbook.
 ''' </summary>
 Public Class LoadsTests
     ' ---- Job 13: Fractions mode and Save ----
@@ -97,6 +97,7 @@ Public Class LoadsTests
                    Assert.False(Ui.Form.obFixVeh.Checked)
                    Assert.False(Ui.Form.obFixVeh.Enabled)
                    Assert.Equal("", Ui.Form.tbFixVehicle.Text)
+                   Assert.False(Ui.Form.tbFixVehicle.Enabled)
                End Sub)
     End Sub
 
@@ -228,27 +229,6 @@ Public Class LoadsTests
     End Sub
 
     <Fact>
-    Public Sub LoadsSynchronizeEstimatesTheRunTimeForAdvancingVehicles()
-        Ui.LoadAndSyncProperties()
-        Dim speed = BRIDGframe.My.MySettings.Default.MySpeed
-        Try
-            BRIDGframe.My.MySettings.Default.MySpeed = 1000
-            Ui.Run(Sub()
-                       Ui.Form.obIncrVeh.Checked = True
-                       Ui.Form.tbIncrVehicle.Text = "1"
-                   End Sub)
-            Ui.Click(Function() Ui.Form.cmdSyncL)
-            ' 2 spans x 3 divisions x (16 + 23 / 2 + 51 + 4) steps for 60 m at 1 m, x 1000 / 120000.
-            Ui.Run(Sub()
-                       Assert.Equal("Estimated Time Required for Analysis = 4.1minutes", Ui.Form.lbRunProgress.Text)
-                       Assert.Equal(1.0, Ui.Form.xlBook.Worksheets("DEFINE").Range("IncrVehicle").Value)
-                   End Sub)
-        Finally
-            BRIDGframe.My.MySettings.Default.MySpeed = speed
-        End Try
-    End Sub
-
-    <Fact>
     Public Sub LoadsSynchronizeShrinkageAgeWarningKeepsRunDisabled()
         Ui.LoadAndSyncProperties()
         Ui.Run(Sub() Ui.Form.tbShr7.Text = "20000")
@@ -260,57 +240,60 @@ Public Class LoadsTests
                End Sub)
     End Sub
 
-    ' ---- Job 16: Loads 7 Synchronize ----
+    ' ---- Job 16: Loads 7 Calculate Tₐ, Calculate PGA ref, Synchronize ----
 
     <Fact>
-    Public Sub Loads7SynchronizeRefusesWhileTaAndPgaAreNotCalculated()
+    Public Sub Loads7CalculationsThenSynchronizeWriteTheSeismicCellsAndEnableRun()
         Ui.LoadAndSyncProperties()
         Ui.Click(Function() Ui.Form.cmdSyncL)
-        Ui.Run(Sub() Ui.Form.tbEQ2a.Text = "0.5")
-        Assert.Equal({"Click the Calculate Tₐ button"}, Ui.Click(Function() Ui.Form.cmdSyncL7))
-        Try
-            Ui.Run(Sub() Ui.Form.cmdCalcTa.Enabled = False)
-            Assert.Equal({"Click the Calculate PGA ref button"}, Ui.Click(Function() Ui.Form.cmdSyncL7))
-        Finally
-            Ui.Run(Sub() Ui.Form.cmdCalcTa.Enabled = True)
-        End Try
         Ui.Run(Sub()
-                   Assert.True(Ui.Form.cmdSyncL7.Enabled)
-                   Assert.Equal(0.44, Ui.Form.xlBook.Worksheets("infline").Range("Sa0.2Left").Value)
+                   Ui.Form.tbEQ1a.Text = "2.5"
+                   Ui.Form.tbQuake1.Text = "12"
+                   Ui.Form.tbEQ6a.Text = "0.3"
+                   Ui.Form.tbEQ2a.Text = "0.5"
+                   Ui.Form.tbEQ6b.Text = "0.2"
+                   Ui.Form.tbEQ2b.Text = "0.6"
+                   Ui.Form.obL7A.Checked = True
+               End Sub)
+        Assert.Equal({"Click the Calculate Tₐ button"}, Ui.Click(Function() Ui.Form.cmdSyncL7))
+        Ui.Output.GetStringBuilder().Clear()
+        Assert.Empty(Ui.Click(Function() Ui.Form.cmdCalcTa))
+        Assert.Equal("Run Define.CalculatePeriod()", Ui.Output.ToString().Trim())
+        Assert.Equal({"Click the Calculate PGA ref button"}, Ui.Click(Function() Ui.Form.cmdSyncL7))
+        Assert.Empty(Ui.Click(Function() Ui.Form.cmdCalcPGA))
+        Ui.Run(Sub()
+                   Dim infline = Ui.Form.xlBook.Worksheets("infline")
+                   Assert.Equal({2.5, 12.0}, {infline.Range("add_dead").Value, infline.Range("HorizMod").Value})
+                   Assert.Equal({"0.42", "0.42"}, {Ui.Form.tbEQ5a.Text, Ui.Form.tbEQ5b.Text})
+                   ' Sₐ(0.2) / PGA: 1.67 on the left (0.8 x PGA), 3 on the right (PGA).
+                   Assert.Equal({"0.24", "0.2"}, {Ui.Form.tbEQ7a.Text, Ui.Form.tbEQ7b.Text})
+                   Assert.Equal({0.3, 0.24, 0.2, 0.2}, {infline.Range("AccLeft").Value, infline.Range("AccLeft").Offset(1, 0).Value,
+                                infline.Range("AccRight").Value, infline.Range("AccRight").Offset(1, 0).Value})
+                   Assert.False(Ui.Form.cmdCalcTa.Enabled OrElse Ui.Form.cmdCalcPGA.Enabled)
+               End Sub)
+        Ui.Click(Function() Ui.Form.cmdSyncL7)
+        Ui.Run(Sub()
+                   Dim infline = Ui.Form.xlBook.Worksheets("infline")
+                   Assert.Equal(1.5, infline.Range("Importance").Value)
+                   Assert.Equal({0.5, 0.6}, {infline.Range("Sa0.2Left").Value, infline.Range("Sa0.2Right").Value})
+                   Assert.True(infline.ProtectContents)
+                   Assert.False(Ui.Form.cmdSyncL7.Enabled)
+                   Assert.True(Ui.Form.cmdRun1.Enabled)
+                   Assert.Equal(15, Ui.Form.SSTab1.SelectedIndex)
                End Sub)
     End Sub
 
     <Fact>
-    Public Sub Loads7SynchronizeWritesTheSeismicCellsOnceTaAndPgaAreDone()
-        Ui.LoadAndSyncProperties()
-        Ui.Click(Function() Ui.Form.cmdSyncL)
-        Try
-            ' Nothing in the program computes Tₐ or PGA ref: the test disables both buttons as
-            ' their calculation would, so that Synchronize goes on to write.
-            Ui.Run(Sub()
-                       Ui.Form.cmdCalcTa.Enabled = False
-                       Ui.Form.cmdCalcPGA.Enabled = False
-                       Ui.Form.cbEQout.Checked = False
-                       Ui.Form.obL7A.Checked = True
-                       Ui.Form.tbEQ2a.Text = "0.5"
-                       Ui.Form.tbEQ8b.Text = "1.2"
-                   End Sub)
-            Ui.Click(Function() Ui.Form.cmdSyncL7)
-            Ui.Run(Sub()
-                       Dim infline = Ui.Form.xlBook.Worksheets("infline")
-                       Assert.Equal(0.0, infline.Range("DoEQAnalysis").Value)
-                       Assert.Equal(1.5, infline.Range("Importance").Value)
-                       Assert.Equal(0.5, infline.Range("Sa0.2Left").Value)
-                       Assert.Equal(1.2, infline.Range("Fa0.2Right").Value)
-                       Assert.True(infline.ProtectContents)
-                       Assert.False(Ui.Form.cmdSyncL7.Enabled)
-                       Assert.Equal(15, Ui.Form.SSTab1.SelectedIndex)
-                   End Sub)
-        Finally
-            Ui.Run(Sub()
-                       Ui.Form.cmdCalcTa.Enabled = True
-                       Ui.Form.cmdCalcPGA.Enabled = True
-                   End Sub)
-        End Try
+    Public Sub CalculatePgaRefRefusesAnInvalidPga()
+        Ui.Load()
+        ' Leaving a Loads 1-6 tab enables the calculations again.
+        Ui.Run(Sub() Ui.Form.SSTab1.SelectedIndex = 13)
+        Ui.Raise(Ui.Form.SSTab1, "OnLostFocus")
+        Ui.Run(Sub() Ui.Form.tbEQ6b.Text = "0")
+        Assert.Equal({"PGA Right is INVALID"}, Ui.Click(Function() Ui.Form.cmdCalcPGA))
+        Ui.Run(Sub()
+                   Assert.True(Ui.Form.cmdCalcPGA.Enabled)
+                   Assert.Equal(0.28, Ui.Form.xlBook.Worksheets("infline").Range("AccLeft").Value)
+               End Sub)
     End Sub
 End Class

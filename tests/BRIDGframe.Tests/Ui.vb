@@ -19,8 +19,8 @@ Friend Module Ui
     ''' <summary>What the Excel stand-in writes (macro runs and printed pages).</summary>
     Public ReadOnly Output As New StringWriter
     Public ReadOnly Model As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "BRIDGftec.xls")
-    ''' <summary>What the user saw once the program had started.</summary>
-    Public StartTab As Integer, SplashShown As Boolean
+    ''' <summary>What the user saw: the splash while the program started, then the window.</summary>
+    Public SplashShown As Boolean, SplashOpen As Boolean, StartTab As Integer, StartRun2 As Boolean
     Private WithEvents Answerer As System.Windows.Forms.Timer
 
     Public Sub Start()
@@ -32,7 +32,8 @@ Friend Module Ui
         t.Start()
         AddHandler AppDomain.CurrentDomain.DomainUnload, Sub() Form.Invoke(CType(AddressOf Application.ExitThread, MethodInvoker))
         Do
-            Thread.Sleep(50)
+            Thread.Sleep(10)
+            SplashShown = SplashShown OrElse SplashVisible()
             Form = Application.OpenForms.OfType(Of MainForm)().FirstOrDefault()
         Loop Until Form IsNot Nothing AndAlso Form.IsHandleCreated
         ' Form1_Load closes the splash: give it ten seconds.
@@ -42,14 +43,20 @@ Friend Module Ui
         Next
         Run(Sub()
                 StartTab = Form.SSTab1.SelectedIndex
-                SplashShown = SplashVisible()
+                StartRun2 = Form.cmdRun2.Enabled
+                SplashOpen = SplashVisible()
                 Answerer = New System.Windows.Forms.Timer With {.Interval = 50}
                 Answerer.Start()
             End Sub)
     End Sub
 
+    ''' <summary>Also read from the test's thread while the program's thread opens and closes forms.</summary>
     Private Function SplashVisible() As Boolean
-        Return Application.OpenForms.OfType(Of SplashScreen)().Any(Function(f) f.Visible)
+        Try
+            Return Application.OpenForms.OfType(Of SplashScreen)().Any(Function(f) f.Visible)
+        Catch ex As InvalidOperationException
+            Return False
+        End Try
     End Function
 
     ''' <summary>Runs the action on the program's thread and rethrows what it throws.</summary>
@@ -78,7 +85,11 @@ Friend Module Ui
         Click(Function() Form.cmdSyncG)
         Raise(Form.tbML11, "OnClick", New Action(Of Form)(Sub(d) d.DialogResult = DialogResult.Yes))
         Click(Function() Form.cmdSyncP1)
+        ' After Load answered Yes only leaving the tab strip enables Properties 2 Synchronize: the
+        ' user's click into the tab makes the strip lose the focus first.
+        Raise(Form.SSTab1, "OnLostFocus")
         Click(Function() Form.cmdSyncP2)
+        Run(Sub() Assert.Equal(5, Form.SSTab1.SelectedIndex))
         Click(Function() Form.cmdSyncP3)
     End Sub
 
