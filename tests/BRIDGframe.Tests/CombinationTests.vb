@@ -262,7 +262,7 @@ Public Class CombinationTests
                    Assert.Equal({"T", "F", "Ext1", "Div", "Div"}, {wc.Range("DeadLC2").Value, wc.Range("SubPileLC2").Value,
                                 wc.Range("UseFactors2").Value, wc.Range("_LF12").Value, wc.Range("_LF32").Value})
                    Dim live = wc.Range("FLive2")
-                   Assert.Equal({1.8, Nothing, CDbl(Ui.Form.tbFL32.Text)}, {live.Value, live.Offset(1, 0).Value, live.Offset(2, 0).Value})
+                   Assert.Equal(New Object() {1.8, Nothing, CDbl(Ui.Form.tbFL32.Text)}, {live.Value, live.Offset(1, 0).Value, live.Offset(2, 0).Value})
                    Assert.Equal(CDbl(Ui.Form.tbFD1b.Text), wc.Range("FDead2").Offset(0, 1).Value)
                    Assert.Null(wc.Range("FSIDL2").Value)
                    Assert.Null(wc.Range("FQuake2").Value)
