@@ -13,7 +13,6 @@ Partial Friend Class MainForm
     Private Sub cmdCombinations_Click(sender As Object, e As EventArgs) Handles cmdCombinations.Click
 
         Dim A, B, C, Msg, Girder As String
-        Dim MsgResult As Integer
 
         Msg = ""
         ' Any failure from here on jumps to Skip, which shows the form again and re-protects
@@ -23,24 +22,7 @@ Partial Friend Class MainForm
 
         ' If no workbook is loaded, wd is Nothing and this raises error 91, which Skip reports as
         ' the model spreadsheet not being loaded.
-        If wd.Range("ResultsStatus").Value <> "Filled" Then
-            Msg = "Results Have Been Cleared, Run Analysis"
-            MsgBox(Msg, MsgBoxStyle.Critical, "BRIDGframe")
-            SSTab1.SelectTab(15)
-            Exit Sub
-        End If
-
-        If ModelChanged Then
-            Msg = "Current Model has NOT been Analysed with Recent Changes"
-            Msg = Msg & vbCr & "Press OK to Continue with Old Results, Press Cancel to Analyse"
-            MsgResult = MsgBox(Msg, MsgBoxStyle.OkCancel, "BRIDGframe")
-            ' A result of 2 is Cancel; only Cancel stops here, while OK goes on with the old
-            ' results.
-            If MsgResult = 2 Then
-                SSTab1.SelectTab(15)
-                Exit Sub
-            End If
-        End If
+        If Not CombinationResultsReady() Then Exit Sub
 
         ' Msg is reset so that only the validation messages below reach the check before writing.
         Msg = ""
@@ -309,5 +291,31 @@ Skip:
                 MsgBox(Msg, MsgBoxStyle.Exclamation, "BRIDGframe")
         End Select
     End Sub
+
+    ''' <summary>
+    ''' The guards of Comb. 1 and Comb. 2 Run: the results must be filled, and after a change the
+    ''' user goes on with the old results (OK) or goes to analyse (Cancel). False opens the
+    ''' Analysis tab. With no workbook loaded wd is Nothing, and the caller's handler gets error 91.
+    ''' </summary>
+    Private Function CombinationResultsReady() As Boolean
+        Dim Msg As String
+
+        If wd.Range("ResultsStatus").Value <> "Filled" Then
+            MsgBox("Results Have Been Cleared, Run Analysis", MsgBoxStyle.Critical, "BRIDGframe")
+            SSTab1.SelectTab(15)
+            Return False
+        End If
+
+        If ModelChanged Then
+            Msg = "Current Model has NOT been Analysed with Recent Changes"
+            Msg = Msg & vbCr & "Press OK to Continue with Old Results, Press Cancel to Analyse"
+            ' Only Cancel stops here, while OK goes on with the old results.
+            If MsgBox(Msg, MsgBoxStyle.OkCancel, "BRIDGframe") = MsgBoxResult.Cancel Then
+                SSTab1.SelectTab(15)
+                Return False
+            End If
+        End If
+        Return True
+    End Function
 
 End Class

@@ -153,22 +153,8 @@ ErrorHandler:
         On Error GoTo Skip
 
         ' With no workbook loaded wd is Nothing, and error 91 goes to Skip.
-        If wd.Range("ResultsStatus").Value <> "Filled" Then
-            MsgBox("Results Have Been Cleared, Run Analysis", MsgBoxStyle.Critical, "BRIDGframe")
-            SSTab1.SelectTab(15)
-            Exit Sub
-        End If
+        If Not CombinationResultsReady() Then Exit Sub
 
-        If ModelChanged Then
-            Msg = "Current Model has NOT been Analysed with Recent Changes"
-            Msg = Msg & vbCr & "Press OK to Continue with Old Results, Press Cancel to Analyse"
-            If MsgBox(Msg, MsgBoxStyle.OkCancel, "BRIDGframe") = MsgBoxResult.Cancel Then
-                SSTab1.SelectTab(15)
-                Exit Sub
-            End If
-        End If
-
-        Msg = ""
         If obUseFactors2.Checked Then
             If obExt12.Checked = False And obExt22.Checked = False And obInt12.Checked = False And obInt22.Checked = False Then Msg = "Load Fraction Options NOT Set"
             If obLFRem2.Checked = False And obDivRem2.Checked = False Then Msg = "Load Fraction Options NOT Set"
