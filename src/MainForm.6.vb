@@ -239,7 +239,7 @@ Partial Friend Class MainForm
         tbQuake1b.Text = wi.Range("HorizModR").Value
         tbQuake4.Text = wi.Range("Importance").Offset(2, 0).Value
         ' Exactly 1.5 selects obL7A. Any other value selects obL7B.
-        If wi.Range("Importance").Offset(2, 0).Value = 1.5 Then
+        If wi.Range("Importance").Value = 1.5 Then
             obL7A.Checked = True
             obL7B.Checked = False
         Else

@@ -296,4 +296,15 @@ Public Class LoadsTests
                    Assert.Equal(0.28, Ui.Form.xlBook.Worksheets("infline").Range("AccLeft").Value)
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub LoadChoosesTheImportanceFactorFromTheImportanceCell()
+        Dim majorRoute = IO.Path.Combine(IO.Path.GetTempPath(), "major-route.xls")
+        Dim shipped = "B28" & vbTab & "Importance" & vbTab & "1" & vbLf
+        IO.File.WriteAllText(majorRoute, IO.File.ReadAllText(Ui.Model).Replace(shipped, shipped.Replace("1" & vbLf, "1.5" & vbLf)))
+        Ui.Load(majorRoute)
+        Ui.Run(Sub() Assert.True(Ui.Form.obL7A.Checked AndAlso Not Ui.Form.obL7B.Checked))
+        Ui.Load()
+        Ui.Run(Sub() Assert.True(Ui.Form.obL7B.Checked AndAlso Not Ui.Form.obL7A.Checked))
+    End Sub
 End Class
