@@ -255,7 +255,9 @@ Partial Friend Class MainForm
             cbEQout.Checked = False
             gbEarthquake.Enabled = False
         End If
-        ' L/R Surcharge
+        ' Additional dead loads of spans 1 to 3
+        tbEQ1a.Text = wi.Range("add_dead").Value
+        tbEQ1b.Text = wi.Range("add_dead").Offset(0, 1).Value
         tbEQ1c.Text = wi.Range("add_dead").Offset(0, 2).Value
         ' Left-side values are read down the column from Sa0.2Left, at row offsets 0 to 2. The
         ' right side mirrors this from Sa0.2Right.

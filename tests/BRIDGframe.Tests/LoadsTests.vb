@@ -298,12 +298,17 @@ Public Class LoadsTests
     End Sub
 
     <Fact>
-    Public Sub LoadChoosesTheImportanceFactorFromTheImportanceCell()
+    Public Sub LoadReadsTheImportanceFactorAndTheDeadLoadsOfSpans1And2()
         Dim majorRoute = IO.Path.Combine(IO.Path.GetTempPath(), "major-route.xls")
         Dim shipped = "B28" & vbTab & "Importance" & vbTab & "1" & vbLf
-        IO.File.WriteAllText(majorRoute, IO.File.ReadAllText(Ui.Model).Replace(shipped, shipped.Replace("1" & vbLf, "1.5" & vbLf)))
+        Dim deadLoads = "B25" & vbTab & "add_dead" & vbTab & "{0}" & vbLf & "C25" & vbTab & vbTab & "{1}" & vbLf
+        IO.File.WriteAllText(majorRoute, IO.File.ReadAllText(Ui.Model).Replace(shipped, shipped.Replace("1" & vbLf, "1.5" & vbLf)) _
+                             .Replace(String.Format(deadLoads, 0, 0), String.Format(deadLoads, 12, 14)))
         Ui.Load(majorRoute)
-        Ui.Run(Sub() Assert.True(Ui.Form.obL7A.Checked AndAlso Not Ui.Form.obL7B.Checked))
+        Ui.Run(Sub()
+                   Assert.True(Ui.Form.obL7A.Checked AndAlso Not Ui.Form.obL7B.Checked)
+                   Assert.Equal({"12", "14"}, {Ui.Form.tbEQ1a.Text, Ui.Form.tbEQ1b.Text})
+               End Sub)
         Ui.Load()
         Ui.Run(Sub() Assert.True(Ui.Form.obL7B.Checked AndAlso Not Ui.Form.obL7A.Checked))
     End Sub
