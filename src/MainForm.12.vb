@@ -158,7 +158,7 @@ DoAnother:
         ' Positions are rounded down to six decimals. With DivSuper = 3, ii = 1 gives 333333, so
         ' progress is 0.333333, and ii = 6 gives exactly 2. The loop ends only when progress
         ' equals NmbrSpans exactly, which happens at ii = NmbrSpans * DivSuper.
-        locScaled = Int(ii * 1000000 / DivSuper)
+        locScaled = Int(CLng(ii) * 1000000 / DivSuper)
         progress = locScaled / 1000000
 
         wd.Range("progressSuper").Value = progress
@@ -232,6 +232,8 @@ L4:
         wi.Protect("PLACEHOLDER_SHEET_PASSWORD")
         wd.Protect("PLACEHOLDER_SHEET_PASSWORD")
         ws.Protect("PLACEHOLDER_SHEET_PASSWORD")
+        wm.Protect("PLACEHOLDER_SHEET_PASSWORD")
+        Me.Show()
 
         Select Case Err.Number 'Trap CANCEL Transpose
             Case 18 '.Worksheets("VEHDATA").Unprotect
