@@ -61,6 +61,7 @@ err_:
         wi.Protect("SHEET_PASSWORD_PLACEHOLDER")
         ws.Protect("SHEET_PASSWORD_PLACEHOLDER")
         wd.Protect("SHEET_PASSWORD_PLACEHOLDER")
+        wt.Protect("SHEET_PASSWORD_PLACEHOLDER")
         Dim errx As Integer
         Dim errstr As String
         errx = Err.Number
