@@ -10,6 +10,7 @@ Partial Friend Class MainForm
 		
 		'Define all Variables
         Dim myError As String
+        Dim firstError As String = ""
         Dim myMessage As String
         Dim Errors As Boolean
 		Dim LenSpan1, LenSpan2, LenSpan3, LenSpanT As Single
@@ -80,7 +81,7 @@ Partial Friend Class MainForm
         ' Val returns 0 for empty text or text without a leading number, so a blank box fails
         ' here. Failures are recorded and the method continues, and the typed value is still
         ' written to the sheet.
-        If Val(tbSpanLen_0.Text) * 1 <= 0 Then Errors = SynchGError(myError)
+        If Val(tbSpanLen_0.Text) * 1 <= 0 Then Errors = SynchGErrorFirst(myError, firstError)
         ' The value is written as text with three decimals. For example, "12.5" becomes "12.500",
         ' and "abc" becomes "0.000".
         wd.Range("LenSpan1").Value = Format(Val(tbSpanLen_0.Text), "####0.000")
@@ -96,14 +97,14 @@ Partial Friend Class MainForm
             nspty = 3
             'Checks
             myError = "Length of Span 2 is INVALID"
-            If Val(tbSpanLen_1.Text) * 1 <= 0 Then Errors = SynchGError(myError)
+            If Val(tbSpanLen_1.Text) * 1 <= 0 Then Errors = SynchGErrorFirst(myError, firstError)
             wd.Range("LenSpan2").Value = Format(Val(tbSpanLen_1.Text), "####0.000")
             If (tbSpanLen_1.Text <> "") Then
                 LenSpan2 = tbSpanLen_1.Text
             End If
 
             myError = "Length of Span 3 is INVALID"
-            If Val(tbSpanLen_2.Text) * 1 <= 0 Then Errors = SynchGError(myError)
+            If Val(tbSpanLen_2.Text) * 1 <= 0 Then Errors = SynchGErrorFirst(myError, firstError)
             wd.Range("LenSpan3").Value = Format(Val(tbSpanLen_2.Text), "####0.000")
             If (tbSpanLen_2.Text <> "") Then
                 LenSpan3 = tbSpanLen_2.Text
@@ -116,7 +117,7 @@ Partial Friend Class MainForm
                 nspty = 2
                 'Checks
                 myError = "Length of Span 2 is INVALID"
-                If Val(tbSpanLen_1.Text) * 1 <= 0 Then Errors = SynchGError(myError)
+                If Val(tbSpanLen_1.Text) * 1 <= 0 Then Errors = SynchGErrorFirst(myError, firstError)
                 wd.Range("LenSpan2").Value = Format(Val(tbSpanLen_1.Text), "####0.000")
                 If (tbSpanLen_1.Text <> "") Then
                     LenSpan2 = tbSpanLen_1.Text
@@ -141,14 +142,16 @@ Partial Friend Class MainForm
         wsf.Range("S3B").Value = "" 'ws-f1!S3B
         wsf.Range("S3C").Value = "" 'ws-f1!S3C
 
-        ' Fraction cells of spans beyond the span count are blanked, and their bridge type is
-        ' marked "*". A two-span bridge clears span 3; a single span clears spans 2 and 3.
+        ' Fraction cells of spans beyond the span count are blanked, their bridge type is marked
+        ' "*" and their BType entry is emptied. A two-span bridge clears span 3; a single span
+        ' clears spans 2 and 3.
         If (nspty = 2) Or (nspty = 1) Then
             wf.Range("S3F1").Value = "" 'FRACTIONS!S3F1
             wf.Range("S3F2").Value = "" 'FRACTIONS!S3F2
             wf.Range("S3F3").Value = "" 'FRACTIONS!S3F3
             wf.Range("S3F4").Value = "" 'FRACTIONS!S3F4
             wd.Range("BType3").Value = "*" 'define!BType3
+            BType(2) = ""
         End If
         'for single span bridge only
         If (nspty = 1) Then
@@ -157,6 +160,7 @@ Partial Friend Class MainForm
             wf.Range("S2F3").Value = "" 'FRACTIONS!S2F3
             wf.Range("S2F4").Value = "" 'FRACTIONS!S2F4
             wd.Range("BType2").Value = "*" 'define!BType2
+            BType(1) = ""
         End If
         ' FRACTIONS is re-protected here because nothing below writes to it.
         wf.Protect("YOUR_SHEET_PASSWORD")
@@ -189,7 +193,7 @@ Partial Friend Class MainForm
                             ws.Range("D3").Value = "5"
                         Else
                             myError = "Span Type for Span 1 is NOT Set"
-                            Errors = SynchGError(myError)
+                            Errors = SynchGErrorFirst(myError, firstError)
                         End If 'S1C3
                     End If 'S1C2
                 End If 'S1C1
@@ -214,7 +218,7 @@ Partial Friend Class MainForm
                     wd.Range("BType1").Value = "C"
                 Else
                     myError = "Bridge Type for Span 1 is NOT Set"
-                    Errors = SynchGError(myError)
+                    Errors = SynchGErrorFirst(myError, firstError)
                 End If 'OB1TypeC
             End If 'OB1TypeB
         End If 'OB1TypeA 
@@ -241,7 +245,7 @@ Partial Friend Class MainForm
                                 ws.Range("D4").Value = "5"
                             Else
                                 myError = "Span Type for Span 2 is NOT Set"
-                                Errors = SynchGError(myError)
+                                Errors = SynchGErrorFirst(myError, firstError)
                             End If 'S2C3
                         End If 'S2C2
                     End If 'S2C1
@@ -264,7 +268,7 @@ Partial Friend Class MainForm
                         wd.Range("BType2").Value = "C"
                     Else
                         myError = "Bridge Type for Span 2 is NOT Set"
-                        Errors = SynchGError(myError)
+                        Errors = SynchGErrorFirst(myError, firstError)
                     End If 'OB2TypeC
                 End If 'OB2TypeB
             End If 'OB2TypeA
@@ -300,7 +304,7 @@ Partial Friend Class MainForm
                                 ws.Range("D5").Value = "5"
                             Else
                                 myError = "Span Type for Span 3 is NOT Set"
-                                Errors = SynchGError(myError)
+                                Errors = SynchGErrorFirst(myError, firstError)
                             End If 'S3C3
                         End If 'S3C2
                     End If 'S3C1
@@ -323,51 +327,53 @@ Partial Friend Class MainForm
                         wd.Range("BType3").Value = "C"
                     Else
                         myError = "Bridge Type for Span 3 is NOT Set"
-                        Errors = SynchGError(myError)
+                        Errors = SynchGErrorFirst(myError, firstError)
                     End If 'OB3TypeC
                 End If 'OB3TypeB
             End If 'OB3TypeA
-            ' This test runs only for three spans. If all three spans are A or B, the division
-            ' options are disabled. If A or B is mixed with C, Combinations 1 & 2 are disabled and
-            ' the user is warned. If no span is A or B, one division option per set is enabled,
-            ' depending on whether factors are used.
-            If (BType(0) = "A") Or (BType(1) = "A") Or (BType(2) = "A") Or (BType(0) = "B") Or (BType(1) = "B") Or (BType(2) = "B") Then
-                cmdCombinations.Enabled = True
-                cmdComb2Run.Enabled = True
-                If (NmbrSpans = 1) Then
-                    obDivRem.Enabled = False
-                    obDivAll.Enabled = False
-                    obDivRem2.Enabled = False
-                    obDivAll2.Enabled = False
-                ElseIf (NmbrSpans = 2) And ((BType(0) = "A") Or (BType(0) = "B")) And ((BType(1) = "A") Or (BType(1) = "B")) Then
-                    obDivRem.Enabled = False
-                    obDivAll.Enabled = False
-                    obDivRem2.Enabled = False
-                    obDivAll2.Enabled = False
-                ElseIf (NmbrSpans = 3) And ((BType(0) = "A") Or (BType(0) = "B")) And ((BType(1) = "A") Or (BType(1) = "B")) And ((BType(2) = "A") Or (BType(2) = "B")) Then
-                    obDivRem.Enabled = False
-                    obDivAll.Enabled = False
-                    obDivRem2.Enabled = False
-                    obDivAll2.Enabled = False
-                Else
-                    cmdCombinations.Enabled = False
-                    cmdComb2Run.Enabled = False
-                    myMessage = "Design Includes Mixed Bridge Types"
-                    myMessage = myMessage & vbCr & "Combinations 1 & 2 Disabled"
-                    MsgBox(myMessage, MsgBoxStyle.Exclamation, "BRIDGframe")
-                End If
+        End If
+        ' This test runs for every span count. Combinations 1 & 2 are enabled unless A or B is
+        ' mixed with C, which disables them and warns the user. If every span in use is A or B,
+        ' the division options are disabled. If no span is A or B, one division option per set is
+        ' enabled, depending on whether factors are used.
+        cmdCombinations.Enabled = True
+        cmdComb2Run.Enabled = True
+        If (BType(0) = "A") Or (BType(1) = "A") Or (BType(2) = "A") Or (BType(0) = "B") Or (BType(1) = "B") Or (BType(2) = "B") Then
+            If (NmbrSpans = 1) Then
+                obDivRem.Enabled = False
+                obDivAll.Enabled = False
+                obDivRem2.Enabled = False
+                obDivAll2.Enabled = False
+            ElseIf (NmbrSpans = 2) And ((BType(0) = "A") Or (BType(0) = "B")) And ((BType(1) = "A") Or (BType(1) = "B")) Then
+                obDivRem.Enabled = False
+                obDivAll.Enabled = False
+                obDivRem2.Enabled = False
+                obDivAll2.Enabled = False
+            ElseIf (NmbrSpans = 3) And ((BType(0) = "A") Or (BType(0) = "B")) And ((BType(1) = "A") Or (BType(1) = "B")) And ((BType(2) = "A") Or (BType(2) = "B")) Then
+                obDivRem.Enabled = False
+                obDivAll.Enabled = False
+                obDivRem2.Enabled = False
+                obDivAll2.Enabled = False
             Else
-                If obUseFactors.Checked = True Then
-                    obDivRem.Enabled = True
-                Else
-                    obDivAll.Enabled = True
-                End If
-                If obUseFactors2.Checked = True Then
-                    obDivRem2.Enabled = True
-                Else
-                    obDivAll2.Enabled = True
-                End If
+                cmdCombinations.Enabled = False
+                cmdComb2Run.Enabled = False
+                myMessage = "Design Includes Mixed Bridge Types"
+                myMessage = myMessage & vbCr & "Combinations 1 & 2 Disabled"
+                MsgBox(myMessage, MsgBoxStyle.Exclamation, "BRIDGframe")
             End If
+        Else
+            If obUseFactors.Checked = True Then
+                obDivRem.Enabled = True
+            Else
+                obDivAll.Enabled = True
+            End If
+            If obUseFactors2.Checked = True Then
+                obDivRem2.Enabled = True
+            Else
+                obDivAll2.Enabled = True
+            End If
+        End If
+        If nspty = 3 Then
             If obGirderRPC.Checked Then
                 ws.Range("OverRPier").Value = ""
             Else
@@ -382,15 +388,15 @@ Partial Friend Class MainForm
         If obAbutIntL.Checked Then
             ws.Range("AbutIntLeft").Value = 1
             myError = "Length of Left Abutment is INVALID"
-            If Val(tbAbutIntLH.Text) * 1 <= 0 Then Errors = SynchGError(myError)
+            If Val(tbAbutIntLH.Text) * 1 <= 0 Then Errors = SynchGErrorFirst(myError, firstError)
             wd.Range("LenAbutLeft").Value = tbAbutIntLH.Text
             myError = "Length of Left Abutment Piles is INVALID"
-            If Val(tbAbutPilesLH.Text) * 1 <= 0 Then Errors = SynchGError(myError)
+            If Val(tbAbutPilesLH.Text) * 1 <= 0 Then Errors = SynchGErrorFirst(myError, firstError)
             wd.Range("LAPilesL").Value = tbAbutPilesLH.Text
         Else
             If obAbutRigidL.Checked Then
                 myError = "Length of Left Abutment is INVALID"
-                If Val(tbAbutRigidLH.Text) * 1 <= 0 Then Errors = SynchGError(myError)
+                If Val(tbAbutRigidLH.Text) * 1 <= 0 Then Errors = SynchGErrorFirst(myError, firstError)
                 wd.Range("LenAbutLeft").Value = tbAbutRigidLH.Text
                 ws.Range("AbutRigidLeft").Value = 1
             Else
@@ -404,7 +410,7 @@ Partial Friend Class MainForm
                     End If
                 Else
                     myError = "Incomplete Definition of Left Abutment"
-                    Errors = SynchGError(myError)
+                    Errors = SynchGErrorFirst(myError, firstError)
                 End If 'ABUT NON L
             End If 'ABUT RIG L
         End If 'ABUT INT L
@@ -413,16 +419,16 @@ Partial Friend Class MainForm
         If obAbutIntR.Checked Then
             ws.Range("AbutIntRight").Value = 1
             myError = "Length of Right Abutment is INVALID"
-            If Val(tbAbutIntRH.Text) * 1 <= 0 Then Errors = SynchGError(myError)
+            If Val(tbAbutIntRH.Text) * 1 <= 0 Then Errors = SynchGErrorFirst(myError, firstError)
             wd.Range("LenAbutRight").Value = tbAbutIntRH.Text
 
             myError = "Length of Right Abutment Piles is INVALID"
-            If Val(tbAbutPilesRH.Text) * 1 <= 0 Then Errors = SynchGError(myError)
+            If Val(tbAbutPilesRH.Text) * 1 <= 0 Then Errors = SynchGErrorFirst(myError, firstError)
             wd.Range("RAPilesL").Value = tbAbutPilesRH.Text
         Else
             If obAbutRigidR.Checked Then
                 myError = "Length of Right Abutment is INVALID"
-                If Val(tbAbutRigidRH.Text) * 1 <= 0 Then Errors = SynchGError(myError)
+                If Val(tbAbutRigidRH.Text) * 1 <= 0 Then Errors = SynchGErrorFirst(myError, firstError)
                 wd.Range("LenAbutRight").Value = tbAbutRigidRH.Text
                 ws.Range("AbutRigidRight").Value = 1
             Else
@@ -440,7 +446,7 @@ Partial Friend Class MainForm
                     End If
                 Else
                     myError = "Incomplete Definition of Right Abutment"
-                    Errors = SynchGError(myError)
+                    Errors = SynchGErrorFirst(myError, firstError)
                 End If 'ABUT NON R
             End If 'ABUT RIG R
         End If 'ABUT INT R
@@ -467,7 +473,7 @@ Partial Friend Class MainForm
                         ws.Range("AbutRigidLegs").Value = 3
                     Else
                         myError = "Abutment Rigid Legs Option Not Selected"
-                        Errors = SynchGError(myError)
+                        Errors = SynchGErrorFirst(myError, firstError)
                     End If
                 End If
             End If
@@ -551,21 +557,21 @@ Partial Friend Class MainForm
         If nspty > 1 Then
             If obPierIntL.Checked Then
                 myError = "Length of Left Pier is INVALID"
-                If Val(tbPierIntLH.Text) * 1 <= 0 Then Errors = SynchGError(myError)
+                If Val(tbPierIntLH.Text) * 1 <= 0 Then Errors = SynchGErrorFirst(myError, firstError)
                 wd.Range("LenPierLeft").Value = tbPierIntLH.Text
                 myError = "Length of Left Pier Piles is INVALID"
-                If Val(tbPierPilesLH.Text) * 1 <= 0 Then Errors = SynchGError(myError)
+                If Val(tbPierPilesLH.Text) * 1 <= 0 Then Errors = SynchGErrorFirst(myError, firstError)
                 wd.Range("LPPilesL").Value = tbPierPilesLH.Text
             Else
                 If obPierRigidL.Checked Then
                     myError = "Length of Left Pier is INVALID"
-                    If Val(tbPierRigidLH.Text) * 1 <= 0 Then Errors = SynchGError(myError)
+                    If Val(tbPierRigidLH.Text) * 1 <= 0 Then Errors = SynchGErrorFirst(myError, firstError)
                     wd.Range("LenPierLeft").Value = tbPierRigidLH.Text
                 Else
                     If obPierNonL.Checked Then
                     Else
                         myError = "Incomplete Definition of Left Pier"
-                        Errors = SynchGError(myError)
+                        Errors = SynchGErrorFirst(myError, firstError)
                     End If 'PIER NON L
                 End If 'PIER RIG L
             End If 'PIER INT L
@@ -573,21 +579,21 @@ Partial Friend Class MainForm
         If nspty = 3 Then
             If obPierIntR.Checked Then
                 myError = "Length of Right Pier is INVALID"
-                If Val(tbPierIntRH.Text) * 1 <= 0 Then Errors = SynchGError(myError)
+                If Val(tbPierIntRH.Text) * 1 <= 0 Then Errors = SynchGErrorFirst(myError, firstError)
                 wd.Range("LenPierRight").Value = tbPierIntRH.Text
                 myError = "Length of Right Pier Piles is INVALID"
-                If Val(tbPierPilesRH.Text) * 1 <= 0 Then Errors = SynchGError(myError)
+                If Val(tbPierPilesRH.Text) * 1 <= 0 Then Errors = SynchGErrorFirst(myError, firstError)
                 wd.Range("RPPilesL").Value = tbPierPilesRH.Text
             Else
                 If obPierRigidR.Checked Then
                     myError = "Length of Right Pier is INVALID"
-                    If Val(tbPierRigidRH.Text) * 1 <= 0 Then Errors = SynchGError(myError)
+                    If Val(tbPierRigidRH.Text) * 1 <= 0 Then Errors = SynchGErrorFirst(myError, firstError)
                     wd.Range("LenPierRight").Value = tbPierRigidRH.Text
                 Else
                     If obPierNonR.Checked Then
                     Else
                         myError = "Incomplete Definition of Right Pier"
-                        Errors = SynchGError(myError)
+                        Errors = SynchGErrorFirst(myError, firstError)
                     End If 'PIER NON R
                 End If 'PIER RIG R
             End If 'PIER INT R
@@ -598,7 +604,7 @@ Partial Friend Class MainForm
         ' and a blank box reads as 0.
         If Val(tbSkewDegrees.Text) < 0 Or Val(tbSkewDegrees.Text) > 45 Then
             myError = "Skew Degrees Must be between 0 and 45"
-            Errors = SynchGError(myError)
+            Errors = SynchGErrorFirst(myError, firstError)
         End If
 
         ' The sheets are re-protected only after every write above, because writing to a protected
@@ -639,7 +645,7 @@ Partial Friend Class MainForm
             If obPierNonRightFixed.Checked Then sump = 1
             If sump = 0 Then
                 myError = "One Support Must be Fixed"
-                Errors = SynchGError(myError)
+                Errors = SynchGErrorFirst(myError, firstError)
             End If
         End If
 
@@ -718,10 +724,10 @@ Partial Friend Class MainForm
         End If
         xlBook.Worksheets("infline").Protect("YOUR_SHEET_PASSWORD")
 
-        ' If any check failed, myError is shown and the sync button stays enabled. Only a clean
+        ' If any check failed, the first failed message is shown and the sync button stays enabled. Only a clean
         ' pass marks the model as changed and moves to the fourth tab.
         If Errors Then
-            Label3_2.Text = myError
+            Label3_2.Text = firstError
         Else
             ModelChanged = True
             cmdSyncG.Enabled = False
@@ -767,4 +773,9 @@ cmdSyncG_Click_Error:
         wi.Protect("YOUR_SHEET_PASSWORD")
 
     End Sub
+
+    Private Function SynchGErrorFirst(ByVal myError As String, ByRef firstError As String) As Boolean
+        If firstError = "" Then firstError = myError
+        Return SynchGError(myError)
+    End Function
 End Class
