@@ -655,7 +655,7 @@ Partial Friend Class MainForm
         ' Worked example with spacing 0.5, lenBridge 60, NmbrSpans 2 and DivSuper 10. NmbrVehicle
         ' = Int(22.8) + 1 = 23, DS1 = 32, DS2 = CShort(45.6) = 46, and DS3 = 101.2, which is
         ' stored as 101. AnalysisSteps = 20 * (32 + 46*23/2 + 101*23 + 4) = 57760.
-        If obBCL625.Checked Then
+        If obBCL625.Checked And spacing > 0 Then
             NmbrVehicle = Int(11.4 / spacing) + 1
         Else
             NmbrVehicle = 1
