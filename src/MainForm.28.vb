@@ -22,10 +22,10 @@ Partial Friend Class MainForm
 		Dim AbutIR As Long
 		Dim PierIL As Long
 		Dim PierIR As Long
-		Dim PilesIL As Long
-		Dim PilesIR As Long
-		Dim PilesIt As Long
-		Dim PilesItR As Long
+		Dim PilesIL As Double
+		Dim PilesIR As Double
+		Dim PilesIt As Double
+		Dim PilesItR As Double
 		Dim PilesE As Long
 		Dim ResponseOp As Short
 		Dim ErrorsFound As Boolean
@@ -223,6 +223,7 @@ Partial Friend Class MainForm
 		
 		' Stop before anything is copied to the Define sheet.
 		If ErrorsFound = True Then
+			wd.Protect("X1ol0O{Abz2TdQ%72mD")
 			System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
 			Exit Sub
 		End If
@@ -354,6 +355,7 @@ Partial Friend Class MainForm
 		
 		' Second stop, for the pile entries checked while writing to Define.
 		If ErrorsFound = True Then
+			wd.Protect("X1ol0O{Abz2TdQ%72mD")
 			System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
 			Exit Sub
 		End If
@@ -383,6 +385,7 @@ Partial Friend Class MainForm
 			SSTab1.SelectTab(8)
 		End If
 		
+		wd.Protect("X1ol0O{Abz2TdQ%72mD")
 		SSTab1.Focus()
 		System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
 		Exit Sub
