@@ -520,6 +520,11 @@ Partial Friend Class MainForm
 			' switched to C3.
 			If Not obS1TypeC3.Checked Then
 				obS1TypeC3.Checked = True
+				tbShr7.Visible = False
+				tbShr7.Text = ""
+				obB1TypeB.Visible = True
+				obB1TypeA.Visible = False
+				obB1TypeA.Checked = False
 				tbShr_10.Visible = True
 				tbFEML_0.Visible = False
 				tbFEMR_0.Visible = False
@@ -547,6 +552,11 @@ Partial Friend Class MainForm
 			' The Visible guard leaves a span whose C3 option is hidden unchanged.
 			If obS2TypeC3.Visible And Not obS2TypeC3.Checked Then
 				obS2TypeC3.Checked = True
+				tbShr8.Visible = False
+				tbShr8.Text = ""
+				obB2TypeB.Visible = True
+				obB2TypeA.Visible = False
+				obB2TypeA.Checked = False
 				tbShr_11.Visible = True
 				tbFEML_1.Visible = False
 				tbFEMR_1.Visible = False
@@ -573,6 +583,11 @@ Partial Friend Class MainForm
 			End If
 			If obS3TypeC3.Visible And Not obS3TypeC3.Checked Then
 				obS3TypeC3.Checked = True
+				tbShr9.Visible = False
+				tbShr9.Text = ""
+				obB3TypeB.Visible = True
+				obB3TypeA.Visible = False
+				obB3TypeA.Checked = False
 				tbShr_12.Visible = True
 				tbFEML_2.Visible = False
 				tbFEMR_2.Visible = False
