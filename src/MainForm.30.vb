@@ -68,6 +68,8 @@ Partial Friend Class MainForm
                 End If
             End If
         Next SpCont
+        If (Span = "2" Or Span = "3") And NmbrMembers(2) = 0 Then tbML21.Visible = True
+        If Span = "3" And NmbrMembers(3) = 0 Then tbML31.Visible = True
         ' Sheet writes happen only once a model is loaded. The loop above has already run on the
         ' member counts as they were, before the lines below raise a zero count for an added span
         ' to 1.
@@ -464,11 +466,11 @@ ProcErr:
         End If
 
 
-        ' Any integral abutment or pier shows the pile modulus. The modulus is reset to 200000
-        ' every time this runs, which replaces any value typed earlier.
+        ' Any integral abutment or pier shows the pile modulus. The modulus defaults to 200000
+        ' only when it is empty, so a value typed earlier is kept.
         If obAbutIntL.Checked Or obAbutIntR.Checked Or obPierIntL.Checked Or obPierIntR.Checked Then
             tbPilesE.Visible = True
-            tbPilesE.Text = "200000"
+            If tbPilesE.Text = "" Then tbPilesE.Text = "200000"
         Else
             tbPilesE.Visible = False
             tbPilesE.Text = ""

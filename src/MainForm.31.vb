@@ -203,11 +203,10 @@ Partial Friend Class MainForm
             obRPierCirc.Checked = False
             tbRPierRadius.Text = ""
         End If
-        ' Each call rewrites this text, so a value typed into tbPilesE is replaced whenever this
-        ' sub runs with an integral support checked.
+        ' The modulus defaults to 200000 only when it is empty, so a value typed earlier is kept.
         If obAbutIntL.Checked = True Or obAbutIntR.Checked = True Or obPierIntL.Checked = True Or obPierIntR.Checked = True Then
             tbPilesE.Visible = True
-            tbPilesE.Text = "200000"
+            If tbPilesE.Text = "" Then tbPilesE.Text = "200000"
         Else
             tbPilesE.Visible = False
             tbPilesE.Text = ""
