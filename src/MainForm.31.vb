@@ -420,9 +420,9 @@ Partial Friend Class MainForm
             End If
         End If
         If S = "Invalid" Then
-            ' This tests C3 on all three spans, not only on Span, so the C3 text appears whenever
-            ' any span has C3 checked.
-            If obS1TypeC3.Checked = True Or obS2TypeC3.Checked = True Or obS3TypeC3.Checked = True Then
+            ' This tests C3 only on the span being checked, so the C3 text appears only when that
+            ' span has C3 checked.
+            If (Span = 1 And obS1TypeC3.Checked = True) Or (Span = 2 And obS2TypeC3.Checked = True) Or (Span = 3 And obS3TypeC3.Checked = True) Then
                 FailType = "Span Type C3 May Only be Combined with Bridge Type B"
             Else
                 FailType = "Span Types A or B May NOT be Combined with Bridge Types A or B"
