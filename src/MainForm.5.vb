@@ -141,7 +141,7 @@ Partial Friend Class MainForm
                     tbSG9.Visible = True
                 End If
             Else
-                If tbGG_2.Visible = True Then tbGG_2.Text = wd.Range("G1Area1").Offset(0, Member - 1).Value
+                If tbGG_2.Visible = True Then tbGG_2.Text = wd.Range("G1Area3").Offset(0, Member - 1).Value
             End If
             If tbGG_3.Visible = True Then tbGG_3.Text = wd.Range("_GMI3").Offset(0, Member - 1).Value
             If tbGG_4.Visible = True Then tbGG_4.Text = wd.Range("_Gyb3").Offset(0, Member - 1).Value
