@@ -186,9 +186,9 @@ Partial Friend Class MainForm
         If a3 > a6 Then tbDSH_2.Text = CStr(a3) Else tbDSH_2.Text = CStr(a6)
         ' A result of 0 means neither sheet holds a value, so the box is left blank instead of
         ' showing 0.
-        If Val(tbDSH_0.Text) = 0 Then tbDSH_0.Text = ""
-        If Val(tbDSH_1.Text) = 0 Then tbDSH_1.Text = ""
-        If Val(tbDSH_2.Text) = 0 Then tbDSH_2.Text = ""
+        If Math.Max(a1, a4) = 0 Then tbDSH_0.Text = ""
+        If Math.Max(a2, a5) = 0 Then tbDSH_1.Text = ""
+        If Math.Max(a3, a6) = 0 Then tbDSH_2.Text = ""
         ws = CType(xlBook.Worksheets.Item("PCRP"), Excel.Worksheet)
         tbFEML_0.Text = ws.Range("FEML1").Value
         tbFEML_1.Text = ws.Range("FEML2").Value
