@@ -27,6 +27,16 @@ Public Class AnalysisTests
     End Sub
 
     <Fact>
+    Public Sub RunShowsTheWindowAgainWhenTheOutputStepFails()
+        ' Without the AnalysisTimeStamp cell, the step after the output macro fails with error 1004.
+        Dim noTimeStamp = IO.Path.Combine(IO.Path.GetTempPath(), "no-time-stamp.xls")
+        IO.File.WriteAllText(noTimeStamp, IO.File.ReadAllText(Ui.Model).Replace("B217" & vbTab & "AnalysisTimeStamp", "B217" & vbTab))
+        LoadAndSynchronize(file:=noTimeStamp)
+        Assert.Equal({"User Cancelled Output Macro"}, Ui.Click(Function() Ui.Form.cmdRun1))
+        Ui.Run(Sub() Assert.True(Ui.Form.Visible))
+    End Sub
+
+    <Fact>
     Public Sub RunRefusesRigidAbutmentLegsWithDemoDivisions()
         LoadAndSynchronize(Sub()
                                Ui.Form.obAbutRigidL.Checked = True
@@ -124,8 +134,8 @@ Public Class AnalysisTests
 
     ''' <summary>Load, then the Synchronize steps up to Loads 6 (after an optional edit of the loaded
     ''' form); returns the messages of Loads Synchronize.</summary>
-    Private Shared Function LoadAndSynchronize(Optional edit As Action = Nothing) As List(Of String)
-        Ui.LoadAndSyncProperties(edit)
+    Private Shared Function LoadAndSynchronize(Optional edit As Action = Nothing, Optional file As String = Nothing) As List(Of String)
+        Ui.LoadAndSyncProperties(edit, file)
         Return Ui.Click(Function() Ui.Form.cmdSyncL)
     End Function
 

@@ -129,6 +129,44 @@ Public Class GeometryFileTests
                    Assert.True(Ui.Form.tbAbutIntLH.Visible AndAlso Ui.Form.tbAbutIntRH.Visible AndAlso Ui.Form.obAbutIntPinned.Checked)
                    Assert.False(Ui.Form.tbShearNonRA.Visible)
                    Assert.Equal("", Ui.Form.tbShearNonRA.Text)
+                   ' A typed pile modulus outlives later abutment and pier choices.
+                   Ui.Form.tbPilesE.Text = "210000"
+                   Ui.Form.obAbutRigidL.Checked = True
+                   Ui.Form.obPierRigidL.Checked = True
+                   Assert.Equal("210000", Ui.Form.tbPilesE.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SpanTypeC3OnOneSpanMakesTheOtherSpansC3SlabSpans()
+        ' The shipped spans are C1: span 1 shows its first shear box and bridge type A.
+        Ui.Click(Function() Ui.Form.cmdLoad, Ui.Model)
+        Ui.Run(Sub()
+                   Ui.Form.tbShr7.Text = "20000"
+                   Ui.Form.SSTab1.SelectedIndex = 1
+               End Sub)
+        Ui.Raise(Ui.Form.obS2TypeC3, "OnClick")
+        Ui.Run(Sub()
+                   Ui.Form.SSTab1.SelectedTab = Ui.Form.Loads5
+                   Assert.True(Ui.Form.obS1TypeC3.Checked)
+                   Assert.False(Ui.Form.tbShr7.Visible)
+                   Assert.Equal("", Ui.Form.tbShr7.Text)
+                   Ui.Form.SSTab1.SelectedIndex = 1
+                   Assert.False(Ui.Form.obB1TypeA.Visible)
+                   Assert.True(Ui.Form.obB1TypeB.Visible)
+               End Sub)
+        Ui.Click(Function() Ui.Form.cmdLoad, Ui.Model)
+        Ui.Run(Sub()
+                   Ui.Form.tbShr8.Text = "20000"
+                   Ui.Form.SSTab1.SelectedIndex = 1
+               End Sub)
+        Ui.Raise(Ui.Form.obS1TypeC3, "OnClick")
+        Ui.Run(Sub()
+                   Ui.Form.SSTab1.SelectedTab = Ui.Form.Loads5
+                   Assert.True(Ui.Form.obS2TypeC3.Checked)
+                   Assert.False(Ui.Form.tbShr8.Visible)
+                   Ui.Form.SSTab1.SelectedIndex = 1
+                   Assert.False(Ui.Form.obB2TypeA.Visible)
                End Sub)
     End Sub
 
@@ -198,6 +236,18 @@ Public Class GeometryFileTests
                    Assert.False(Ui.Form.cmdSyncG.Enabled)
                    Assert.Equal(3, Ui.Form.SSTab1.SelectedIndex)
                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub GeometrySynchronizeDisablesCombinationsForMixedBridgeTypes()
+        Ui.Click(Function() Ui.Form.cmdLoad, Ui.Model)
+        Ui.Run(Sub() Ui.Form.obB2TypeA.Checked = True)
+        Assert.Equal({"Design Includes Mixed Bridge Types" & vbCr & "Combinations 1 & 2 Disabled"}, Ui.Click(Function() Ui.Form.cmdSyncG))
+        Ui.Run(Sub() Assert.False(Ui.Form.cmdCombinations.Enabled OrElse Ui.Form.cmdComb2Run.Enabled))
+        ' The shipped design (C and C) enables them again.
+        Ui.Click(Function() Ui.Form.cmdLoad, Ui.Model)
+        Ui.Click(Function() Ui.Form.cmdSyncG)
+        Ui.Run(Sub() Assert.True(Ui.Form.cmdCombinations.Enabled AndAlso Ui.Form.cmdComb2Run.Enabled))
     End Sub
 
     <Fact>

@@ -203,6 +203,15 @@ Public Class LoadsTests
     End Sub
 
     <Fact>
+    Public Sub LoadsSynchronizeFinishesForTheBclTruckWithNoIncrementLength()
+        Ui.LoadAndSyncProperties()
+        ' The BCL truck turns the fixed vehicle off and leaves the increment box empty.
+        Ui.Raise(Ui.Form.obBCL625, "OnClick")
+        Ui.Click(Function() Ui.Form.cmdSyncL)
+        Ui.Run(Sub() Assert.False(Ui.Form.cmdSyncL.Enabled))
+    End Sub
+
+    <Fact>
     Public Sub LoadsSynchronizeNeedsProperties3First()
         Ui.Load()
         Assert.Equal({"Properties 3 Not Synchronized"}, Ui.Click(Function() Ui.Form.cmdSyncL))

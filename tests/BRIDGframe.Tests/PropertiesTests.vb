@@ -95,6 +95,25 @@ Public Class PropertiesTests
     End Sub
 
     <Fact>
+    Public Sub ActionsLoadOfAThirdSpanMemberShowsThatSpansGirderArea()
+        Ui.Run(Sub()
+                   Ui.Form.obSpans3.Checked = True
+                   Ui.Form.tbSpanLen_2.Text = "30"
+                   Ui.Form.obS3TypeC1.Checked = True
+                   Ui.Form.obB3TypeC.Checked = True
+                   Ui.Form.obPierNonR.Checked = True
+               End Sub)
+        Ui.Click(Function() Ui.Form.cmdSyncG)
+        Ui.Run(Sub()
+                   ' The new span's first member box is shown for its one member.
+                   Assert.True(Ui.Form.tbML31.Visible)
+                   Ui.Form.xlBook.Worksheets("DEFINE").Range("G1Area3").Value = 5100
+               End Sub)
+        Ui.Raise(Ui.Form.tbML31, "OnClick", New Action(Of Form)(Sub(d) d.DialogResult = DialogResult.Yes))
+        Ui.Run(Sub() Assert.Equal("5100", Ui.Form.tbGG_2.Text))
+    End Sub
+
+    <Fact>
     Public Sub SpanProfileRulesRefuseMemberCountAndParabolicOffC2A()
         Ui.Click(Function() Ui.Form.cmdSyncG)
         ' (A Cancel is queued in case a dialog opens instead of the refusal.)
@@ -281,6 +300,7 @@ Public Class PropertiesTests
         Ui.Run(Sub() Ui.Form.obLPierCirc.Checked = True)
         Assert.Equal({"Left Pier Radius is INVALID"}, Ui.Click(Function() Ui.Form.cmdSyncP3))
         Ui.Run(Sub()
+                   Assert.True(Ui.Form.xlBook.Worksheets("DEFINE").ProtectContents)
                    Assert.True(Ui.Form.cmdSyncP3.Enabled)
                    Ui.Form.tbLPierRadius.Text = "60"
                End Sub)
@@ -290,6 +310,7 @@ Public Class PropertiesTests
                    Assert.Equal({Nothing, Nothing, Nothing}, {define2.Range("LPSC1").Value, define2.Range("LPT").Value, define2.Range("LPW").Value})
                    Assert.Equal({2.0, 60.0}, {define2.Range("LPSC2").Value, define2.Range("LPR").Value})
                    Assert.Equal(2.0, Ui.Form.xlBook.Worksheets("DEFINE").Range("LPS").Value)
+                   Assert.True(Ui.Form.xlBook.Worksheets("DEFINE").ProtectContents)
                    Assert.False(Ui.Form.cmdSyncP3.Enabled)
                    Assert.Equal(8, Ui.Form.SSTab1.SelectedIndex)
                End Sub)

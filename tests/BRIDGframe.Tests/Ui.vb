@@ -77,10 +77,11 @@ Friend Module Ui
         Click(Function() Form.cmdLoad, If(file, Model))
     End Sub
 
-    ''' <summary>Loads the shipped model (then makes an optional edit) and synchronizes Geometry and
-    ''' Properties 1-3 in the order of work, member 1 of span 1 loaded through Actions: Load.</summary>
-    Public Sub LoadAndSyncProperties(Optional edit As Action = Nothing)
-        Load()
+    ''' <summary>Loads the shipped model or the file given (then makes an optional edit) and
+    ''' synchronizes Geometry and Properties 1-3 in the order of work, member 1 of span 1 loaded
+    ''' through Actions: Load.</summary>
+    Public Sub LoadAndSyncProperties(Optional edit As Action = Nothing, Optional file As String = Nothing)
+        Load(file)
         If edit IsNot Nothing Then Run(edit)
         Click(Function() Form.cmdSyncG)
         Raise(Form.tbML11, "OnClick", New Action(Of Form)(Sub(d) d.DialogResult = DialogResult.Yes))
