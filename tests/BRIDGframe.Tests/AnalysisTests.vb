@@ -1,4 +1,4 @@
-''' <summary>Jobs 17-19: Run analysis (cmdRun1), one-location calculation (cmdRun2), Print results.</summary>
+''' <summary>Run analysis (cmdRun1), one-location calculation (cmdRun2), Print results.</summary>
 Public Class AnalysisTests
     Implements IDisposable
 

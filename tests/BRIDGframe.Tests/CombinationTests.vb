@@ -1,7 +1,7 @@
 Imports BRIDGframe
 
 Public Class CombinationTests
-    ' Job 20: Comb. 1 limit state and factors.
+    ' Comb. 1 limit state and factors.
     <Fact>
     Public Sub Comb1LimitStateShowsGroupsWithDefaultFactorsAndDeadShowsItsGroup()
         Ui.Load()
@@ -50,7 +50,7 @@ Public Class CombinationTests
                End Sub)
     End Sub
 
-    ' Job 21: Comb. 1 Run.
+    ' Comb. 1 Run.
     <Fact>
     Public Sub CombinationsRefuseUnsetFractionsThenWriteCombinationCellsAndRunRun3AfterAnalysis()
         Ui.LoadAndSyncProperties()
@@ -98,7 +98,7 @@ Public Class CombinationTests
         Assert.DoesNotContain("Combination.Run3", Ui.Output.ToString())
     End Sub
 
-    ' Job 22: combination print.
+    ' Combination print.
     <Fact>
     Public Sub Comb1PrintPrintsTheChosenTablesWithPreview()
         Ui.Load()
@@ -141,7 +141,7 @@ Public Class CombinationTests
         Assert.Contains("Comb2Piles - combined forces", Ui.Output.ToString())
     End Sub
 
-    ' Job 23: Comb. 2 limit state, Dead, Default, Clear, Run.
+    ' Comb. 2 limit state, Dead, Default, Clear, Run.
     <Fact>
     Public Sub Comb2DefaultFillsTickedUlsFactorsAndClearOrStateChangeEmptiesThem()
         Ui.Load()
@@ -228,7 +228,7 @@ Public Class CombinationTests
                End Sub)
     End Sub
 
-    ' Job 23: Comb. 2 Run, then its Print (job 22).
+    ' Comb. 2 Run, then its Print.
     <Fact>
     Public Sub Comb2RunWritesTheStateAndShownFactorsThenPrintPrintsItsTables()
         Ui.LoadAndSyncProperties()

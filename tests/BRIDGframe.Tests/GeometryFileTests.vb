@@ -2,11 +2,11 @@ Imports System.IO
 Imports BRIDGframe
 
 ''' <summary>
-''' File > Import, Tutorial, Get License and Unzip (jobs 4 and 5), Geometry editing (job 6) and
-''' Geometry Synchronize (job 7), each driven through MainForm on the shipped model workbook.
+''' File > Import, Tutorial, Get License and Unzip, Geometry editing and
+''' Geometry Synchronize, each driven through MainForm on the shipped model workbook.
 ''' </summary>
 Public Class GeometryFileTests
-    ' --- Job 4: Import an old-version workbook ---
+    ' --- Import an old-version workbook ---
 
     <Fact>
     Public Sub ImportFillsTheFormAndGeometrySynchronizeWritesItIntoTheLoadedWorkbook()
@@ -44,7 +44,7 @@ Public Class GeometryFileTests
                End Sub)
     End Sub
 
-    ' --- Job 5: Tutorial, Get License, Unzip ---
+    ' --- Tutorial, Get License, Unzip ---
 
     <Fact>
     Public Sub TutorialShowsTheOrderOfWork()
@@ -102,7 +102,7 @@ Public Class GeometryFileTests
         End Try
     End Sub
 
-    ' --- Job 6: Geometry editing ---
+    ' --- Geometry editing ---
 
     <Fact>
     Public Sub SpanCountOptionsShowAndClearTheSpanInputs()
@@ -213,7 +213,7 @@ Public Class GeometryFileTests
         End Try
     End Sub
 
-    ' --- Job 7: Geometry Synchronize ---
+    ' --- Geometry Synchronize ---
 
     <Fact>
     Public Sub GeometrySynchronizeWritesCellsAndOpensProperties1()

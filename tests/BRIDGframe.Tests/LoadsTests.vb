@@ -1,9 +1,9 @@
 ''' <summary>
-''' Jobs 13-16: Fractions mode and Save, the Loads 1-6 inputs, Loads 6 Synchronize and Loads 7
+''' Fractions mode and Save, the Loads 1-6 inputs, Loads 6 Synchronize and Loads 7
 ''' Calculate Tₐ, Calculate PGA ref and Synchronize, driven through MainForm on the shipped model workbook.
 ''' </summary>
 Public Class LoadsTests
-    ' ---- Job 13: Fractions mode and Save ----
+    ' ---- Fractions mode and Save ----
 
     <Fact>
     Public Sub ManualFractionsModeIsWrittenAndSaveWritesBothTables()
@@ -47,7 +47,7 @@ Public Class LoadsTests
                End Sub)
     End Sub
 
-    ' ---- Job 14: Loads 1-6 inputs ----
+    ' ---- Loads 1-6 inputs ----
 
     <Fact>
     Public Sub TruckChoiceFillsTheTruckTableFromSheetWs()
@@ -164,7 +164,7 @@ Public Class LoadsTests
                End Sub)
     End Sub
 
-    ' ---- Job 15: Loads Synchronize (Loads 6) ----
+    ' ---- Loads Synchronize (Loads 6) ----
 
     <Fact>
     Public Sub LoadsSynchronizeWritesTheLoadCellsAndEnablesRun()
@@ -249,7 +249,7 @@ Public Class LoadsTests
                End Sub)
     End Sub
 
-    ' ---- Job 16: Loads 7 Calculate Tₐ, Calculate PGA ref, Synchronize ----
+    ' ---- Loads 7 Calculate Tₐ, Calculate PGA ref, Synchronize ----
 
     <Fact>
     Public Sub Loads7CalculationsThenSynchronizeWriteTheSeismicCellsAndEnableRun()

@@ -1,7 +1,7 @@
 Imports BRIDGframe
 
 ''' <summary>
-''' Properties 1-3 (jobs 8-12): member and section editing, section lists, and the three
+''' Properties 1-3: member and section editing, section lists, and the three
 ''' Synchronize buttons, driven on the shipped model (two 30 m C1/C spans, one section).
 ''' </summary>
 Public Class PropertiesTests
@@ -16,7 +16,7 @@ Public Class PropertiesTests
         Ui.Raise(Ui.Form.tbML11, "OnClick", New Action(Of Form)(Sub(d) d.DialogResult = DialogResult.Yes))
     End Sub
 
-    ' Job 8: member and section editing.
+    ' Member and section editing.
 
     <Fact>
     Public Sub VariableProfileDialogsGiveSpanTwoMembersWithSectionAndLength()
@@ -135,7 +135,7 @@ Public Class PropertiesTests
         Ui.Run(Sub() Assert.Equal("", Ui.Form.tbProfile1.Text))
     End Sub
 
-    ' Job 9: section lists, Custom, Help.
+    ' Section lists, Custom, Help.
 
     <Fact>
     Public Sub SteelSectionPickFillsPropertiesAndCustomClearsTheList()
@@ -176,7 +176,7 @@ Public Class PropertiesTests
                End Sub)
     End Sub
 
-    ' Jobs 10-12: the order the Synchronize buttons enforce.
+    ' The order the Synchronize buttons enforce.
 
     <Fact>
     Public Sub PropertiesSynchronizeButtonsWaitForTheStepBefore()
@@ -194,7 +194,7 @@ Public Class PropertiesTests
         Ui.Run(Sub() Assert.True(Ui.Form.cmdSyncP1.Enabled))
     End Sub
 
-    ' Job 10: Properties 1 Synchronize.
+    ' Properties 1 Synchronize.
 
     <Fact>
     Public Sub Properties1SynchronizePostsSectionToEveryMemberUsingIt()
@@ -250,7 +250,7 @@ Public Class PropertiesTests
                End Sub)
     End Sub
 
-    ' Job 11: Properties 2 Synchronize.
+    ' Properties 2 Synchronize.
 
     <Fact>
     Public Sub Properties2SynchronizeWritesFractionInputsForBothSpans()
@@ -290,7 +290,7 @@ Public Class PropertiesTests
         Assert.Equal({"Please Enter Required Data"}, Ui.Click(Function() Ui.Form.cmdSyncP2))
     End Sub
 
-    ' Job 12: Properties 3 Synchronize.
+    ' Properties 3 Synchronize.
 
     <Fact>
     Public Sub Properties3CircularPierNeedsRadiusAndLeavesNoRectangularCells()
