@@ -724,8 +724,8 @@ Partial Friend Class MainForm
         End If
         xlBook.Worksheets("infline").Protect("YOUR_SHEET_PASSWORD")
 
-        ' If any check failed, the first failed message is shown and the sync button stays enabled. Only a clean
-        ' pass marks the model as changed and moves to the fourth tab.
+        ' If any check failed, the first failed message is shown and the sync button stays
+        ' enabled. Only a clean pass marks the model as changed and moves to the fourth tab.
         If Errors Then
             Label3_2.Text = firstError
         Else

@@ -520,8 +520,8 @@ Partial Friend Class MainForm
                 txtName = "PierNonL"
                 tbShearNonLP.Visible = True
                 tbShoeNonLP.Visible = True
-                ' With three spans, the right pier shear and shoe fields follow the left pier
-                ' option. They are shown only when the left pier is non-integral.
+                ' With three spans, the right pier shear and shoe fields are shown here when the
+                ' left pier is non-integral; ShowHidePier below sets them again from the right pier.
                 tbShearNonRP.Visible = True
                 tbShoeNonRP.Visible = True
             End If
