@@ -37,11 +37,10 @@ Partial Friend Class MainForm
         ' restores the cursor. This covers a missing worksheet or range name, and a workbook
         ' that is not open.
         On Error GoTo SheetError
-        ' A result of 1 is DialogResult.OK. Any other result skips all printing but still
-        ' clears PrintComb.
+        ' Any result but OK skips all printing but still clears PrintComb.
         Answer = CShort(Dialog4.ShowDialog())
 
-        If Answer = 1 Then
+        If Answer = DialogResult.OK Then
 
             ' The combination sheet is activated before the window hides. A missing sheet
             ' therefore fails while the window is still visible.

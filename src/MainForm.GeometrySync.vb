@@ -24,8 +24,7 @@ Partial Friend Class MainForm
         'reset worksheet
         If (wd.Range("ResultsStatus", System.Reflection.Missing.Value).Value = "Filled") Then
             response = MsgBox("Excel Workbook Must Be Cleared to Continue?", MsgBoxStyle.OkCancel, "BRIDGframe")
-            ' A return value of 1 is the OK button.
-            If response = 1 Then
+            If response = MsgBoxResult.Ok Then
                 Me.Hide()
                 wd = xlBook.Worksheets("DEFINE")
                 ' DEFINE must be unprotected before the BlankResults macro and ClearLoads write to

@@ -50,8 +50,7 @@ Partial Friend Class MainForm
         ' nothing written.
         If wd.Range("ResultsStatus").Value = "Filled" Then
             answer = MsgBox("Result Tables Must be Cleared to Continue ?", vbOKCancel, "BRIDGframe")
-            ' 1 is the value MsgBox returns for OK.
-            If answer = 1 Then
+            If answer = MsgBoxResult.Ok Then
                 Me.Hide()
                 wd.Unprotect(Password:="<sheet-password>")
                 xlBook.Application.Visible = True

@@ -78,11 +78,11 @@ Partial Friend Class MainForm
 
         If wd.Range("ResultsStatus").Value <> "Cleared" Then
             answer = MsgBox("Clear Result Tables ?", MsgBoxStyle.YesNoCancel, "BRIDGframe")
-            ' 6 is Yes, which clears the tables. 7 is No, which keeps the old results and goes on.
-            ' Cancel protects the sheet again and leaves.
-            If answer = 6 Then
+            ' Yes clears the tables. No keeps the old results and goes on. Cancel protects the
+            ' sheet again and leaves.
+            If answer = MsgBoxResult.Yes Then
                 xlBook.Application.Run("Define.BlankResults")
-            ElseIf answer = 7 Then
+            ElseIf answer = MsgBoxResult.No Then
             Else
                 wd.Protect("PLACEHOLDER_SHEET_PASSWORD")
                 Exit Sub
@@ -139,9 +139,8 @@ DoAnother:
 
         If wd.Range("StopNow").Value = "Yes" Then
             answer = MsgBox("Press OK to Stop or Cancel to Continue", MsgBoxStyle.OkCancel, "BRIDGframe")
-            ' A result of 1 means OK, which stops the run. Cancel clears the flag and carries on
-            ' at the same position.
-            If answer = 1 Then
+            ' OK stops the run. Cancel clears the flag and carries on at the same position.
+            If answer = MsgBoxResult.Ok Then
                 wd.Range("StopNow").Value = ""
                 wi.Protect("PLACEHOLDER_SHEET_PASSWORD")
                 wd.Protect("PLACEHOLDER_SHEET_PASSWORD")
@@ -211,11 +210,11 @@ EndAnalysis:
                 FillxlFACTORS2() 'cell unlocked but fillxlFactors2 can unlock cells
                 msg = "Click OK to go to Fractions tab to Edit"
                 answer = MsgBox(msg, MsgBoxStyle.OkCancel, "BRIDGframe")
-                If answer = 1 Then obTypeAutoManual.PerformClick()
+                If answer = MsgBoxResult.Ok Then obTypeAutoManual.PerformClick()
             Else
                 msg = "Click OK to go to Fractions tab to Edit"
                 answer = MsgBox(msg, MsgBoxStyle.OkCancel, "BRIDGframe")
-                If answer = 1 Then obTypeManual.PerformClick()
+                If answer = MsgBoxResult.Ok Then obTypeManual.PerformClick()
             End If
         End If
 
