@@ -251,10 +251,12 @@ Err_Handler:
     End Function
 	
 	''' <summary>
-	''' Shows EM as a warning and always returns True, whatever the message.
+	''' Shows EM as a warning, keeps it in FirstEM if no earlier check failed, and always returns
+	''' True, whatever the message.
 	''' </summary>
-	Public Function SynchGError(ByVal EM As String) As Boolean
+	Public Function SynchGError(ByVal EM As String, ByRef FirstEM As String) As Boolean
 		MsgBox(EM, MsgBoxStyle.Exclamation, "BRIDGframe")
+		If FirstEM = "" Then FirstEM = EM
 		SynchGError = True
     End Function
 

@@ -80,7 +80,7 @@ Partial Friend Class MainForm
         ' Val returns 0 for empty text or text without a leading number, so a blank box fails
         ' here. Failures are recorded and the method continues, and the typed value is still
         ' written to the sheet.
-        If Val(tbSpanLen_0.Text) * 1 <= 0 Then Errors = SynchGErrorFirst(myError, firstError)
+        If Val(tbSpanLen_0.Text) * 1 <= 0 Then Errors = SynchGError(myError, firstError)
         ' The value is written as text with three decimals. For example, "12.5" becomes "12.500",
         ' and "abc" becomes "0.000".
         wd.Range("LenSpan1").Value = Format(Val(tbSpanLen_0.Text), "####0.000")
@@ -96,14 +96,14 @@ Partial Friend Class MainForm
             nspty = 3
             'Checks
             myError = "Length of Span 2 is INVALID"
-            If Val(tbSpanLen_1.Text) * 1 <= 0 Then Errors = SynchGErrorFirst(myError, firstError)
+            If Val(tbSpanLen_1.Text) * 1 <= 0 Then Errors = SynchGError(myError, firstError)
             wd.Range("LenSpan2").Value = Format(Val(tbSpanLen_1.Text), "####0.000")
             If (tbSpanLen_1.Text <> "") Then
                 LenSpan2 = tbSpanLen_1.Text
             End If
 
             myError = "Length of Span 3 is INVALID"
-            If Val(tbSpanLen_2.Text) * 1 <= 0 Then Errors = SynchGErrorFirst(myError, firstError)
+            If Val(tbSpanLen_2.Text) * 1 <= 0 Then Errors = SynchGError(myError, firstError)
             wd.Range("LenSpan3").Value = Format(Val(tbSpanLen_2.Text), "####0.000")
             If (tbSpanLen_2.Text <> "") Then
                 LenSpan3 = tbSpanLen_2.Text
@@ -116,7 +116,7 @@ Partial Friend Class MainForm
                 nspty = 2
                 'Checks
                 myError = "Length of Span 2 is INVALID"
-                If Val(tbSpanLen_1.Text) * 1 <= 0 Then Errors = SynchGErrorFirst(myError, firstError)
+                If Val(tbSpanLen_1.Text) * 1 <= 0 Then Errors = SynchGError(myError, firstError)
                 wd.Range("LenSpan2").Value = Format(Val(tbSpanLen_1.Text), "####0.000")
                 If (tbSpanLen_1.Text <> "") Then
                     LenSpan2 = tbSpanLen_1.Text
@@ -192,7 +192,7 @@ Partial Friend Class MainForm
                             ws.Range("D3").Value = "5"
                         Else
                             myError = "Span Type for Span 1 is NOT Set"
-                            Errors = SynchGErrorFirst(myError, firstError)
+                            Errors = SynchGError(myError, firstError)
                         End If 'S1C3
                     End If 'S1C2
                 End If 'S1C1
@@ -217,7 +217,7 @@ Partial Friend Class MainForm
                     wd.Range("BType1").Value = "C"
                 Else
                     myError = "Bridge Type for Span 1 is NOT Set"
-                    Errors = SynchGErrorFirst(myError, firstError)
+                    Errors = SynchGError(myError, firstError)
                 End If 'OB1TypeC
             End If 'OB1TypeB
         End If 'OB1TypeA 
@@ -244,7 +244,7 @@ Partial Friend Class MainForm
                                 ws.Range("D4").Value = "5"
                             Else
                                 myError = "Span Type for Span 2 is NOT Set"
-                                Errors = SynchGErrorFirst(myError, firstError)
+                                Errors = SynchGError(myError, firstError)
                             End If 'S2C3
                         End If 'S2C2
                     End If 'S2C1
@@ -267,7 +267,7 @@ Partial Friend Class MainForm
                         wd.Range("BType2").Value = "C"
                     Else
                         myError = "Bridge Type for Span 2 is NOT Set"
-                        Errors = SynchGErrorFirst(myError, firstError)
+                        Errors = SynchGError(myError, firstError)
                     End If 'OB2TypeC
                 End If 'OB2TypeB
             End If 'OB2TypeA
@@ -303,7 +303,7 @@ Partial Friend Class MainForm
                                 ws.Range("D5").Value = "5"
                             Else
                                 myError = "Span Type for Span 3 is NOT Set"
-                                Errors = SynchGErrorFirst(myError, firstError)
+                                Errors = SynchGError(myError, firstError)
                             End If 'S3C3
                         End If 'S3C2
                     End If 'S3C1
@@ -326,7 +326,7 @@ Partial Friend Class MainForm
                         wd.Range("BType3").Value = "C"
                     Else
                         myError = "Bridge Type for Span 3 is NOT Set"
-                        Errors = SynchGErrorFirst(myError, firstError)
+                        Errors = SynchGError(myError, firstError)
                     End If 'OB3TypeC
                 End If 'OB3TypeB
             End If 'OB3TypeA
@@ -387,15 +387,15 @@ Partial Friend Class MainForm
         If obAbutIntL.Checked Then
             ws.Range("AbutIntLeft").Value = 1
             myError = "Length of Left Abutment is INVALID"
-            If Val(tbAbutIntLH.Text) * 1 <= 0 Then Errors = SynchGErrorFirst(myError, firstError)
+            If Val(tbAbutIntLH.Text) * 1 <= 0 Then Errors = SynchGError(myError, firstError)
             wd.Range("LenAbutLeft").Value = tbAbutIntLH.Text
             myError = "Length of Left Abutment Piles is INVALID"
-            If Val(tbAbutPilesLH.Text) * 1 <= 0 Then Errors = SynchGErrorFirst(myError, firstError)
+            If Val(tbAbutPilesLH.Text) * 1 <= 0 Then Errors = SynchGError(myError, firstError)
             wd.Range("LAPilesL").Value = tbAbutPilesLH.Text
         Else
             If obAbutRigidL.Checked Then
                 myError = "Length of Left Abutment is INVALID"
-                If Val(tbAbutRigidLH.Text) * 1 <= 0 Then Errors = SynchGErrorFirst(myError, firstError)
+                If Val(tbAbutRigidLH.Text) * 1 <= 0 Then Errors = SynchGError(myError, firstError)
                 wd.Range("LenAbutLeft").Value = tbAbutRigidLH.Text
                 ws.Range("AbutRigidLeft").Value = 1
             Else
@@ -409,7 +409,7 @@ Partial Friend Class MainForm
                     End If
                 Else
                     myError = "Incomplete Definition of Left Abutment"
-                    Errors = SynchGErrorFirst(myError, firstError)
+                    Errors = SynchGError(myError, firstError)
                 End If 'ABUT NON L
             End If 'ABUT RIG L
         End If 'ABUT INT L
@@ -418,16 +418,16 @@ Partial Friend Class MainForm
         If obAbutIntR.Checked Then
             ws.Range("AbutIntRight").Value = 1
             myError = "Length of Right Abutment is INVALID"
-            If Val(tbAbutIntRH.Text) * 1 <= 0 Then Errors = SynchGErrorFirst(myError, firstError)
+            If Val(tbAbutIntRH.Text) * 1 <= 0 Then Errors = SynchGError(myError, firstError)
             wd.Range("LenAbutRight").Value = tbAbutIntRH.Text
 
             myError = "Length of Right Abutment Piles is INVALID"
-            If Val(tbAbutPilesRH.Text) * 1 <= 0 Then Errors = SynchGErrorFirst(myError, firstError)
+            If Val(tbAbutPilesRH.Text) * 1 <= 0 Then Errors = SynchGError(myError, firstError)
             wd.Range("RAPilesL").Value = tbAbutPilesRH.Text
         Else
             If obAbutRigidR.Checked Then
                 myError = "Length of Right Abutment is INVALID"
-                If Val(tbAbutRigidRH.Text) * 1 <= 0 Then Errors = SynchGErrorFirst(myError, firstError)
+                If Val(tbAbutRigidRH.Text) * 1 <= 0 Then Errors = SynchGError(myError, firstError)
                 wd.Range("LenAbutRight").Value = tbAbutRigidRH.Text
                 ws.Range("AbutRigidRight").Value = 1
             Else
@@ -445,7 +445,7 @@ Partial Friend Class MainForm
                     End If
                 Else
                     myError = "Incomplete Definition of Right Abutment"
-                    Errors = SynchGErrorFirst(myError, firstError)
+                    Errors = SynchGError(myError, firstError)
                 End If 'ABUT NON R
             End If 'ABUT RIG R
         End If 'ABUT INT R
@@ -472,7 +472,7 @@ Partial Friend Class MainForm
                         ws.Range("AbutRigidLegs").Value = 3
                     Else
                         myError = "Abutment Rigid Legs Option Not Selected"
-                        Errors = SynchGErrorFirst(myError, firstError)
+                        Errors = SynchGError(myError, firstError)
                     End If
                 End If
             End If
@@ -556,21 +556,21 @@ Partial Friend Class MainForm
         If nspty > 1 Then
             If obPierIntL.Checked Then
                 myError = "Length of Left Pier is INVALID"
-                If Val(tbPierIntLH.Text) * 1 <= 0 Then Errors = SynchGErrorFirst(myError, firstError)
+                If Val(tbPierIntLH.Text) * 1 <= 0 Then Errors = SynchGError(myError, firstError)
                 wd.Range("LenPierLeft").Value = tbPierIntLH.Text
                 myError = "Length of Left Pier Piles is INVALID"
-                If Val(tbPierPilesLH.Text) * 1 <= 0 Then Errors = SynchGErrorFirst(myError, firstError)
+                If Val(tbPierPilesLH.Text) * 1 <= 0 Then Errors = SynchGError(myError, firstError)
                 wd.Range("LPPilesL").Value = tbPierPilesLH.Text
             Else
                 If obPierRigidL.Checked Then
                     myError = "Length of Left Pier is INVALID"
-                    If Val(tbPierRigidLH.Text) * 1 <= 0 Then Errors = SynchGErrorFirst(myError, firstError)
+                    If Val(tbPierRigidLH.Text) * 1 <= 0 Then Errors = SynchGError(myError, firstError)
                     wd.Range("LenPierLeft").Value = tbPierRigidLH.Text
                 Else
                     If obPierNonL.Checked Then
                     Else
                         myError = "Incomplete Definition of Left Pier"
-                        Errors = SynchGErrorFirst(myError, firstError)
+                        Errors = SynchGError(myError, firstError)
                     End If 'PIER NON L
                 End If 'PIER RIG L
             End If 'PIER INT L
@@ -578,21 +578,21 @@ Partial Friend Class MainForm
         If nspty = 3 Then
             If obPierIntR.Checked Then
                 myError = "Length of Right Pier is INVALID"
-                If Val(tbPierIntRH.Text) * 1 <= 0 Then Errors = SynchGErrorFirst(myError, firstError)
+                If Val(tbPierIntRH.Text) * 1 <= 0 Then Errors = SynchGError(myError, firstError)
                 wd.Range("LenPierRight").Value = tbPierIntRH.Text
                 myError = "Length of Right Pier Piles is INVALID"
-                If Val(tbPierPilesRH.Text) * 1 <= 0 Then Errors = SynchGErrorFirst(myError, firstError)
+                If Val(tbPierPilesRH.Text) * 1 <= 0 Then Errors = SynchGError(myError, firstError)
                 wd.Range("RPPilesL").Value = tbPierPilesRH.Text
             Else
                 If obPierRigidR.Checked Then
                     myError = "Length of Right Pier is INVALID"
-                    If Val(tbPierRigidRH.Text) * 1 <= 0 Then Errors = SynchGErrorFirst(myError, firstError)
+                    If Val(tbPierRigidRH.Text) * 1 <= 0 Then Errors = SynchGError(myError, firstError)
                     wd.Range("LenPierRight").Value = tbPierRigidRH.Text
                 Else
                     If obPierNonR.Checked Then
                     Else
                         myError = "Incomplete Definition of Right Pier"
-                        Errors = SynchGErrorFirst(myError, firstError)
+                        Errors = SynchGError(myError, firstError)
                     End If 'PIER NON R
                 End If 'PIER RIG R
             End If 'PIER INT R
@@ -603,7 +603,7 @@ Partial Friend Class MainForm
         ' and a blank box reads as 0.
         If Val(tbSkewDegrees.Text) < 0 Or Val(tbSkewDegrees.Text) > 45 Then
             myError = "Skew Degrees Must be between 0 and 45"
-            Errors = SynchGErrorFirst(myError, firstError)
+            Errors = SynchGError(myError, firstError)
         End If
 
         ' The sheets are re-protected only after every write above, because writing to a protected
@@ -644,7 +644,7 @@ Partial Friend Class MainForm
             If obPierNonRightFixed.Checked Then sump = 1
             If sump = 0 Then
                 myError = "One Support Must be Fixed"
-                Errors = SynchGErrorFirst(myError, firstError)
+                Errors = SynchGError(myError, firstError)
             End If
         End If
 
@@ -772,9 +772,4 @@ cmdSyncG_Click_Error:
         wi.Protect("YOUR_SHEET_PASSWORD")
 
     End Sub
-
-    Private Function SynchGErrorFirst(ByVal myError As String, ByRef firstError As String) As Boolean
-        If firstError = "" Then firstError = myError
-        Return SynchGError(myError)
-    End Function
 End Class
