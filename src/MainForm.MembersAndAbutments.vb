@@ -37,14 +37,11 @@ Partial Friend Class MainForm
             tbProfile2.Visible = True
             tbProfile3.Visible = False
             tbProfile3.Text = ""
-            If NmbrMembers(2) = 0 Then tbML21.Visible = True
         ElseIf Span = "3" Then
             tbS2Members.Visible = True
             tbS3Members.Visible = True
             tbProfile2.Visible = True
             tbProfile3.Visible = True
-            If NmbrMembers(2) = 0 Then tbML21.Visible = True
-            If NmbrMembers(3) = 0 Then tbML31.Visible = True
         End If
         For Each SpCont In gbMemberLengths.Controls
             If TypeOf SpCont Is TextBox Then
@@ -68,6 +65,8 @@ Partial Friend Class MainForm
                 End If
             End If
         Next SpCont
+        ' The loop hides the first box of an added span that has no members yet, so it is shown
+        ' here, after the loop.
         If (Span = "2" Or Span = "3") And NmbrMembers(2) = 0 Then tbML21.Visible = True
         If Span = "3" And NmbrMembers(3) = 0 Then tbML31.Visible = True
         ' Sheet writes happen only once a model is loaded. The loop above has already run on the
